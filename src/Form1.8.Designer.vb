@@ -1,0 +1,64 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents tsmFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmItemAPI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabConMain As System.Windows.Forms.TabControl
+    Friend WithEvents tabGetRakuten As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStripLabel As System.Windows.Forms.StatusStrip
+    Friend WithEvents btnAffliliSrch As System.Windows.Forms.Button
+    Friend WithEvents ctmItemList As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ctmItemChk As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ctmItemAddMyList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tslAmazon As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnRakuPrev As System.Windows.Forms.Button
+    Friend WithEvents btnRakuNext As System.Windows.Forms.Button
+    Friend WithEvents tslRakuten As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tsmItemSrchDef As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ctmItemChkAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmItemClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tslBrowserStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tslPicMovSrch As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tslRTravel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ctmTaskTray As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmTtrayShow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmTtrayClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tabGetRakuRank As System.Windows.Forms.TabPage
+    Friend WithEvents tabRakuTravel As System.Windows.Forms.TabPage
+    Friend WithEvents gboxRRankAgeSex As System.Windows.Forms.GroupBox
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents cboxRRankSex As System.Windows.Forms.ComboBox
+    Friend WithEvents cboxRRankAge As System.Windows.Forms.ComboBox
+    Friend WithEvents gboxRRankType As System.Windows.Forms.GroupBox
+    Friend WithEvents lblRRankingStatus As System.Windows.Forms.Label
+    Friend WithEvents rbtnRRankAgeSex As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtnRRankGenre As System.Windows.Forms.RadioButton
+    Friend WithEvents dgvRRank As System.Windows.Forms.DataGridView
+    Friend WithEvents btnRRankGet As System.Windows.Forms.Button
+    Friend WithEvents dgvRTravel As System.Windows.Forms.DataGridView
+    Friend WithEvents gboxRTravelSrchItems As System.Windows.Forms.GroupBox
+    Friend WithEvents btnRTravelGet As System.Windows.Forms.Button
+    Friend WithEvents btnCityCode As System.Windows.Forms.Button
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents cboxRTravelRadius As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkRTOnsen As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRTSpa As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRTInternet As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRTSmoke As System.Windows.Forms.CheckBox
+    Friend WithEvents tsmChkNewVer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnRakuGenreRefresh As System.Windows.Forms.Button
+    Friend WithEvents tvRRankGenreNode As System.Windows.Forms.TreeView
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents tabBrowser As System.Windows.Forms.TabPage
+
+End Class
