@@ -13,7 +13,7 @@ Partial Public Class Form1
     Public RakutenDevID As String
     Public rakuGamePnavCnt As Integer
     Public rakuSoftPnavCnt As Integer
-    Public RakuGenreDir As String
+    Public RakuGenreDir As String = Application.StartupPath & "\rgenre\"
 #End Region
 
 #Region " 楽天DVD/BD検索 "

@@ -1,0 +1,83 @@
+Imports System.IO
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region " 共通フィールド "
+    ''' <summary>ユーザーデータフォルダ(末尾は区切り文字)</summary>
+    Public USER_DATA_DIR_PATH As String = Path.Combine(Application.StartupPath, "UserData") & Path.DirectorySeparatorChar
+    ''' <summary>会員情報データベース</summary>
+    Public DATABASE_FILE As String = USER_DATA_DIR_PATH & "account.mdb"
+    Public Const TABLENAME_RAKUTEN_ACCOUNT As String = "RakutenAccount"
+    Public Const TABLENAME_AMAZON_ACCOUNT As String = "AmazonAccount"
+    ''' <summary>設定ファイル(Settings.GetSettingPath と同じ)</summary>
+    Public SettingFile As String = Application.StartupPath & "\settings.config"
+    ''' <summary>お気に入りファイル</summary>
+    Public BkmkFile As String = USER_DATA_DIR_PATH & "bookmark"
+    ''' <summary>ログファイル</summary>
+    Public LOG_FILE As String = USER_DATA_DIR_PATH & "trace.log"
+    Public amaApiVer As String = "2009-03-31"
+
+    ''' <summary>商品詳細表示用HTML</summary>
+    Public DETAIL_HTML As String = _
+        "<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">" & _
+        "<html xmlns=""http://www.w3.org/1999/xhtml"" >" & _
+        " <head>" & _
+        "<meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8""/>" & _
+        "<meta http-equiv=""Content-Style-Type"" content=""text/css""/>" & _
+        "<link rel=""stylesheet"" href=""" & Application.StartupPath & "\css\style.css"" type=""text/css""/>" & _
+        "<title><!-- ItemTitle --></title>" & _
+        "</head>" & _
+        "<body>" & _
+        "    <div>" & _
+        "        <!-- ItemDetail -->" & _
+        "    </div>" & _
+        "</body>" & _
+        "</html>"
+
+    Public RakutenItemAccessURL As String
+    Public AmazonItemAccessURL As String
+    Public AmazonBigImgURL As String
+    Public RBooksItemAccessURL As String
+    Public RRankingItemAccessURL As String
+    Public RTravelReserveURL As String
+    Public RTravelHotelURL As String
+    Public RTravelHotelNameForMap As String
+    Public RTravelLatitude As String
+    Public RTravelLongitude As String
+    Public MyListItemURL As String
+    Public MyListCurrentType As String
+    Public MyListAmazonBigImgURL As String
+    Public MyListRTravelHotelURL As String
+    Public MyListRTravelHotelNameForMap As String
+    Public MyListRTravelLatitude As String
+    Public MyListRTravelLongitude As String
+    ''' <summary>"Books", "CD", "DVD/BD", "Game", "Software"</summary>
+    Public RakuBooksCurrentCategory As String = "Books"
+#End Region
+
+#Region " 共通関数 "
+    ''' <summary>
+    ''' ログファイルに時刻付きで1行書き込む
+    ''' </summary>
+    Public Sub Trace(ByVal msg As String)
+        Try
+            Directory.CreateDirectory(USER_DATA_DIR_PATH)
+            File.AppendAllText(LOG_FILE, Now.ToString("yyyy/MM/dd HH:mm:ss") & " " & msg & vbCrLf)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 指定秒数待機する
+    ''' </summary>
+    Public Sub timer(ByVal sec As Integer)
+        System.Threading.Thread.Sleep(sec * 1000)
+    End Sub
+
+    Private Sub tsmItemClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmItemClose.Click
+        Me.Close()
+    End Sub
+#End Region
+
+End Class

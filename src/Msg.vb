@@ -1,0 +1,3 @@
+Public Class Msg
+
+End Class
