@@ -75,6 +75,15 @@ Partial Public Class Form1
         System.Threading.Thread.Sleep(sec * 1000)
     End Sub
 
+    ''' <summary>
+    ''' コンボボックスの文字列を返し、履歴になければ追加する
+    ''' </summary>
+    Private Function KeepInHistory(ByVal cbox As ComboBox) As String
+        Dim text As String = cbox.Text
+        If Not cbox.Items.Cast(Of Object)().Any(Function(o) o.ToString = text) Then cbox.Items.Add(text)
+        Return text
+    End Function
+
     Private Sub tsmItemClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmItemClose.Click
         Me.Close()
     End Sub
