@@ -84,6 +84,30 @@ Partial Public Class Form1
         Return text
     End Function
 
+    ''' <summary>
+    ''' ウェブブラウザタブに切り替えて URL を開く
+    ''' </summary>
+    Public Sub ShowInBrowserTab(ByVal url As String)
+        If url Is Nothing OrElse url = "" Then Exit Sub
+        tabConMain.SelectedTab = tabBrowser
+        tssBrwsCbox.Text = url
+        wbMain.Navigate(url)
+    End Sub
+
+    ''' <summary>
+    ''' 列0にチェックした行を、同じ列構成のマイリストの表に追加する
+    ''' </summary>
+    Private Sub AddCheckedRowsToMyList(ByVal src As DataGridView, ByVal dst As DataGridView)
+        For Each row As DataGridViewRow In src.Rows
+            If row.IsNewRow OrElse Not CBool(If(row.Cells(0).Value, False)) Then Continue For
+            Dim newRow As DataGridViewRow = dst.Rows(dst.Rows.Add())
+            For c As Integer = 1 To src.ColumnCount - 1
+                newRow.Cells(c).Value = row.Cells(c).Value
+            Next
+            newRow.Height = row.Height
+        Next
+    End Sub
+
     Private Sub tsmItemClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmItemClose.Click
         Me.Close()
     End Sub
