@@ -1,5 +1,7 @@
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs test bodies on one long-lived UI thread, because the program reaches Form1 through its
 ''' default instance, which belongs to the thread that made it. Message boxes that a path shows
