@@ -648,7 +648,8 @@ Namespace AmazonProductAdvtApi
                         dgv.Rows.Add()
                     End If
 
-                    GetImgDataFromURL.GetWebImage(aItem.sImage, tWidth, tHeight, img)
+                    ' A thumbnail that is missing or fails to load leaves the cell empty.
+                    If GetImgDataFromURL.GetWebImage(aItem.sImage, tWidth, tHeight, img) <> 0 Then img = Nothing
                     ' Either branch leaves the row 80 pixels tall, since tWidth is 80.
                     If dgv.Rows(rowNum).Height < 80 Then
                         dgv.Rows(rowNum).Height = 80
