@@ -120,10 +120,15 @@ Public Class RakutenGenreIDSrch
                 Msg.lblSearching.Text = ""
                 Msg.Close()
                 MessageBox.Show("楽天商品ジャンルを更新しました。", "楽天商品ジャンルデータ取得成功", MessageBoxButtons.OK, MessageBoxIcon.Information)
-
+                rakutenGenreGetMain = True
+            Else
+                ' The first (MainGenre) request failed: nothing was walked, so undo the busy state
+                ' and report the failure.
+                tab.Enabled = True
+                Msg.lblSearching.Text = ""
+                Msg.Close()
+                MessageBox.Show("楽天商品ジャンルの更新に失敗しました。ログを確認して再度実行してください。", "楽天商品ジャンルデータ更新失敗", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-
-            rakutenGenreGetMain = True
 
         Catch exp As Exception
             tab.Enabled = True
@@ -180,11 +185,9 @@ Public Class RakutenGenreIDSrch
                         Form1.timer(1)
 
                         ' rakuGenreDataGet writes no file for a genre without children, so this
-                        ' check decides whether to descend.
-                        If Not File.Exists(RakuGenreDir & genreID) Then
-                            rakuGenreLoop = True
-                            Exit Do
-                        End If
+                        ' check only decides whether to descend: a leaf is skipped and the walk
+                        ' goes on with its next sibling, here and at each level below.
+                        If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
                         Using gs As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
                             Dim profNo2 As Integer = 0
@@ -208,10 +211,7 @@ Public Class RakutenGenreIDSrch
 
                                     Form1.timer(1)
 
-                                    If Not File.Exists(RakuGenreDir & genreID) Then
-                                        rakuGenreLoop = True
-                                        Exit Do
-                                    End If
+                                    If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
                                     Using gt As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
                                         Dim profNo3 As Integer = 0
@@ -234,10 +234,7 @@ Public Class RakutenGenreIDSrch
 
                                                 Form1.timer(1)
 
-                                                If Not File.Exists(RakuGenreDir & genreID) Then
-                                                    rakuGenreLoop = True
-                                                    Exit Do
-                                                End If
+                                                If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
                                                 Using gu As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
                                                     Dim profNo4 As Integer = 0
@@ -260,10 +257,7 @@ Public Class RakutenGenreIDSrch
 
                                                             Form1.timer(1)
 
-                                                            If Not File.Exists(RakuGenreDir & genreID) Then
-                                                                rakuGenreLoop = True
-                                                                Exit Do
-                                                            End If
+                                                            If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
                                                             Using gv As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
                                                                 Dim profNo5 As Integer = 0
@@ -523,10 +517,15 @@ Public Class RakutenGenreIDSrch
                 Msg.lblSearching.Text = ""
                 Msg.Close()
                 MessageBox.Show("楽天商品ジャンルを更新しました。", "楽天商品ジャンルデータ取得成功", MessageBoxButtons.OK, MessageBoxIcon.Information)
-
+                rakutenBooksGenreGetMain = True
+            Else
+                ' The first (MainGenre) request failed: nothing was walked, so undo the busy state
+                ' and report the failure.
+                tab.Enabled = True
+                Msg.lblSearching.Text = ""
+                Msg.Close()
+                MessageBox.Show("楽天商品ジャンルの更新に失敗しました。ログを確認して再度実行してください。", "楽天商品ジャンルデータ更新失敗", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
-
-            rakutenBooksGenreGetMain = True
 
         Catch exp As Exception
             tab.Enabled = True
@@ -574,11 +573,9 @@ Public Class RakutenGenreIDSrch
                         Form1.timer(1)
 
                         ' No file means the child had no children, so there is nothing to descend
-                        ' into.
-                        If Not File.Exists(expDir & genreID) Then
-                            rakuBooksGenreLoop = True
-                            Exit Do
-                        End If
+                        ' into: skip it and go on with its next sibling, here and at each level
+                        ' below.
+                        If Not File.Exists(expDir & genreID) Then Continue Do
 
                         Using gs As StreamReader = New StreamReader(expDir & genreID) '読み込み用
                             Dim profNo2 As Integer = 0
@@ -601,10 +598,7 @@ Public Class RakutenGenreIDSrch
 
                                     Form1.timer(1)
 
-                                    If Not File.Exists(expDir & genreID) Then
-                                        rakuBooksGenreLoop = True
-                                        Exit Do
-                                    End If
+                                    If Not File.Exists(expDir & genreID) Then Continue Do
 
                                     Using gt As StreamReader = New StreamReader(expDir & genreID) '読み込み用
                                         Dim profNo3 As Integer = 0
@@ -627,10 +621,7 @@ Public Class RakutenGenreIDSrch
 
                                                 Form1.timer(1)
 
-                                                If Not File.Exists(expDir & genreID) Then
-                                                    rakuBooksGenreLoop = True
-                                                    Exit Do
-                                                End If
+                                                If Not File.Exists(expDir & genreID) Then Continue Do
 
                                                 Using gu As StreamReader = New StreamReader(expDir & genreID) '読み込み用
                                                     Dim profNo4 As Integer = 0
@@ -653,10 +644,7 @@ Public Class RakutenGenreIDSrch
 
                                                             Form1.timer(1)
 
-                                                            If Not File.Exists(expDir & genreID) Then
-                                                                rakuBooksGenreLoop = True
-                                                                Exit Do
-                                                            End If
+                                                            If Not File.Exists(expDir & genreID) Then Continue Do
 
                                                             Using gv As StreamReader = New StreamReader(expDir & genreID) '読み込み用
                                                                 Dim profNo5 As Integer = 0

@@ -221,8 +221,8 @@ Public Class RakutenRankingAnalyzeExp
                         Else
                             dgv.Rows.Item(_rowCounter).Height = dgvImageX
                         End If
-                        If dgv.Columns.Item(2).Width < dgvImageY Then
-                            dgv.Columns.Item(2).Width = dgvImageY
+                        If dgv.Columns.Item(1).Width < dgvImageY Then
+                            dgv.Columns.Item(1).Width = dgvImageY
                         End If
                         dgv.Item(1, _rowCounter).Value = dgvImage
                     ElseIf imageReturn = 1 Then
