@@ -63,7 +63,7 @@ Public Class ShowItemDetailHTMLHelper
                             Form1.RakutenItemAccessURL = dgv.Item(urlCol, rIndx).Value
                         Case "dgvMyListRakuten"
                             Form1.MyListItemURL = dgv.Item(urlCol, rIndx).Value
-                            Form1.btnMyList1.Image = Image.FromFile(Application.StartupPath + "\img\addCartSmall.png")
+                            Form1.btnMyList1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "img", "addCartSmall.png"))
                             Form1.btnMyList2.Image = Nothing
                             Form1.btnMyList3.Image = Nothing
 
@@ -302,8 +302,8 @@ Public Class ShowItemDetailHTMLHelper
                         Case "dgvMyListAmazon"
                             Form1.MyListAmazonBigImgURL = dgv.Item(22, rIndx).Value
                             Form1.btnMyList3.Image = Nothing
-                            Form1.btnMyList1.Image = Image.FromFile(Application.StartupPath + "\img\addCartSmall.png")
-                            Form1.btnMyList2.Image = Image.FromFile(Application.StartupPath + "\img\bigImg.png")
+                            Form1.btnMyList1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "img", "addCartSmall.png"))
+                            Form1.btnMyList2.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "img", "bigImg.png"))
                             If Form1.btnMyList2.Enabled = False Then Form1.btnMyList2.Enabled = True
                             If Form1.btnMyList3.Enabled = True Then Form1.btnMyList3.Enabled = False
                             Form1.MyListCurrentType = "Amazon"
@@ -371,7 +371,7 @@ Public Class ShowItemDetailHTMLHelper
                             Form1.RBooksItemAccessURL = dgv.Item(urlCol, rIndx).Value
                         Case "dgvMyListRBooks"
                             Form1.MyListItemURL = dgv.Item(urlCol, rIndx).Value
-                            Form1.btnMyList1.Image = Image.FromFile(Application.StartupPath + "\img\addCartSmall.png")
+                            Form1.btnMyList1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "img", "addCartSmall.png"))
                             Form1.btnMyList2.Image = Nothing
                             Form1.btnMyList3.Image = Nothing
 
@@ -650,9 +650,9 @@ Public Class ShowItemDetailHTMLHelper
                             Form1.MyListRTravelLongitude = dgv.Item(30, rIndx).Value.ToString
                             If Form1.btnMyList2.Enabled = False Then Form1.btnMyList2.Enabled = True
                             If Form1.btnMyList3.Enabled = False Then Form1.btnMyList3.Enabled = True
-                            Form1.btnMyList1.Image = Image.FromFile(Application.StartupPath + "\img\reserve.png")
-                            Form1.btnMyList2.Image = Image.FromFile(Application.StartupPath + "\img\hotelInfo.png")
-                            Form1.btnMyList3.Image = Image.FromFile(Application.StartupPath + "\img\map.png")
+                            Form1.btnMyList1.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "img", "reserve.png"))
+                            Form1.btnMyList2.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "img", "hotelInfo.png"))
+                            Form1.btnMyList3.Image = Image.FromFile(IO.Path.Combine(Application.StartupPath, "img", "map.png"))
                             Form1.MyListCurrentType = "RTravel"
                     End Select
 
