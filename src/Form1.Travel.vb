@@ -1,5 +1,101 @@
+Imports System.IO
+
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
+
+#Region " 楽天トラベル フィールド "
+    ''' <summary>エリアファイルのフォルダ(末尾は区切り文字)</summary>
+    Public RakuTravelAreaDir As String = Application.StartupPath & "\rgenre\Travel\"
+    Public RakuTravelReqURL As String = "http://api.rakuten.co.jp/rws/2.0/rest?"
+    Public RakuTravelApiVer As String = "2009-10-20"
+#End Region
+
+#Region " 楽天トラベル起動時 "
+    Private Sub Form1_LoadTravel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        rakuTravelAreaTvLoad()
+    End Sub
+#End Region
+
+#Region " 楽天トラベル地域ノードをTVに表示 "
+    ''' <summary>
+    ''' _prefecture の中分類をルートに並べる。ファイルがなければ更新ボタンを表示する。
+    ''' </summary>
+    Private Sub rakuTravelAreaTvLoad()
+        tvRakuTravelArea.Nodes.Clear()
+        Dim prefExists As Boolean = File.Exists(RakuTravelAreaDir & "_prefecture")
+        btnCityCode.Visible = Not prefExists
+        If Not prefExists Then Exit Sub
+        For Each line As String In File.ReadAllLines(RakuTravelAreaDir & "_prefecture")
+            Dim nodeArrayInfo() As String = Split(line, vbTab)
+            tvRakuTravelArea.Nodes.Add(nodeArrayInfo(1)).Tag = New Object() {nodeArrayInfo(0), 0}
+        Next
+    End Sub
+
+    Private Sub tvRakuTravelArea_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuTravelArea.BeforeSelect
+        ' 中分類・小分類の子は、コード名のファイルから読む(ジャンルツリーと同じ形式)
+        rakuGameGenreTvOpen(e.Node, RakuTravelAreaDir)
+    End Sub
+
+    Private Sub btnCityCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCityCode.Click
+        Directory.CreateDirectory(RakuTravelAreaDir)
+        If RakutenWebServiceAPI.RakutenTravelAreaSrch.areaCodeReadXmlDoc(RakuTravelAreaDir, RakuTravelReqURL & "developerId=" & RakutenDevID & _
+                                                                        "&operation=GetAreaClass&version=" & RakuTravelApiVer) Then
+            rakuTravelAreaTvLoad()
+        End If
+    End Sub
+#End Region
+
+#Region " 楽天トラベル検索 "
+    Private Sub btnRTravelGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRTravelGet.Click
+        Dim rprURL As String = ""
+        My.Forms.Msg.Show()
+        My.Forms.Msg.Refresh()
+        dgvRTravel.Rows.Clear()
+        ' 選択ノードから上へ、階層(0=中,1=小,2=詳細)ごとのコード。"Small" はファイル名だけの接尾辞
+        Dim areaCodes() As String = {"", "", ""}
+        Dim areaNode As TreeNode = tvRakuTravelArea.SelectedNode
+        While areaNode IsNot Nothing
+            areaCodes(areaNode.Level) = Replace(areaNode.Tag(0).ToString, "Small", "")
+            areaNode = areaNode.Parent
+        End While
+        If RTravelSrchQueryHelper.RTravelSrchUrlMake(RakuTravelReqURL, rAffiliID, RakuTravelApiVer, RakutenDevID, _
+                                                     dtpCheckIn.Value.ToString("yyyy-MM-dd"), dtpCheckOut.Value.ToString("yyyy-MM-dd"), _
+                                                     cboxRTravelAdultNum.Text, cboxRTracvelUpNum.Text, cboxRTravelLowNum.Text, _
+                                                     cboxRTravelInfantMBNum.Text, cboxRTravelInfantMNum.Text, cboxRTravelInfantBNum.Text, _
+                                                     cboxRTravelInfantNum.Text, cboxRTravelRoomNum.Text, cboxRTravelMaxCharge.Text, _
+                                                     cboxRTravelMinChg.Text, areaCodes(0), areaCodes(1), areaCodes(2), cboxRTravelRadius.Text, _
+                                                     chkRTInternet.Checked, chkRTSmoke.Checked, chkRTSpa.Checked, chkRTOnsen.Checked, _
+                                                     chkMorning.Checked, chkDinner.Checked, rprURL) = True AndAlso _
+           RakutenWebServiceAPI.RakutenTravelAnalyzeExp.RakuTravelReadXmlDoc(rprURL, New XmlDocument) = True Then
+            RakutenWebServiceAPI.RakutenTravelAnalyzeExp.RakuTravelExpFDGV(dgvRTravel)
+        End If
+        My.Forms.Msg.Close()
+    End Sub
+#End Region
+
+#Region " 楽天トラベル詳細・予約・施設情報・地図・マイリスト "
+    Friend Sub dgvRTravel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvRTravel.Click
+        ShowItemDetailHTMLHelper.showItemDetail(dgvRTravel, wbRakuTravel, 1, 3, 26, False)
+    End Sub
+
+    Private Sub BtnRTravelReserve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRTravelReserve.Click
+        ShowInBrowserTab(RTravelReserveURL)
+    End Sub
+
+    Private Sub btnRTravelHotelInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRTravelHotelInfo.Click
+        ShowInBrowserTab(RTravelHotelURL)
+    End Sub
+
+    Private Sub btnRTravelMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRTravelMap.Click
+        Dim map As New PreviewBrowser
+        map.ShowMapData(RTravelHotelNameForMap, RTravelLatitude, RTravelLongitude)
+        map.Show()
+    End Sub
+
+    Private Sub btnAddMyListRTravel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddMyListRTravel.Click
+        AddCheckedRowsToMyList(dgvRTravel, dgvMyListRTravel)
+    End Sub
+#End Region
 
 #Region " 楽天トラベル絞込み表示 "
     ''' <summary>

@@ -38,6 +38,7 @@ Public Class RTravelSrchQueryHelper
         Dim RakuAffiliParam As String
         ' Holds the large-area code, which is always fixed to japan.
         Dim sClassCodeParam As String
+        RTravelSrchUrlMake = False
 
         Try
             '------------------------
@@ -190,10 +191,11 @@ Public Class RTravelSrchQueryHelper
 
             'リクエストURLとクエリストリングの生成
             RakuReqXml = RakuReqUrl & rakuDevID & rakuApiVer & RakuAffiliParam & "&operation=VacantHotelSearch" & checkInDate & checkOutDate & adultNum & upClassNum & lowClassNum & infantMBNum & infantMNum & infantBNum & infantNum & sClassCodeParam & mClassCode & sClassCode & detailClassCode & searchRadius & minCharge & maxCharge & roomNum & squeezeCondition & "&datumType=1"
+            RTravelSrchUrlMake = True
 
         Catch ex As Exception
-            ' On any error the user sees the message and it is traced; RakuReqXml keeps whatever
-            ' it held before the call.
+            ' On any error the user sees the message and it is traced, the result stays False and
+            ' RakuReqXml keeps whatever it held before the call.
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Form1.Trace("[RTravel ItemGet exError] : " & ex.Message)
         End Try

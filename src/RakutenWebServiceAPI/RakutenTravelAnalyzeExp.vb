@@ -224,11 +224,11 @@ Public Class RakutenTravelAnalyzeExp
                         If xn2.hotelImgUrl <> "" Then
                             '画像取得オブジェクトより、縮小済オブジェクトの取得
                             netImageRet = GetImgDataFromURL.GetWebImage(xn2.hotelImgUrl, MaxWidth, MaxHeight, netImage)
-                            ' The thumbnail is 74 wide by 84 high, which matches the 84-pixel row
-                            ' height used in every branch.
-                            netImageSml = netImage.GetThumbnailImage(74, 84, Nothing, Nothing)
                             Select Case netImageRet
                                 Case 0          '該当なし
+                                    ' The thumbnail is 74 wide by 84 high, which matches the 84-pixel
+                                    ' row height used in every branch. Made only when the download succeeded.
+                                    netImageSml = netImage.GetThumbnailImage(74, 84, Nothing, Nothing)
                                     If MaxWidth = 1 Then
                                         dgv.Rows(tempCounter).Height = 84
                                     Else
