@@ -220,13 +220,7 @@ Partial Public Class Form1
     ''' 税込(列8)・送料込(列9)・カード決済(列18)・販売可能(列21)で dgvAffiliList の行を表示・非表示にする
     ''' </summary>
     Public Sub CheckShowRakuten()
-        For Each row As DataGridViewRow In dgvAffiliList.Rows
-            If row.IsNewRow Then Continue For
-            row.Visible = Not ((chkShowRakutenTax.Checked AndAlso CStr(row.Cells(8).Value) <> "込") OrElse _
-                               (chkShowRakutenPostage.Checked AndAlso CStr(row.Cells(9).Value) <> "込") OrElse _
-                               (chkShowRakutenCredit.Checked AndAlso CStr(row.Cells(18).Value) <> "1") OrElse _
-                               (chkShowRakutenAvaila.Checked AndAlso CStr(row.Cells(21).Value) <> "1"))
-        Next
+        ShowRowsByShopFlags(dgvAffiliList, chkShowRakutenTax, chkShowRakutenPostage, chkShowRakutenCredit, 18, chkShowRakutenAvaila, 21)
     End Sub
 
     Private Sub chkShowRakuten_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkShowRakutenTax.CheckedChanged, chkShowRakutenPostage.CheckedChanged, chkShowRakutenCredit.CheckedChanged, chkShowRakutenAvaila.CheckedChanged
@@ -306,12 +300,21 @@ Partial Public Class Form1
     ''' 税込(列8)・送料込(列9)・カード決済(列16)・販売可能(列20)で dgvRRank の行を表示・非表示にする
     ''' </summary>
     Public Sub CheckShowRRanking()
-        For Each row As DataGridViewRow In dgvRRank.Rows
+        ShowRowsByShopFlags(dgvRRank, chkShowRRankTax, chkShowRRankPostage, chkShowRRankCredit, 16, chkShowRRankAvaila, 20)
+    End Sub
+
+    ''' <summary>
+    ''' チェックした条件(税込=列8が「込」、送料込=列9が「込」、カード決済・販売可能=その列が 1)に
+    ''' 合わない行を隠し、合う行を表示する
+    ''' </summary>
+    Private Sub ShowRowsByShopFlags(ByVal dgv As DataGridView, ByVal tax As CheckBox, ByVal postage As CheckBox, _
+                                    ByVal credit As CheckBox, ByVal creditCol As Integer, ByVal availa As CheckBox, ByVal availaCol As Integer)
+        For Each row As DataGridViewRow In dgv.Rows
             If row.IsNewRow Then Continue For
-            row.Visible = Not ((chkShowRRankTax.Checked AndAlso CStr(row.Cells(8).Value) <> "込") OrElse _
-                               (chkShowRRankPostage.Checked AndAlso CStr(row.Cells(9).Value) <> "込") OrElse _
-                               (chkShowRRankCredit.Checked AndAlso CStr(row.Cells(16).Value) <> "1") OrElse _
-                               (chkShowRRankAvaila.Checked AndAlso CStr(row.Cells(20).Value) <> "1"))
+            row.Visible = Not ((tax.Checked AndAlso CStr(row.Cells(8).Value) <> "込") OrElse _
+                               (postage.Checked AndAlso CStr(row.Cells(9).Value) <> "込") OrElse _
+                               (credit.Checked AndAlso CStr(row.Cells(creditCol).Value) <> "1") OrElse _
+                               (availa.Checked AndAlso CStr(row.Cells(availaCol).Value) <> "1"))
         Next
     End Sub
 
