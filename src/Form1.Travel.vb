@@ -13,6 +13,12 @@ Partial Public Class Form1
 #Region " 楽天トラベル起動時 "
     Private Sub Form1_LoadTravel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         rakuTravelAreaTvLoad()
+        ' 人数は大人1名・子供なし、チェックアウトは翌日(設定の既定値にない項目)
+        For Each cbox As ComboBox In New ComboBox() {cboxRTravelAdultNum, cboxRTracvelUpNum, cboxRTravelLowNum, _
+                cboxRTravelInfantMBNum, cboxRTravelInfantMNum, cboxRTravelInfantBNum, cboxRTravelInfantNum}
+            cbox.SelectedIndex = 0
+        Next
+        dtpCheckOut.Value = dtpCheckIn.Value.AddDays(1)
     End Sub
 #End Region
 

@@ -5,13 +5,6 @@ Imports Exp = 楽々ショッピー.RakutenWebServiceAPI.RakutenTravelAnalyzeExp
 ''' vacancy search, display filter, detail with its reserve, hotel and map buttons, My List.
 ''' </summary>
 Public Class TravelTests
-    Implements IDisposable
-
-    ''' <summary>Disposes the main window after each test: a shown one left to the finalizers breaks the run's end.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Run(Sub() Global.楽々ショッピー.My.MyProject.Forms.Form1.Dispose())
-    End Sub
-
     ''' <summary>
     ''' Shows the tab (fetching the areas when the tree is empty) and searches the area, given by node
     ''' texts, for one room with no condition but onsen, every kind shown.
@@ -25,10 +18,6 @@ Public Class TravelTests
         For Each name In area
             f.tvRakuTravelArea.SelectedNode = nodes.Cast(Of TreeNode)().First(Function(n) n.Text = name)
             nodes = f.tvRakuTravelArea.SelectedNode.Nodes
-        Next
-        For Each c In {f.cboxRTravelAdultNum, f.cboxRTracvelUpNum, f.cboxRTravelLowNum, f.cboxRTravelInfantMBNum, f.cboxRTravelInfantMNum,
-                       f.cboxRTravelInfantBNum, f.cboxRTravelInfantNum, f.cboxRTravelMaxCharge, f.cboxRTravelMinChg, f.cboxRTravelRadius}
-            c.SelectedIndex = 0
         Next
         f.cboxRTravelRoomNum.SelectedItem = rooms
         For Each c In {f.chkRTInternet, f.chkRTSmoke, f.chkRTSpa, f.chkMorning, f.chkDinner, f.chkShowMorning, f.chkShowDinner}
@@ -46,10 +35,8 @@ Public Class TravelTests
     <Fact>
     Public Sub AreaRefreshWritesTheFilesTheTreeLoads()
         Ui.Run(Sub()
-                   Dim dir = Global.楽々ショッピー.My.MyProject.Forms.Form1.RakuTravelAreaDir
-                   If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
-                   Global.楽々ショッピー.My.MyProject.Forms.Form1.Dispose()
                    Dim f = Global.楽々ショッピー.My.MyProject.Forms.Form1
+                   If IO.Directory.Exists(f.RakuTravelAreaDir) Then IO.Directory.Delete(f.RakuTravelAreaDir, True)
                    f.Show()
                    f.tabConMain.SelectedTab = f.tabRakuTravel
                    Assert.True(f.btnCityCode.Visible)
