@@ -77,6 +77,8 @@ Partial Public Class Form1
         Dim pt As Point = dgv.PointToClient(Cursor.Position)
         Dim hit As DataGridView.HitTestInfo = dgv.HitTest(pt.X, pt.Y)
         If hit.RowIndex >= 0 AndAlso hit.ColumnIndex >= 0 Then dgv.CurrentCell = dgv(hit.ColumnIndex, hit.RowIndex)
+        ' 行のない表では、どの項目も働く行がない
+        If dgv.CurrentRow Is Nothing Then e.Cancel = True : Exit Sub
         Dim hasChk As Boolean = TypeOf dgv.Columns(0) Is DataGridViewCheckBoxColumn
         For Each item As ToolStripMenuItem In New ToolStripMenuItem() {ctmItemChk, ctmItemChkAll, ctmItemUnChkAll, ctmItemChkedDel}
             item.Enabled = hasChk
