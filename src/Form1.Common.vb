@@ -108,6 +108,21 @@ Partial Public Class Form1
         Next
     End Sub
 
+    ''' <summary>
+    ''' ルートファイル(MainGenre、_prefecture)の各行(コード TAB 名前)をルートノードにする。
+    ''' 子ノードは選択時に rakuGameGenreTvOpen が読む。ファイルがないときは更新ボタンを表示する。
+    ''' </summary>
+    Private Sub GenreTreeRootLoad(ByVal tv As TreeView, ByVal rootFile As String, ByVal btnRefresh As Button)
+        Dim hasMain As Boolean = IO.File.Exists(rootFile)
+        btnRefresh.Visible = Not hasMain
+        tv.Nodes.Clear()
+        If Not hasMain Then Exit Sub
+        For Each line As String In IO.File.ReadAllLines(rootFile)
+            Dim nodeArrayInfo() As String = Split(line, vbTab)
+            tv.Nodes.Add(nodeArrayInfo(1)).Tag = New Object() {nodeArrayInfo(0), 0}
+        Next
+    End Sub
+
     Private Sub tsmItemClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmItemClose.Click
         Me.Close()
     End Sub

@@ -10,27 +10,13 @@ Partial Public Class Form1
 
 #Region " 楽天ブックス ジャンルツリーの読み込み "
     Private Sub Form1_LoadRakuBooks(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        rakuBooksGenreRootLoad(tvRakuBooksGenreNode, RakuGenreDir + "Books\", btnRakuBooksGenreRefresh)
-        rakuBooksGenreRootLoad(tvRakuCDGenreNode, RakuGenreDir + "CD\", btnRakuCDGenreRefresh)
-        rakuBooksGenreRootLoad(tvRakuDVDBDGenreNode, RakuGenreDir + "DVD_BD\", btnRakuDVDBDGenreRefresh)
-        rakuBooksGenreRootLoad(tvRakuGameGenreNode, RakuGenreDir + "Game\", btnRakuGameGenreRefresh)
-        rakuBooksGenreRootLoad(tvRakuSoftGenreNode, RakuGenreDir + "Software\", btnRakuSoftGenreRefresh)
+        GenreTreeRootLoad(tvRakuBooksGenreNode, RakuGenreDir + "Books\MainGenre", btnRakuBooksGenreRefresh)
+        GenreTreeRootLoad(tvRakuCDGenreNode, RakuGenreDir + "CD\MainGenre", btnRakuCDGenreRefresh)
+        GenreTreeRootLoad(tvRakuDVDBDGenreNode, RakuGenreDir + "DVD_BD\MainGenre", btnRakuDVDBDGenreRefresh)
+        GenreTreeRootLoad(tvRakuGameGenreNode, RakuGenreDir + "Game\MainGenre", btnRakuGameGenreRefresh)
+        GenreTreeRootLoad(tvRakuSoftGenreNode, RakuGenreDir + "Software\MainGenre", btnRakuSoftGenreRefresh)
     End Sub
 
-    ''' <summary>
-    ''' MainGenre の各行(コード TAB 名前)をルートノードにする。子ノードは選択時に
-    ''' rakuGameGenreTvOpen が読む。MainGenre がないときは更新ボタンを表示する。
-    ''' </summary>
-    Private Sub rakuBooksGenreRootLoad(ByVal tv As TreeView, ByVal genreDirPath As String, ByVal btnRefresh As Button)
-        Dim hasMain As Boolean = IO.File.Exists(genreDirPath + "MainGenre")
-        btnRefresh.Visible = Not hasMain
-        tv.Nodes.Clear()
-        If Not hasMain Then Exit Sub
-        For Each line As String In IO.File.ReadAllLines(genreDirPath + "MainGenre")
-            Dim nodeArrayInfo() As String = Split(line, vbTab)
-            tv.Nodes.Add(nodeArrayInfo(1)).Tag = New Object() {nodeArrayInfo(0), 0}
-        Next
-    End Sub
 #End Region
 
 #Region " 楽天ブックス・CD・DVD/BDノードをTVに表示 "
@@ -50,27 +36,27 @@ Partial Public Class Form1
 #Region " 楽天ブックス ジャンル更新 "
     Private Sub btnRakuBooksGenreRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRakuBooksGenreRefresh.Click
         RakutenWebServiceAPI.RakutenGenreIDSrch.rakutenBooksGenreGetMain("Books", tabConMain)
-        rakuBooksGenreRootLoad(tvRakuBooksGenreNode, RakuGenreDir + "Books\", btnRakuBooksGenreRefresh)
+        GenreTreeRootLoad(tvRakuBooksGenreNode, RakuGenreDir + "Books\MainGenre", btnRakuBooksGenreRefresh)
     End Sub
 
     Private Sub btnRakuCDGenreRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRakuCDGenreRefresh.Click
         RakutenWebServiceAPI.RakutenGenreIDSrch.rakutenBooksGenreGetMain("CD", tabConMain)
-        rakuBooksGenreRootLoad(tvRakuCDGenreNode, RakuGenreDir + "CD\", btnRakuCDGenreRefresh)
+        GenreTreeRootLoad(tvRakuCDGenreNode, RakuGenreDir + "CD\MainGenre", btnRakuCDGenreRefresh)
     End Sub
 
     Private Sub btnRakuDVDBDGenreRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRakuDVDBDGenreRefresh.Click
         RakutenWebServiceAPI.RakutenGenreIDSrch.rakutenBooksGenreGetMain("DVD/BD", tabConMain)
-        rakuBooksGenreRootLoad(tvRakuDVDBDGenreNode, RakuGenreDir + "DVD_BD\", btnRakuDVDBDGenreRefresh)
+        GenreTreeRootLoad(tvRakuDVDBDGenreNode, RakuGenreDir + "DVD_BD\MainGenre", btnRakuDVDBDGenreRefresh)
     End Sub
 
     Private Sub btnRakuGameGenreRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRakuGameGenreRefresh.Click
         RakutenWebServiceAPI.RakutenGenreIDSrch.rakutenBooksGenreGetMain("Game", tabConMain)
-        rakuBooksGenreRootLoad(tvRakuGameGenreNode, RakuGenreDir + "Game\", btnRakuGameGenreRefresh)
+        GenreTreeRootLoad(tvRakuGameGenreNode, RakuGenreDir + "Game\MainGenre", btnRakuGameGenreRefresh)
     End Sub
 
     Private Sub btnRakuSoftGenreRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRakuSoftGenreRefresh.Click
         RakutenWebServiceAPI.RakutenGenreIDSrch.rakutenBooksGenreGetMain("Software", tabConMain)
-        rakuBooksGenreRootLoad(tvRakuSoftGenreNode, RakuGenreDir + "Software\", btnRakuSoftGenreRefresh)
+        GenreTreeRootLoad(tvRakuSoftGenreNode, RakuGenreDir + "Software\MainGenre", btnRakuSoftGenreRefresh)
     End Sub
 #End Region
 

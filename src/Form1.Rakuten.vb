@@ -29,24 +29,8 @@ Partial Public Class Form1
     ''' shown, so that a first run can fetch the genres.
     ''' </summary>
     Public Sub LoadRakuGenreTrees()
-        Dim mainFile As String = RakuGenreDir & "MainGenre"
-        Dim lines() As String = {}
-        Try
-            If File.Exists(mainFile) Then lines = File.ReadAllLines(mainFile)
-        Catch ex As Exception
-            Trace("[RakutenGenreTree Load exError] : " & ex.Message)
-        End Try
-        btnRakuGenreRefresh.Visible = (lines.Length = 0)
         For Each tv As TreeView In New TreeView() {tvRakuGenreNode, tvRRankGenreNode}
-            tv.BeginUpdate()
-            tv.Nodes.Clear()
-            For Each line As String In lines
-                Dim cols() As String = Split(line, vbTab)
-                If cols.Length < 2 OrElse cols(0) = "" Then Continue For
-                ' Tag = {genreId, flag}; flag 0 means the children are not loaded yet.
-                tv.Nodes.Add(cols(1)).Tag = New Object() {cols(0), 0}
-            Next
-            tv.EndUpdate()
+            GenreTreeRootLoad(tv, RakuGenreDir & "MainGenre", btnRakuGenreRefresh)
             If tv.Nodes.Count > 0 Then tv.SelectedNode = tv.Nodes(0)
         Next
     End Sub

@@ -12,7 +12,7 @@ Partial Public Class Form1
 
 #Region " 楽天トラベル起動時 "
     Private Sub Form1_LoadTravel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        rakuTravelAreaTvLoad()
+        GenreTreeRootLoad(tvRakuTravelArea, RakuTravelAreaDir & "_prefecture", btnCityCode)
         ' 人数は大人1名・子供なし、チェックアウトは翌日(設定の既定値にない項目)
         For Each cbox As ComboBox In New ComboBox() {cboxRTravelAdultNum, cboxRTracvelUpNum, cboxRTravelLowNum, _
                 cboxRTravelInfantMBNum, cboxRTravelInfantMNum, cboxRTravelInfantBNum, cboxRTravelInfantNum}
@@ -23,20 +23,6 @@ Partial Public Class Form1
 #End Region
 
 #Region " 楽天トラベル地域ノードをTVに表示 "
-    ''' <summary>
-    ''' _prefecture の中分類をルートに並べる。ファイルがなければ更新ボタンを表示する。
-    ''' </summary>
-    Private Sub rakuTravelAreaTvLoad()
-        tvRakuTravelArea.Nodes.Clear()
-        Dim prefExists As Boolean = File.Exists(RakuTravelAreaDir & "_prefecture")
-        btnCityCode.Visible = Not prefExists
-        If Not prefExists Then Exit Sub
-        For Each line As String In File.ReadAllLines(RakuTravelAreaDir & "_prefecture")
-            Dim nodeArrayInfo() As String = Split(line, vbTab)
-            tvRakuTravelArea.Nodes.Add(nodeArrayInfo(1)).Tag = New Object() {nodeArrayInfo(0), 0}
-        Next
-    End Sub
-
     Private Sub tvRakuTravelArea_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuTravelArea.BeforeSelect
         ' 中分類・小分類の子は、コード名のファイルから読む(ジャンルツリーと同じ形式)
         rakuGameGenreTvOpen(e.Node, RakuTravelAreaDir)
@@ -46,7 +32,7 @@ Partial Public Class Form1
         Directory.CreateDirectory(RakuTravelAreaDir)
         If RakutenWebServiceAPI.RakutenTravelAreaSrch.areaCodeReadXmlDoc(RakuTravelAreaDir, RakuTravelReqURL & "developerId=" & RakutenDevID & _
                                                                         "&operation=GetAreaClass&version=" & RakuTravelApiVer) Then
-            rakuTravelAreaTvLoad()
+            GenreTreeRootLoad(tvRakuTravelArea, RakuTravelAreaDir & "_prefecture", btnCityCode)
         End If
     End Sub
 #End Region
