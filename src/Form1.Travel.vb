@@ -6,7 +6,6 @@ Partial Public Class Form1
 #Region " 楽天トラベル フィールド "
     ''' <summary>エリアファイルのフォルダ(末尾は区切り文字)</summary>
     Public RakuTravelAreaDir As String = Application.StartupPath & "\rgenre\Travel\"
-    Public RakuTravelReqURL As String = "http://api.rakuten.co.jp/rws/2.0/rest?"
     Public RakuTravelApiVer As String = "2009-10-20"
 #End Region
 
@@ -30,7 +29,7 @@ Partial Public Class Form1
 
     Private Sub btnCityCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCityCode.Click
         Directory.CreateDirectory(RakuTravelAreaDir)
-        If RakutenWebServiceAPI.RakutenTravelAreaSrch.areaCodeReadXmlDoc(RakuTravelAreaDir, RakuTravelReqURL & "developerId=" & RakutenDevID & _
+        If RakutenWebServiceAPI.RakutenTravelAreaSrch.areaCodeReadXmlDoc(RakuTravelAreaDir, RakuReqBaseURL & "developerId=" & RakutenDevID & _
                                                                         "&operation=GetAreaClass&version=" & RakuTravelApiVer) Then
             GenreTreeRootLoad(tvRakuTravelArea, RakuTravelAreaDir & "_prefecture", btnCityCode)
         End If
@@ -50,7 +49,7 @@ Partial Public Class Form1
             areaCodes(areaNode.Level) = Replace(areaNode.Tag(0).ToString, "Small", "")
             areaNode = areaNode.Parent
         End While
-        If RTravelSrchQueryHelper.RTravelSrchUrlMake(RakuTravelReqURL, rAffiliID, RakuTravelApiVer, RakutenDevID, _
+        If RTravelSrchQueryHelper.RTravelSrchUrlMake(RakuReqBaseURL, rAffiliID, RakuTravelApiVer, RakutenDevID, _
                                                      dtpCheckIn.Value.ToString("yyyy-MM-dd"), dtpCheckOut.Value.ToString("yyyy-MM-dd"), _
                                                      cboxRTravelAdultNum.Text, cboxRTracvelUpNum.Text, cboxRTravelLowNum.Text, _
                                                      cboxRTravelInfantMBNum.Text, cboxRTravelInfantMNum.Text, cboxRTravelInfantBNum.Text, _
