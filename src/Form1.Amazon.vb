@@ -151,10 +151,6 @@ Partial Public Class Form1
 #End Region
 
 #Region " Amazon商品詳細・購入・マイリスト "
-    Friend Sub dgvAmazonList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvAmazonList.Click
-        ShowItemDetailHTMLHelper.showItemDetail(dgvAmazonList, wbAmazon, 1, 2, 16, False)
-    End Sub
-
     Private Sub btnAmaShowBigImg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmaShowBigImg.Click
         ' PreviewBrowser は1インスタンスで1回しか表示できないので毎回作る
         Dim preview As New PreviewBrowser

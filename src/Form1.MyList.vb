@@ -30,7 +30,9 @@ Partial Public Class Form1
 #End Region
 
 #Region " マイリスト 詳細・ボタン "
-    Friend Sub dgvMyList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvMyListRakuten.Click, dgvMyListAmazon.Click, dgvMyListRBooks.Click, dgvMyListRTravel.Click
+    ''' <summary>画像・タイトルのクリックで、その表の詳細を表示する(検索結果とマイリストの全表)</summary>
+    Friend Sub dgvItemList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvAffiliList.Click, dgvRRank.Click, dgvAmazonList.Click, dgvRBooks.Click, dgvRTravel.Click, _
+            dgvMyListRakuten.Click, dgvMyListAmazon.Click, dgvMyListRBooks.Click, dgvMyListRTravel.Click
         ShowListItemDetail(sender, False)
     End Sub
 

@@ -207,10 +207,6 @@ Partial Public Class Form1
 #End Region
 
 #Region " 楽天ブックス 詳細・購入・マイリスト "
-    Friend Sub dgvRBooks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvRBooks.Click
-        ShowItemDetailHTMLHelper.showItemDetail(dgvRBooks, wbRBooks, 1, 2, 21, False)
-    End Sub
-
     Private Sub btnRBooksBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRBooksBuy.Click
         ShowInBrowserTab(RBooksItemAccessURL)
     End Sub

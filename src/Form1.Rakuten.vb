@@ -186,10 +186,6 @@ Partial Public Class Form1
 #End Region
 
 #Region " 楽天市場 詳細・購入・マイリスト "
-    Private Sub dgvAffiliList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvAffiliList.Click
-        ShowItemDetailHTMLHelper.showItemDetail(dgvAffiliList, wbRakuten, 1, 2, 11, False)
-    End Sub
-
     Private Sub btnRakutenBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRakutenBuy.Click
         ShowInBrowserTab(RakutenItemAccessURL)
     End Sub
@@ -268,10 +264,6 @@ Partial Public Class Form1
         Finally
             My.Forms.Msg.Close()
         End Try
-    End Sub
-
-    Private Sub dgvRRank_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvRRank.Click
-        ShowItemDetailHTMLHelper.showItemDetail(dgvRRank, wbRRanking, 1, 2, 11, False)
     End Sub
 
     Private Sub btnRRankingBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRRankingBuy.Click

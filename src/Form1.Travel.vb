@@ -65,10 +65,6 @@ Partial Public Class Form1
 #End Region
 
 #Region " 楽天トラベル詳細・予約・施設情報・地図・マイリスト "
-    Friend Sub dgvRTravel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvRTravel.Click
-        ShowItemDetailHTMLHelper.showItemDetail(dgvRTravel, wbRakuTravel, 1, 3, 26, False)
-    End Sub
-
     Private Sub BtnRTravelReserve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRTravelReserve.Click
         ShowInBrowserTab(RTravelReserveURL)
     End Sub

@@ -130,7 +130,7 @@ Public Class AmazonTests
         OnTab(Sub(f)
                   Dim rows = Search(f, "ミュージック", "青い空")
                   f.dgvAmazonList.CurrentCell = rows(1).Cells(2)
-                  f.dgvAmazonList_Click(f.dgvAmazonList, EventArgs.Empty)
+                  f.dgvItemList_Click(f.dgvAmazonList, EventArgs.Empty)
                   Assert.Equal("http://www.amazon.co.jp/dp/B000000007", f.AmazonItemAccessURL)
                   Assert.Equal("http://ecx.images-amazon.com/images/I/B000000007._SL500_.jpg", f.AmazonBigImgURL)
                   f.dgvMyListAmazon.Rows.Clear()

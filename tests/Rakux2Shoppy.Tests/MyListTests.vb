@@ -53,7 +53,7 @@ Public Class MyListTests
                 g(kv.Item1, 0).Value = kv.Item2
             Next
             g.CurrentCell = g(3, 0)
-            f.dgvMyList_Click(g, EventArgs.Empty)
+            f.dgvItemList_Click(g, EventArgs.Empty)
             Assert.Empty(Ui.Shown)
             Assert.Equal({"RTravel", "湯の宿 汐見", "35.1", "139.2"}, {f.MyListCurrentType, f.MyListRTravelHotelNameForMap, f.MyListRTravelLatitude, f.MyListRTravelLongitude})
             Assert.True(f.btnMyList2.Enabled AndAlso f.btnMyList3.Enabled)
@@ -77,7 +77,7 @@ Public Class MyListTests
             f.tabConMain.SelectedTab = f.tabBookmark
             f.tabConMyList.SelectedIndex = 1
             f.dgvMyListAmazon.CurrentCell = f.dgvMyListAmazon(2, 0)
-            f.dgvMyList_Click(f.dgvMyListAmazon, EventArgs.Empty)
+            f.dgvItemList_Click(f.dgvMyListAmazon, EventArgs.Empty)
             Assert.Empty(Ui.Shown)
             Assert.False(f.btnMyList3.Enabled)
             f.btnMyList2.PerformClick()

@@ -109,7 +109,7 @@ Public Class RakuBooksTests
                    Dim f = Kind(1)
                    f.btnRBooksSrch.PerformClick()
                    f.dgvRBooks.CurrentCell = f.dgvRBooks(2, 1)
-                   f.dgvRBooks_Click(f.dgvRBooks, EventArgs.Empty)
+                   f.dgvItemList_Click(f.dgvRBooks, EventArgs.Empty)
                    Assert.Equal("http://books.rakuten.co.jp/rb/4988000000028/", f.RBooksItemAccessURL)
                    f.btnRBooksBuy.PerformClick()
                    Assert.Same(f.tabBrowser, f.tabConMain.SelectedTab)

@@ -82,7 +82,7 @@ Public Class TravelTests
         Ui.Run(Sub()
                    Dim f = Search({"長野県", "松本・浅間温泉・美ヶ原"})
                    f.dgvRTravel.CurrentCell = f.dgvRTravel(3, 1)
-                   f.dgvRTravel_Click(f.dgvRTravel, EventArgs.Empty)
+                   f.dgvItemList_Click(f.dgvRTravel, EventArgs.Empty)
                    Assert.Equal({"http://hotel.travel.rakuten.co.jp/hotelinfo/plan/10008?f_camp_id=8002", "http://travel.rakuten.co.jp/HOTEL/10008/10008.html",
                                  "浅間温泉 松の湯旅館(アサマオンセンマツノユリョカン)", "36.2640", "137.9860"},
                                 {f.RTravelReserveURL, f.RTravelHotelURL, f.RTravelHotelNameForMap, f.RTravelLatitude, f.RTravelLongitude})
