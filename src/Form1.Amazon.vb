@@ -95,6 +95,8 @@ Partial Public Class Form1
                 AmazonProductAdvtApi.AmazonAnalyzeExp.AmaExpFDGV(dgvAmazonList, cPage, pageCnt, itemCnt, i > 1)
                 If cPage >= pageCnt Then Exit For
             Next
+            ' 追加は最後の表示行の後に入るので、絞込みは全要求の後で行う
+            CheckShowAmazon()
             Dim dispPageCnt As Integer = Math.Max(1, CInt(Math.Ceiling(itemCnt / (10 * lpCnt))))
             amaPnavCnt = pNum
             lblAmaCurrentPage.Text = pNum & "ページ目"
@@ -148,6 +150,25 @@ Partial Public Class Form1
         End Try
         Return flg
     End Function
+#End Region
+
+#Region " Amazon絞込み表示 "
+    ''' <summary>
+    ''' 在庫(列9: ×・○(新)・○(中)・○)で dgvAmazonList の行を表示・非表示にする
+    ''' </summary>
+    Public Sub CheckShowAmazon()
+        For Each row As DataGridViewRow In dgvAmazonList.Rows
+            If row.IsNewRow Then Continue For
+            Dim stock As String = CStr(row.Cells(9).Value)
+            row.Visible = Not ((chkShowAmaAvaila.Checked AndAlso stock = "×") OrElse _
+                               (chkShowAmaNew.Checked AndAlso stock <> "○" AndAlso stock <> "○(新)") OrElse _
+                               (chkShowAmaUsed.Checked AndAlso stock <> "○" AndAlso stock <> "○(中)"))
+        Next
+    End Sub
+
+    Private Sub chkShowAma_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkShowAmaAvaila.CheckedChanged, chkShowAmaNew.CheckedChanged, chkShowAmaUsed.CheckedChanged
+        CheckShowAmazon()
+    End Sub
 #End Region
 
 #Region " Amazon商品詳細・購入・マイリスト "

@@ -160,6 +160,24 @@ Public Class AmazonTests
     End Sub
 
     <Fact>
+    Public Sub StockFiltersHideRowsByTheirOffersAndShowThemWhenCleared()
+        OnTab(Sub(f)
+                  Dim rows = Search(f, "ミュージック", "")
+                  Dim shown = Function() String.Join(" ", rows.Where(Function(r) r.Visible).Select(Function(r) CStr(r.Cells(9).Value)).Distinct().OrderBy(Function(s) s, StringComparer.Ordinal))
+                  Assert.Equal("○ ○(中) ○(新)", shown())
+                  f.chkShowAmaNew.Checked = True
+                  Assert.Equal("○ ○(新)", shown())
+                  f.chkShowAmaNew.Checked = False
+                  f.chkShowAmaUsed.Checked = True
+                  Assert.Equal("○ ○(中)", shown())
+                  f.chkShowAmaUsed.Checked = False
+                  f.chkShowAmaAvaila.Checked = False
+                  Assert.Equal("× ○ ○(中) ○(新)", shown())
+                  Assert.Equal(10, rows.Count(Function(r) r.Visible))
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThumbnailThatFailsLeavesItsCellEmpty()
         OnTab(Sub(f)
                   Dim dgv = f.dgvAmazonList
