@@ -19,21 +19,7 @@ Partial Public Class Form1
     Public amaApiVer As String = "2009-03-31"
 
     ''' <summary>商品詳細表示用HTML</summary>
-    Public DETAIL_HTML As String = _
-        "<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">" & _
-        "<html xmlns=""http://www.w3.org/1999/xhtml"" >" & _
-        " <head>" & _
-        "<meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8""/>" & _
-        "<meta http-equiv=""Content-Style-Type"" content=""text/css""/>" & _
-        "<link rel=""stylesheet"" href=""" & Application.StartupPath & "\css\style.css"" type=""text/css""/>" & _
-        "<title><!-- ItemTitle --></title>" & _
-        "</head>" & _
-        "<body>" & _
-        "    <div>" & _
-        "        <!-- ItemDetail -->" & _
-        "    </div>" & _
-        "</body>" & _
-        "</html>"
+    Public DETAIL_HTML As String = PreviewBrowser.PAGE_HTML
 
     Public RakutenItemAccessURL As String
     Public AmazonItemAccessURL As String

@@ -3,9 +3,9 @@ Public Class PreviewBrowser
 
     ''' <summary>
     ''' Page shell with comment markers that the Show methods fill in. The stylesheet is loaded from
-    ''' the css folder beside the executable.
+    ''' the css folder beside the executable. Form1's item detail pages (DETAIL_HTML) use it too.
     ''' </summary>
-    Dim PREVIEW_HTML As String = _
+    Friend Shared ReadOnly PAGE_HTML As String = _
         "<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">" & _
         "<html xmlns=""http://www.w3.org/1999/xhtml"" >" & _
         " <head>" & _
@@ -20,6 +20,9 @@ Public Class PreviewBrowser
         "    </div>" & _
         "</body>" & _
         "</html>"
+
+    ''' <summary>This window's copy of the shell, which the Show methods fill in.</summary>
+    Dim PREVIEW_HTML As String = PAGE_HTML
 
     Dim BIG_IMG As String = "<img src=""<!-- ImageURL -->"" />"
 
