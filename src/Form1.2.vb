@@ -217,7 +217,8 @@ Partial Public Class Form1
                     If RakuGameSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
                     If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    If i = lpCnt Then
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    If lastFlg Then
                         '20件ずつ検索を繰り返した最後に、アクティブLastPage確認/更新
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
                         If strPageCount < 1 Then
@@ -232,10 +233,8 @@ Partial Public Class Form1
                         End If
                     End If
                     RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuGamePnavCnt)
-                    ' In earlier passes strPageCount still holds the service's 20-per-page count.
-                    ' When the service reports fewer pages than this batch needs, the remaining
-                    ' requests are skipped.
-                    If strPageCount < lpCnt Then Exit For
+                    ' After the service's last 20-item page the remaining requests are skipped.
+                    If lastFlg Then Exit For
                 Next
             End If
             lblRBooksCurrentPage.Text = strPageNo & "ページ目"
@@ -434,7 +433,8 @@ Partial Public Class Form1
                     If RakuSoftSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
                     If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    If i = lpCnt Then
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    If lastFlg Then
                         '20件ずつ検索を繰り返した最後に、アクティブLastPage確認/更新
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
                         If strPageCount < 1 Then
@@ -449,8 +449,8 @@ Partial Public Class Form1
                         End If
                     End If
                     RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuSoftPnavCnt)
-                    ' Stops the batch once the reported page count is below lpCnt.
-                    If strPageCount < lpCnt Then Exit For
+                    ' Stops the batch after the service's last page.
+                    If lastFlg Then Exit For
                 Next
             End If
             lblRBooksCurrentPage.Text = strPageNo & "ページ目"

@@ -161,13 +161,14 @@ Partial Public Class Form1
                     If RakuBooksKindSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
                     If RakuBooksKindReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    If i = lpCnt Then
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    If lastFlg Then
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
                         strPageNo = pNum
                         If strPageCount < 1 Then strPageCount = 1 : strPageNo = 1
                     End If
                     RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuBooksPnavCnt)
-                    If strPageCount < lpCnt Then Exit For
+                    If lastFlg Then Exit For
                 Next
             End If
             lblRBooksCurrentPage.Text = strPageNo & "ページ目"

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The books tab (本・BD/DVD/CD・ソフト) through its own controls, against the local replacement and
-''' its data in stubs/data/books_*.tsv (22 books, 7 CDs, 6 each of DVD/BD, games and software).
+''' its data in stubs/data/books_*.tsv (22 books, 7 CDs, 6 DVD/BD, 21 each of games and software).
 ''' </summary>
 Public Class RakuBooksTests
     Implements IDisposable
@@ -42,7 +42,7 @@ Public Class RakuBooksTests
     Public Sub EachKindSearchesWithItsOwnFieldsAndReader()
         Ui.Run(Sub()
                    ' Column 7 is author/artist/hardware/OS and column 9 publisher/label in every kind.
-                   Dim kinds = {"Books", "CD", "DVD/BD", "Game", "Software"}, hits = {15, 2, 6, 6, 6}
+                   Dim kinds = {"Books", "CD", "DVD/BD", "Game", "Software"}, hits = {15, 2, 6, 21, 21}
                    For page = 0 To 4
                        Dim f = Kind(page)
                        If page = 0 Then f.cboxRBooksAuthor.Text = "山田太郎" : f.cboxRBooksPublisher.Text = "技術出版" : f.cboxRBooksSize.SelectedItem = "ムックその他"
@@ -51,7 +51,7 @@ Public Class RakuBooksTests
                        Assert.Empty(Ui.Shown)
                        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(o) TypeOf o Is Msg)
                        Assert.Equal({kinds(page), "ヒット数:" & hits(page) & "件 "}, {f.RakuBooksCurrentCategory, f.tslRakuBooks.Text})
-                       Assert.Equal(hits(page), Col(f, 2).Length)
+                       Assert.Equal(Math.Min(20, hits(page)), Col(f, 2).Length)
                        If page < 2 Then Assert.Equal({f.cboxRBooksAuthor.Text & f.cboxRCDArtist.Text & "|" & f.cboxRBooksPublisher.Text & f.cboxRCDLabel.Text},
                                                      Col(f, 7).Zip(Col(f, 9), Function(a, b) a & "|" & b).Distinct())
                    Next
@@ -87,6 +87,19 @@ Public Class RakuBooksTests
                    f.btnRBooksSrch.PerformClick()
                    Assert.Equal(Enumerable.Range(1, 22).Select(Function(i) CStr(i)), Col(f, 22))
                    Assert.Equal({"1ページ目", "/ 1ページ目に"}, {f.lblRBooksCurrentPage.Text, f.lblRBooksPageCount.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SixtyItemsStopAtTheServicesLastPageAndCountPagesOfSixty()
+        Ui.Run(Sub()
+                   ' Books, games and software each have two service pages of 20, fewer than the three a batch asks for.
+                   For Each page In {0, 3, 4}
+                       Dim f = Kind(page, count:="60")
+                       f.btnRBooksSrch.PerformClick()
+                       Assert.Equal(If(page = 0, 22, 21), Col(f, 2).Length)
+                       Assert.Equal({"1ページ目", "/ 1ページ目に"}, {f.lblRBooksCurrentPage.Text, f.lblRBooksPageCount.Text})
+                   Next
                End Sub)
     End Sub
 
