@@ -44,6 +44,7 @@ Public Class APIsetting
                 ' RTrim drops trailing spaces only, so leading spaces stay in the saved key.
                 .AmaAccKey = RTrim(tboxAmaAccKey.Text)
                 .RakuDevID = RTrim(tboxRakuDevID.Text)
+                .DwsApiCode = RTrim(tboxDwsApiCode.Text)
             End With
 
             ' If this fails, the dialog stays open with the error shown, and the new values remain
@@ -71,6 +72,7 @@ Public Class APIsetting
 
             tboxAmaAccKey.Text = Settings.Instance.AmaAccKey
             tboxRakuDevID.Text = Settings.Instance.RakuDevID
+            tboxDwsApiCode.Text = Settings.Instance.DwsApiCode
         Catch ex As Exception
             MessageBox.Show(ex.Message, "設定復元エラー", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
         End Try

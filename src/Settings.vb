@@ -18,6 +18,9 @@ Public Class Settings
     Private _RakuDevID As String = ""
     ''' <summary>楽天アフィリエイトID</summary>
     Private _RakuAfID As String = ""
+    ''' <summary>DWS APIアクセスコード(これを持たない古い設定ファイルも読める)</summary>
+    <Runtime.Serialization.OptionalField()> _
+    Private _DwsApiCode As String = ""
     ''' <summary>楽天ソート</summary>
     Private _RakuSort As Integer = 0
     ''' <summary>楽天ヒット数</summary>
@@ -125,6 +128,15 @@ Public Class Settings
         End Get
         Set(ByVal value As String)
             _RakuAfID = value
+        End Set
+    End Property
+
+    Public Property DwsApiCode() As String
+        Get
+            Return _DwsApiCode
+        End Get
+        Set(ByVal value As String)
+            _DwsApiCode = value
         End Set
     End Property
 
@@ -386,6 +398,7 @@ Public Class Settings
     ''' XMLファイルから読み込み、インスタンス復元
     ''' </summary>
     Public Shared Sub LoadFromXmlFile()
+        Dim fs As System.IO.FileStream = Nothing
         ' Any error, including a missing file on first run, only shows a message, and Instance is
         ' left as it was.
         Try
@@ -393,7 +406,7 @@ Public Class Settings
             Dim fn As String = GetSettingPath()
 
             ' ファイルをオープン
-            Dim fs As New System.IO.FileStream( _
+            fs = New System.IO.FileStream( _
                 fn, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
             ' 設定クラスのインスタンスを復元
@@ -405,6 +418,8 @@ Public Class Settings
             ' the current ones.
             Instance = DirectCast(obj, Settings)
         Catch ex As Exception
+            ' 読み込みに失敗してもファイルを閉じる
+            If fs IsNot Nothing Then fs.Close()
             System.Windows.Forms.MessageBox.Show(ex.Message, "設定ファイル読み込みエラー", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
@@ -442,12 +457,13 @@ Public Class Settings
     ''' バイナリファイルから読み込み、インスタンス復元
     ''' </summary>
     Public Shared Sub LoadFromBinaryFile()
+        Dim fs As System.IO.FileStream = Nothing
         Try
             ' 設定ファイルのパスを取得
             Dim fn As String = GetSettingPath()
 
             ' ファイルをオープン
-            Dim fs As New System.IO.FileStream( _
+            fs = New System.IO.FileStream( _
                 fn, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
             ' 設定クラスのインスタンスを復元
@@ -461,6 +477,8 @@ Public Class Settings
             fs.Close()
             Instance = DirectCast(obj, Settings)
         Catch ex As Exception
+            ' 読み込みに失敗してもファイルを閉じる
+            If fs IsNot Nothing Then fs.Close()
             System.Windows.Forms.MessageBox.Show(ex.Message, "設定ファイル読み込みエラー", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub

@@ -46,6 +46,39 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub ApiCodesAreSavedOverABrokenSettingsFileAndShownOnReopen()
+        Ui.Run(Sub()
+                   Dim file = Global.楽々ショッピー.My.MyProject.Forms.Form1.SettingFile
+                   IO.File.WriteAllText(file, "not a settings file")
+                   Try
+                       Ui.Expect(DialogResult.OK)
+                       Dim f = Restart()
+                       Assert.Equal({"設定ファイル読み込みエラー"}, Ui.Shown.Select(Function(s) s.Split(":"c)(0)))
+                       Ui.WhenShown("APIsetting", Sub(d)
+                                                      Find(Of TextBox)(d, "tboxDwsApiCode").Text = "dws-1"
+                                                      Find(Of Button)(d, "btnSave").PerformClick()
+                                                      d.Close()
+                                                  End Sub)
+                       f.tsmItemAPI.PerformClick()
+                       Assert.Contains(Ui.Shown, Function(s) s.StartsWith("保存完了"))
+                       ' A new dialog reads the saved file.
+                       Settings.Instance = New Settings()
+                       Global.楽々ショッピー.My.MyProject.Forms.APIsetting = Nothing
+                       Dim code As String = Nothing
+                       Ui.WhenShown("APIsetting", Sub(d)
+                                                      code = Find(Of TextBox)(d, "tboxDwsApiCode").Text
+                                                      d.Close()
+                                                  End Sub)
+                       f.tsmItemAPI.PerformClick()
+                       Assert.Equal("dws-1", code)
+                   Finally
+                       IO.File.Delete(file)
+                       Settings.Instance = New Settings()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AccountDatabaseAndTablesAreCreatedAtStart()
         Ui.Run(Sub()
                    File.Delete(Global.楽々ショッピー.My.MyProject.Forms.Form1.DATABASE_FILE)
