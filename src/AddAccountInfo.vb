@@ -90,12 +90,13 @@ Public Class AddAccountInfo
     ''' <param name="e">イベント発生オブジェクトからの情報</param>
     ''' <remarks></remarks>
     Private Sub dgvRakuAccountList_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvRakuAccountList.CellClick
-        ' This fires for clicks on any cell, but only columns 2 and 3 trigger an action.
-        CurrentID_PassUpdate(dgvRakuAccountList, Form1.TABLENAME_RAKUTEN_ACCOUNT)
+        ' This fires for clicks on any cell and header, but only cells of columns 2 and 3 trigger
+        ' an action.
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then CurrentID_PassUpdate(dgvRakuAccountList, Form1.TABLENAME_RAKUTEN_ACCOUNT)
     End Sub
 
     Private Sub dgvAmazonAccountList_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvAmazonAccountList.CellClick
-        CurrentID_PassUpdate(dgvAmazonAccountList, Form1.TABLENAME_AMAZON_ACCOUNT)
+        If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then CurrentID_PassUpdate(dgvAmazonAccountList, Form1.TABLENAME_AMAZON_ACCOUNT)
     End Sub
 
     ''' <summary>
@@ -106,9 +107,9 @@ Public Class AddAccountInfo
     ''' <remarks></remarks>
     Private Sub CurrentID_PassUpdate(ByVal dgv As DataGridView, ByVal tblName As String)
         Try
-            ' CurrentRow and CurrentCell are read instead of e, so the action follows the selected
-            ' cell. If the grid has no rows, CurrentRow is Nothing and the exception only reaches
-            ' the trace below; the user sees no message.
+            ' CurrentRow and CurrentCell are read instead of e; a cell click has made the clicked
+            ' cell current. If the grid has no rows, CurrentRow is Nothing and the exception is
+            ' shown and traced below.
             Dim idxCurrentRow As Integer = dgv.CurrentRow.Index
             Dim curID As String = CStr(dgv.Item(0, idxCurrentRow).Value)
             Dim curPass As String = CStr(dgv.Item(1, idxCurrentRow).Value)
@@ -168,7 +169,7 @@ Public Class AddAccountInfo
             End Select
 
         Catch ex As Exception
-            ' Failures here are only traced, while the add path shows them to the user.
+            MessageBox.Show(ex.Message, "会員情報更新エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Form1.Trace("[Account DataCell ClickFunc exError] : " & ex.Message & " (" & dgv.Name & ")")
         End Try
     End Sub

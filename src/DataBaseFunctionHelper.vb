@@ -68,9 +68,12 @@ Public Class DataBaseFunctionHelper
 				' カラム作成
 				' 第二引数：データ型
 				' 第三引数：データ長
-				.Columns.Append("LoginID", ADOX.DataTypeEnum.adLongVarWChar, 200)
+				' 主キーはメモ型にできないので、LoginIDは200文字のテキスト型
+				.Columns.Append("LoginID", ADOX.DataTypeEnum.adVarWChar, 200)
 				.Columns.Append("Password", ADOX.DataTypeEnum.adLongVarWChar, 200)
 				.Columns.Append("Description", ADOX.DataTypeEnum.adLongVarWChar, 200)
+				' 説明文は空文字列で保存されるので、長さ0の文字列を許可する
+				.Columns("Description").Properties("Jet OLEDB:Allow Zero Length").Value = True
 
 				' 主キーを作成
 				.Keys.Append("PrimaryKey", ADOX.KeyTypeEnum.adKeyPrimary, "LoginID", "", "")
@@ -271,9 +274,11 @@ Public Class DataBaseFunctionHelper
 			dgv.Rows.Clear()
 			' 全てのレコードにセットする
 			Do While rst.EOF = False
-				' If any stored password fails to decrypt, this returns False at once and the grid
-				' keeps only the rows added before it.
+				' If any stored password fails to decrypt, this closes the database and returns False
+				' at once, and the grid keeps only the rows added before it.
 				If EncryptDecryptHelper.decryptText(rst.Fields("Password").Value, strDecPass) = False Then
+					rst.Close()
+					cnn.Close()
 					Exit Function
 				End If
 				rowdata(0) = rst.Fields("LoginID").Value
@@ -382,6 +387,8 @@ Public Class DataBaseFunctionHelper
 			Else
 				' The decrypted text is written straight into the ByRef pass.
 				If EncryptDecryptHelper.decryptText(rst.Fields("Password").Value, pass) = False Then
+					rst.Close()
+					cnn.Close()
 					Exit Function
 				End If
 			End If

@@ -221,6 +221,7 @@ End Namespace
 Namespace ADOX
 
     Public Enum DataTypeEnum
+        adVarWChar = 202
         adLongVarWChar = 203
     End Enum
 
@@ -252,9 +253,12 @@ Namespace ADOX
             _catalog = catalog
         End Sub
 
-        ' Creates the table in the catalog's database file.
+        ' Creates the table in the catalog's database file. As in Jet, a memo column can't be a key.
         Public Sub Append(tbl As Table)
-            Dim defs = tbl.Columns.Defs.Concat(tbl.Keys.Defs)
+            If tbl.Keys.KeyColumns.Any(Function(k) tbl.Columns(k).Type = DataTypeEnum.adLongVarWChar) Then
+                Throw New InvalidOperationException("Invalid field data type: a memo column can't be a key.")
+            End If
+            Dim defs = tbl.Columns.Items.Select(Function(c) c.Def()).Concat(tbl.Keys.Defs)
             Using db = ADODB.Store.OpenFile(_catalog.ActiveConnection)
                 ADODB.Store.Execute(db, "CREATE TABLE " & ADODB.Store.Quote(tbl.Name) & " (" & String.Join(", ", defs) & ")", New List(Of Object))
             End Using
@@ -269,19 +273,56 @@ Namespace ADOX
     End Class
 
     Public Class Columns
-        Friend ReadOnly Defs As New List(Of String)
+        Friend ReadOnly Items As New List(Of Column)
 
-        ' adLongVarWChar (a Jet memo) becomes TEXT; SQLite does not limit its length.
         Public Sub Append(name As String, type As DataTypeEnum, definedSize As Integer)
-            Defs.Add(ADODB.Store.Quote(name) & " TEXT")
+            Items.Add(New Column With {.Name = name, .Type = type})
         End Sub
+
+        Default Public ReadOnly Property Item(name As String) As Column
+            Get
+                Return Items.First(Function(c) c.Name = name)
+            End Get
+        End Property
+    End Class
+
+    Public Class Column
+        Friend Name As String
+        Friend Type As DataTypeEnum
+        Public ReadOnly Property Properties As New Properties()
+
+        ' Both text types become TEXT; SQLite does not limit their length. As in Jet, a column takes
+        ' no zero-length string unless its "Jet OLEDB:Allow Zero Length" property is True.
+        Friend Function Def() As String
+            Dim d = ADODB.Store.Quote(Name) & " TEXT"
+            If Not CBool(Properties("Jet OLEDB:Allow Zero Length").Value) Then d &= " CHECK (" & ADODB.Store.Quote(Name) & " <> '')"
+            Return d
+        End Function
+    End Class
+
+    Public Class Properties
+        Private ReadOnly _items As New Dictionary(Of String, [Property])
+
+        ' A property not yet set reads as False.
+        Default Public ReadOnly Property Item(name As String) As [Property]
+            Get
+                If Not _items.ContainsKey(name) Then _items(name) = New [Property] With {.Value = False}
+                Return _items(name)
+            End Get
+        End Property
+    End Class
+
+    Public Class [Property]
+        Public Property Value As Object
     End Class
 
     Public Class Keys
         Friend ReadOnly Defs As New List(Of String)
+        Friend ReadOnly KeyColumns As New List(Of String)
 
         Public Sub Append(name As String, type As KeyTypeEnum, column As String, relatedTable As String, relatedColumn As String)
             Defs.Add("CONSTRAINT " & ADODB.Store.Quote(name) & " PRIMARY KEY (" & ADODB.Store.Quote(column) & ")")
+            KeyColumns.Add(column)
         End Sub
     End Class
 
