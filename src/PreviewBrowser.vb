@@ -27,15 +27,15 @@ Public Class PreviewBrowser
     Dim BIG_IMG As String = "<img src=""<!-- ImageURL -->"" />"
 
     ''' <summary>
-    ''' Embedded Google Maps frame. The latitude and longitude markers each appear twice, and
-    ''' Replace fills every occurrence.
+    ''' Embedded Google Maps frame, centred on "latitude,longitude" (sll and ll). The latitude and
+    ''' longitude markers each appear twice, and Replace fills every occurrence.
     ''' </summary>
     Dim HOTEL_MAP As String = "<div style=""text-align:center;"">" & _
         "<iframe width=""510"" height=""560"" frameborder=""0"" scrolling=""no"" marginheight=""0"" marginwidth=""0"" " & _
         "src=""http://www.google.co.jp/maps?f=q&amp;source=s_q&amp;hl=ja&amp;geocode=&amp;" & _
-        "q=<!-- StrAddress -->&amp;sll=<!-- latitude -->&amp;sspn=<!-- longitude -->&amp;" & _
+        "q=<!-- StrAddress -->&amp;sll=<!-- latitude -->,<!-- longitude -->&amp;" & _
         "ttype=dep&amp;noexp=0&amp;" & _
-        "noal=0&amp;ie=UTF8&amp;ll=<!-- latitude -->&amp;spn=<!-- longitude -->&amp;" & _
+        "noal=0&amp;ie=UTF8&amp;ll=<!-- latitude -->,<!-- longitude -->&amp;" & _
         "z=14&amp;iwloc=A&amp;" & _
         "output=embed""></iframe>" & _
         "</div>"
@@ -64,9 +64,10 @@ Public Class PreviewBrowser
 Public Sub ShowMapData(ByVal mapTitle As String, ByVal latitude As String, ByVal longitude As String)
         Try
 
-            ' All three values go into the iframe src attribute. Encoding them keeps quotes and
+            ' All three values go into the iframe src attribute. The address is URL-encoded, so that
+            ' an ampersand or hash sign in it stays part of q; encoding the others keeps quotes and
             ' ampersands from ending the attribute early.
-            mapTitle = System.Web.HttpUtility.HtmlEncode(mapTitle)
+            mapTitle = System.Web.HttpUtility.UrlEncode(mapTitle)
             HOTEL_MAP = Replace(HOTEL_MAP, "<!-- StrAddress -->", mapTitle)
             HOTEL_MAP = Replace(HOTEL_MAP, "<!-- latitude -->", System.Web.HttpUtility.HtmlEncode(latitude))
             HOTEL_MAP = Replace(HOTEL_MAP, "<!-- longitude -->", System.Web.HttpUtility.HtmlEncode(longitude))

@@ -656,8 +656,8 @@ Public Class ShowItemDetailHTMLHelper
                             Form1.MyListCurrentType = "RTravel"
                     End Select
 
-                    'HTML展開
-                    retailer = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
+                    'HTML展開(タイトルは施設名)
+                    retailer = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", dgv.Item(4, rIndx).Value)
                     retailer = Replace(retailer, "<!-- ItemDetail -->", BIKO)
                     wb.DocumentText = retailer
 

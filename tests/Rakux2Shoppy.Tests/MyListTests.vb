@@ -64,7 +64,9 @@ Public Class MyListTests
             Assert.Equal("http://h/1/", f.tssBrwsCbox.Text)
             f.tabConMain.SelectedTab = f.tabBookmark
             f.btnMyList3.PerformClick()
-            Assert.Contains("q=湯の宿 汐見&amp;sll=35.1&amp;sspn=139.2", Preview())
+            ' The hotel name URL-encoded, centred on latitude,longitude.
+            Assert.Contains("q=%e6%b9%af%e3%81%ae%e5%ae%bf+%e6%b1%90%e8%a6%8b&amp;sll=35.1,139.2&amp;", Preview())
+            Assert.Contains("&amp;ll=35.1,139.2&amp;z=14", Preview())
         End Sub)
     End Sub
 
