@@ -285,24 +285,25 @@ Namespace AmazonProductAdvtApi
 
                         If node.Name = "Offers" Then
 
-                            ' These are declared once per Offers node, not per Offer. An Offer
-                            ' lacking a field reuses the text left by the previous Offer.
-                            Dim tm As String = ""
-                            Dim amaFlg As Boolean = False
-                            Dim tnfb As String = ""
-                            Dim tfb As String = ""
-                            Dim cnd As String = ""
-                            Dim scnd As String = ""
-                            Dim amaP As String = ""
-                            Dim cmt As String = ""
-                            Dim availability As String = ""
-                            Dim amaP2 As String = ""
-                            Dim Stock As String = ""
                             Dim tstr As String = ""
 
                             For Each offerNode As XmlNode In node.ChildNodes
 
                                 If offerNode.Name = "Offer" Then
+
+                                    ' These start empty for every Offer, so an Offer lacking a
+                                    ' field shows nothing for it.
+                                    Dim tm As String = ""
+                                    Dim amaFlg As Boolean = False
+                                    Dim tnfb As String = ""
+                                    Dim tfb As String = ""
+                                    Dim cnd As String = ""
+                                    Dim scnd As String = ""
+                                    Dim amaP As String = ""
+                                    Dim cmt As String = ""
+                                    Dim availability As String = ""
+                                    Dim amaP2 As String = ""
+                                    Dim Stock As String = ""
 
                                     For Each oChNode As XmlNode In offerNode.ChildNodes
 
@@ -333,8 +334,8 @@ Namespace AmazonProductAdvtApi
                                                     tnfb = WebUtility.HtmlEncode(msNode.InnerText)
 
                                                     ' This relies on MerchantId preceding the feedback
-                                                    ' elements within Merchant. Otherwise amaFlg still
-                                                    ' holds the previous offer's value.
+                                                    ' elements within Merchant. Otherwise amaFlg is
+                                                    ' still False.
                                                     If amaFlg = True Then
                                                         tnfb = "-"
                                                     End If
@@ -596,6 +597,8 @@ Namespace AmazonProductAdvtApi
                 Return True
 
             Catch ex As Exception
+                ' 読み込み途中で失敗しても応答を閉じる
+                If rcvResponse IsNot Nothing Then rcvResponse.Close()
                 ' A 403 is detected from the exception message text, which is taken as a sign of
                 ' bad API credentials.
                 If ex.Message.Contains("403") Then
