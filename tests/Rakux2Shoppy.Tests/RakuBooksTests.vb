@@ -1,3 +1,5 @@
+Imports Srch = 楽々ショッピー.RakutenWebServiceAPI.RakutenGenreIDSrch
+
 ''' <summary>
 ''' The books tab (本・BD/DVD/CD・ソフト) through its own controls, against the local replacement and
 ''' its data in stubs/data/books_*.tsv (22 books, 7 CDs, 6 each of DVD/BD, games and software).
@@ -147,6 +149,26 @@ Public Class RakuBooksTests
                    Assert.Equal({"総合(全ジャンル)", "映画", "アニメ"}, tv.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
                    tv.SelectedNode = tv.Nodes(1)
                    Assert.Equal({"邦画", "洋画"}, tv.Nodes(1).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+                   ' 洋画 has a child of its own, though its sibling 邦画 before it has none.
+                   Assert.True(IO.File.Exists(dir & "003001002"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GenreRefreshWhoseFirstRequestFailsSaysSoAndFreesTheTab()
+        Ui.Run(Sub()
+                   Dim f = Kind(2, Nothing)
+                   Dim base = Srch.RakutenBooksBaseQuery
+                   Ui.Expect(DialogResult.Yes)
+                   Try
+                       ' The replacement answers 404 for any host but the services it stands for.
+                       Srch.RakutenBooksBaseQuery = "http://nowhere.example/rest?"
+                       Assert.False(Srch.rakutenBooksGenreGetMain("DVD/BD", f.tabConMain))
+                   Finally
+                       Srch.RakutenBooksBaseQuery = base
+                   End Try
+                   Assert.True(f.tabConMain.Enabled)
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("楽天商品ジャンルの更新に失敗しました。"))
                End Sub)
     End Sub
 
