@@ -215,18 +215,18 @@ Public Class RakutenBooksAnalyzeExp
             imgH = 64
             imgW = 74
             targetImg = Nothing
-            ' These labels live outside the loop. A code not listed in a Select keeps the previous
-            ' item's text, or "" for the first item.
             Dim Availability, POSTAGE, Limited, itemSize As String
-            Availability = ""
-            Limited = ""
-            POSTAGE = ""
-            itemSize = ""
 
             ' Column 16 holds the integer price formatted as currency in the current culture; for
             ' example, 1500 shows as ¥1,500 under ja-JP.
             dgv.Columns(16).DefaultCellStyle.Format = "c"
             For Each item As rakuBooksItem In arrRakuBooksItem
+                ' The labels are emptied for each item, so a code not listed in a Select shows ""
+                ' rather than the previous item's text.
+                Availability = ""
+                Limited = ""
+                POSTAGE = ""
+                itemSize = ""
                 Select Case item.availability
                     Case 1
                         Availability = "在庫あり"

@@ -266,6 +266,9 @@ Public Class RakutenCDAnalyzeExp
 
             For Each item In arrRakuCDItem
 
+                ' Emptied for each item, so a value that matches no case shows "" rather than the
+                ' previous item's status.
+                availableStatus = "" : postageStatus = "" : limitStatus = "" : sizeStatus = ""
                 Select Case item.availability
                     Case 1
                         availableStatus = "在庫あり"

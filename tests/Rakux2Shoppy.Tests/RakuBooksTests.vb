@@ -1,4 +1,6 @@
 Imports Srch = 楽々ショッピー.RakutenWebServiceAPI.RakutenGenreIDSrch
+Imports Books = 楽々ショッピー.RakutenWebServiceAPI.RakutenBooksAnalyzeExp
+Imports CD = 楽々ショッピー.RakutenWebServiceAPI.RakutenCDAnalyzeExp
 
 ''' <summary>
 ''' The books tab (本・BD/DVD/CD・ソフト) through its own controls, against the local replacement and
@@ -129,6 +131,24 @@ Public Class RakuBooksTests
                    f.dgvRBooks(0, 3).Value = True
                    f.btnAddMyListRBooks.PerformClick()
                    Assert.Equal({Col(f, 2)(1), Col(f, 2)(3)}, f.dgvMyListRBooks.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnUnlistedAvailabilityOrAMissingSizeShowsBlankNotThePreviousItemsLabel()
+        Ui.Run(Sub()
+                   Dim f = Kind(0)
+                   f.dgvRBooks.Rows.Clear()
+                   Books.arrRakuBooksItem.Add(New Books.rakuBooksItem With {.title = "a", .availability = 1, .size = "1"})
+                   Books.arrRakuBooksItem.Add(New Books.rakuBooksItem With {.title = "b", .availability = 5})
+                   Books.RakuBooksExpFDGV(f.dgvRBooks, 1, 1, 2, 2, 1, False)
+                   Assert.Equal({"在庫あり|単行本", "|"}, Col(f, 18).Zip(Col(f, 11), Function(a, b) a & "|" & b))
+                   f.dgvRBooks.Rows.Clear()
+                   CD.arrRakuCDItem.Add(New CD.rakuCDItem With {.title = "a", .availability = 2, .size = "1"})
+                   CD.arrRakuCDItem.Add(New CD.rakuCDItem With {.title = "b", .availability = 6})
+                   CD.RakuCDExpFDGV(f.dgvRBooks, 1, 1, 2, 2, 1, False)
+                   Assert.Equal({"取り寄せ|アルバム", "|"}, Col(f, 18).Zip(Col(f, 11), Function(a, b) a & "|" & b))
+                   Assert.Empty(Ui.Shown)
                End Sub)
     End Sub
 
