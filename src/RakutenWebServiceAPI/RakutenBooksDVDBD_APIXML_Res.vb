@@ -222,8 +222,8 @@ Namespace RakutenWebServiceAPI
                     ' end while values are written to row line counting from 0.
                     line = 0
                 End If
-                ' These are declared outside the loop, so a code not listed in the Select blocks
-                ' below keeps the previous item's text, or "" for the first item.
+                ' Emptied again for each item below, so a code not listed in the Select blocks
+                ' shows "" rather than the previous item's text.
                 Dim limitedFlagStr As String = ""
                 Dim availabilityStr As String = ""
                 Dim postageFlagStr As String = ""
@@ -238,6 +238,7 @@ Namespace RakutenWebServiceAPI
                 ' currency symbol and decimal places.
                 dgv.Columns(16).DefaultCellStyle.Format = "c"
                 For Each rakubk As rakuDVDBDItem In arrRakuDVDBDItem
+                    limitedFlagStr = "" : availabilityStr = "" : postageFlagStr = ""
                     Select Case rakubk.availability
                         Case 1
                             availabilityStr = "在庫あり"
@@ -525,6 +526,7 @@ Namespace RakutenWebServiceAPI
                 Dim bkimgH As Integer = 64
                 dgv.Columns(16).DefaultCellStyle.Format = "c"
                 For Each rakubk As rakuGameItem In arrRakuGameItem
+                    limitedFlagStr = "" : availabilityStr = "" : postageFlagStr = ""
                     Select Case rakubk.availability
                         Case 1
                             availabilityStr = "在庫あり"

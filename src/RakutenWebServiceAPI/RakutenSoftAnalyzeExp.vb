@@ -220,8 +220,8 @@ Public Class RakutenSoftAnalyzeExp
                 iBaseTake = 0
             End If
 
-            ' These are declared outside the loop, so an availability, postage or limited code
-            ' with no matching Case keeps the previous item's text, or "" for the first item.
+            ' Emptied again for each item below, so an availability, postage or limited code with
+            ' no matching Case shows "" rather than the previous item's text.
             Dim sStatus As String = ""
             Dim sPost As String = ""
             Dim sLimit As String = ""
@@ -232,6 +232,7 @@ Public Class RakutenSoftAnalyzeExp
             ' "c" shows the Integer price in column 16 as currency in the current culture.
             dgv.Columns.Item(16).DefaultCellStyle.Format = "c"
             For Each Inf_rakuSoftItem As rakuSoftItem In arrRakuSoftItem
+                sStatus = "" : sPost = "" : sLimit = ""
                 Select Case Inf_rakuSoftItem.availability
                     Case 1
                         sStatus = "在庫あり"
