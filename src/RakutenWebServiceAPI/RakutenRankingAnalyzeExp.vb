@@ -168,9 +168,9 @@ Public Class RakutenRankingAnalyzeExp
     ''' grid should start empty.
     ''' </summary>
     Public Shared Function RakuRankingExpFDGV(ByVal dgv)
-        ' This is declared outside the loop. A row with imageFlag 0 keeps the previous row's
-        ' result for the checks further down, and strTax, strPostage and strAvailability likewise
-        ' keep earlier values when a flag is neither 0 nor 1.
+        ' This is set back to 0 for each row, so that a row with imageFlag 0 is not judged by the
+        ' previous row's result in the checks further down. strTax, strPostage and
+        ' strAvailability keep earlier values when a flag is neither 0 nor 1.
         Dim imageReturn As Byte = 0
         Try
 
@@ -192,6 +192,7 @@ Public Class RakutenRankingAnalyzeExp
             dgv.Columns(7).DefaultCellStyle.Format = "c"
 
             For Each rItem As rakuRankItem In arrRakuRankItem
+                imageReturn = 0
                 If rItem.taxFlag = 0 Then
                     strTax = "込"
                 ElseIf rItem.taxFlag = 1 Then

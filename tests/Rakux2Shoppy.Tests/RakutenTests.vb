@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Xml
+Imports Rank = 楽々ショッピー.RakutenWebServiceAPI.RakutenRankingAnalyzeExp
 
 ''' <summary>
 ''' The 楽天市場 and 楽天ランキング市場 tabs, run through Form1's own handlers against the local
@@ -282,6 +283,22 @@ Public Class RakutenTests
                    Assert.Equal(CStr(main.dgvRRank(11, 0).Value), main.RRankingItemAccessURL)
                    Click(main.btnRRankingBuy)
                    Assert.Equal(main.RRankingItemAccessURL, main.tssBrwsCbox.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RankingRowWithoutImageAfterAnInvalidItemKeepsItsData()
+        Ui.Run(Sub()
+                   Dim main = F()
+                   main.dgvRRank.Rows.Clear()
+                   ' An image flag without an image address is what marks an item invalid.
+                   Rank.arrRakuRankItem.Add(New Rank.rakuRankItem With {.title = "a", .imageFlag = 1})
+                   Rank.arrRakuRankItem.Add(New Rank.rakuRankItem With {.title = "b", .desc = "c", .price = 500, .availability = 1})
+                   Ui.Expect(DialogResult.OK)
+                   Rank.RakuRankingExpFDGV(main.dgvRRank)
+                   Assert.Empty(Ui.Shown)
+                   Assert.Equal({"無効なアイテム", "b"}, Column(main.dgvRRank, 2))
+                   Assert.Equal({"b", "c", "500", "○"}, {2, 4, 7, 10}.Select(Function(c) CStr(main.dgvRRank(c, 1).Value)))
                End Sub)
     End Sub
 
