@@ -277,11 +277,11 @@ Public Class RakutenRankingAnalyzeExp
                 If rItem.startTime = "" And rItem.endTime = "" Then
                     dgv.Item(19, _rowCounter).value = "なし"
                 Else
-                    ' Substring(5) drops a leading four-digit year and its dash, so yyyy-MM-dd...
-                    ' becomes MM/dd.... Text shorter than five characters throws, and the Catch
-                    ' below stops filling the remaining rows.
-                    _startTime = Replace(rItem.startTime.Substring(5), "-", "/")
-                    _endTime = Replace(rItem.endTime.Substring(5), "-", "/")
+                    ' Mid from the sixth character drops a leading four-digit year and its dash, so
+                    ' yyyy-MM-dd... becomes MM/dd.... A time that is missing or shorter, as when only
+                    ' one of the two is given, shows as nothing.
+                    _startTime = Replace(Mid(rItem.startTime, 6), "-", "/")
+                    _endTime = Replace(Mid(rItem.endTime, 6), "-", "/")
                     dgv.Item(19, _rowCounter).value = _startTime & vbCrLf & "～" & _endTime
                 End If
 
