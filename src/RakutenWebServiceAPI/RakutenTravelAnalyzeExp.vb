@@ -132,11 +132,12 @@ Public Class RakutenTravelAnalyzeExp
                         '部屋料金の格納
                         For Each xn3 As XmlNode In xn2.ChildNodes()
                             If xn3.Name = "regularCharge" Then
-                                ' Only regularCharge maps empty text to 0; rakutenCharge below has
-                                ' no such guard.
+                                ' Empty text counts as 0, here and for rakutenCharge below.
                                 If xn3.InnerText = "" Then temprakutravelroom.regularCharge = 0 Else temprakutravelroom.regularCharge = xn3.InnerText       '通常料金(総額)
                             End If
-                            If xn3.Name = "rakutenCharge" Then temprakutravelroom.rakutenCharge = xn3.InnerText       '実質料金(総額)
+                            If xn3.Name = "rakutenCharge" Then
+                                If xn3.InnerText = "" Then temprakutravelroom.rakutenCharge = 0 Else temprakutravelroom.rakutenCharge = xn3.InnerText       '実質料金(総額)
+                            End If
                             If xn3.Name = "stayDate" Then temprakutravelroom.stayDate = xn3.InnerText       '宿泊条件 1:土日 2:平日 3:その他
                         Next
                     End If

@@ -121,6 +121,25 @@ Public Class TravelTests
     End Sub
 
     <Fact>
+    Public Sub ARoomWithAnEmptyChargeIsReadWithTheOtherRooms()
+        Ui.Run(Sub()
+                   Dim f = Global.楽々ショッピー.My.MyProject.Forms.Form1
+                   f.dgvRTravel.Rows.Clear()
+                   Dim file = IO.Path.GetTempFileName()
+                   IO.File.WriteAllText(file, "<Response><Status>Success</Status><StatusMsg/><hotel><hotelNo>1</hotelNo><hotelName>宿</hotelName>" &
+                       "<room><hotelNo>1</hotelNo><planName>素泊まり</planName><dailyCharge><rakutenCharge/><regularCharge>5000</regularCharge></dailyCharge></room>" &
+                       "<room><hotelNo>1</hotelNo><planName>朝食付</planName><dailyCharge><rakutenCharge>6000</rakutenCharge></dailyCharge></room></hotel></Response>")
+                   Ui.Expect(DialogResult.OK)
+                   Assert.True(Exp.RakuTravelReadXmlDoc(file, New Xml.XmlDocument))
+                   IO.File.Delete(file)
+                   Exp.RakuTravelExpFDGV(f.dgvRTravel)
+                   Assert.Empty(Ui.Shown)
+                   Assert.Equal({"宿" & vbCrLf & "素泊まり", "宿" & vbCrLf & "朝食付"}, Col(f, 3))
+                   Assert.Equal({"0", "6000"}, Col(f, 15))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FillKeepsARowWhoseHotelImageFailsToLoad()
         Ui.Run(Sub()
                    Dim f = Global.楽々ショッピー.My.MyProject.Forms.Form1
