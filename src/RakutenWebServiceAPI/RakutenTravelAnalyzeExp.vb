@@ -245,6 +245,9 @@ Public Class RakutenTravelAnalyzeExp
                                     dgv.Item(1, tempCounter).Value = Nothing
                             End Select
                         Else
+                            ' No lookup for this hotel, so the previous row's result must not mark it
+                            ' invalid below.
+                            netImageRet = 0
                             dgv.Rows(tempCounter).Height = 84
                         End If
 

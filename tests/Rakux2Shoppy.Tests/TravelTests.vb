@@ -154,4 +154,22 @@ Public Class TravelTests
                    Assert.Null(f.dgvRTravel(1, 0).Value)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub FillShowsAHotelWithoutImageAfterAnInvalidOne()
+        Ui.Run(Sub()
+                   Dim f = Global.楽々ショッピー.My.MyProject.Forms.Form1
+                   f.dgvRTravel.Rows.Clear()
+                   ' A blank image address is what marks a hotel invalid.
+                   Exp.arrRakuTravelHotelItem.Add(New Exp.rakuTravelHotelItem With {.hotelNo = "1", .hotelName = "宿", .hotelImgUrl = " "})
+                   Exp.arrRakuTravelHotelItem.Add(New Exp.rakuTravelHotelItem With {.hotelNo = "2", .hotelName = "館"})
+                   Exp.arrRakuTravelRoomItem.Add(New Exp.rakuTravelRoomItem With {.hotelNo = "1", .planName = "素泊まり"})
+                   Exp.arrRakuTravelRoomItem.Add(New Exp.rakuTravelRoomItem With {.hotelNo = "2", .planName = "朝食付"})
+                   Ui.Expect(DialogResult.OK)
+                   Exp.RakuTravelExpFDGV(f.dgvRTravel)
+                   Assert.Empty(Ui.Shown)
+                   Assert.Equal({"無効なアイテム", "館" & vbCrLf & "朝食付"}, Col(f, 3))
+                   Assert.Equal({"", "2"}, Col(f, 2))
+               End Sub)
+    End Sub
 End Class
