@@ -230,6 +230,8 @@ Public Class RakutenTravelAnalyzeExp
                                     ' The thumbnail is 74 wide by 84 high, which matches the 84-pixel
                                     ' row height used in every branch. Made only when the download succeeded.
                                     netImageSml = netImage.GetThumbnailImage(74, 84, Nothing, Nothing)
+                                    ' Only the thumbnail is shown, so the downloaded image is released.
+                                    netImage.Dispose()
                                     If MaxWidth = 1 Then
                                         dgv.Rows(tempCounter).Height = 84
                                     Else
