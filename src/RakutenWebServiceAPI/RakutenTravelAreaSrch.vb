@@ -37,8 +37,7 @@ Public Class RakutenTravelAreaSrch
                 xmlDoc.Load(reader)
             End Using
             ' A missing Status or StatusMsg element throws here and the function returns False.
-            ' Any status value, errors included, still goes on to delete and rewrite the files
-            ' below.
+            ' The four error statuses also return False, before any file is deleted or rewritten.
             Status = xmlDoc.GetElementsByTagName("Status").Item(0).InnerText
             StatusMsg = xmlDoc.GetElementsByTagName("StatusMsg").Item(0).InnerText
             Select Case Status
@@ -46,21 +45,25 @@ Public Class RakutenTravelAreaSrch
                     System.Windows.Forms.MessageBox.Show("ヒットしませんでした。" & StatusMsg, "楽天 : 見つかりません", _
                           MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Form1.Trace("[楽天API NotFound] : " & StatusMsg)
+                    Exit Function
                 Case "ServerError"
                     'サーバエラー
                     System.Windows.Forms.MessageBox.Show(StatusMsg, "楽天ウェブサービスエラー", _
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Form1.Trace("[楽天API SvrErr] : " & StatusMsg)
+                    Exit Function
                 Case "ClientError"
                     'クライアントのエラー(パラメータ不正等)
                     System.Windows.Forms.MessageBox.Show(StatusMsg, "クライアントエラー", _
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Form1.Trace("[楽天API ClientErr] : " & StatusMsg)
+                    Exit Function
                 Case "Maintenance"
                     'メンテナンス中
                     System.Windows.Forms.MessageBox.Show(StatusMsg, "メンテナンス中", _
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Form1.Trace("[楽天API Maintenance] : " & StatusMsg)
+                    Exit Function
             End Select
             ' このエリアの凡庸構造体を使うと、エリアコードを検出しそのリストを出力することができます。
 

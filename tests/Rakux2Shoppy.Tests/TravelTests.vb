@@ -1,4 +1,5 @@
 Imports Exp = 楽々ショッピー.RakutenWebServiceAPI.RakutenTravelAnalyzeExp
+Imports Area = 楽々ショッピー.RakutenWebServiceAPI.RakutenTravelAreaSrch
 
 ''' <summary>
 ''' The travel tab against the local replacement (stubs/data/travel_*.tsv): area refresh and tree,
@@ -49,6 +50,21 @@ Public Class TravelTests
                    Assert.Equal({"札幌", "函館・湯の川・大沼"}, texts(tv.SelectedNode.Nodes))
                    tv.SelectedNode = tv.Nodes(0).Nodes(0)
                    Assert.Equal({"札幌駅・大通・すすきの", "定山渓"}, texts(tv.SelectedNode.Nodes))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AreaRefreshAnsweredWithAnErrorKeepsTheFilesAndReturnsFalse()
+        Ui.Run(Sub()
+                   Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "area-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
+                   IO.Directory.CreateDirectory(dir)
+                   IO.File.WriteAllText(dir & "_prefecture", "1" & vbTab & "北海道" & vbCrLf)
+                   Ui.Expect(DialogResult.OK)
+                   ' The replacement answers an unknown operation with ClientError.
+                   Assert.False(Area.areaCodeReadXmlDoc(dir, "http://api.rakuten.co.jp/rws/2.0/rest?developerId=test&operation=GetAreaClas"))
+                   Assert.Equal({"クライアントエラー: operation の値が正しくありません: GetAreaClas"}, Ui.Shown)
+                   Assert.Equal("1" & vbTab & "北海道" & vbCrLf, IO.File.ReadAllText(dir & "_prefecture"))
+                   IO.Directory.Delete(dir, True)
                End Sub)
     End Sub
 
