@@ -109,6 +109,7 @@ Public Class RakutenGenreIDSrch
                                 tab.Enabled = True
                                 Msg.lblSearching.Text = ""
                                 Msg.Close()
+                                Exit Function
                             End If
 
                         End If
@@ -506,6 +507,7 @@ Public Class RakutenGenreIDSrch
                                 tab.Enabled = True
                                 Msg.lblSearching.Text = ""
                                 Msg.Close()
+                                Exit Function
                             End If
 
                         End If
