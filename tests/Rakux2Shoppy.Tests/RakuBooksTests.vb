@@ -1,3 +1,7 @@
+Imports Srch = 楽々ショッピー.RakutenWebServiceAPI.RakutenGenreIDSrch
+Imports Books = 楽々ショッピー.RakutenWebServiceAPI.RakutenBooksAnalyzeExp
+Imports CD = 楽々ショッピー.RakutenWebServiceAPI.RakutenCDAnalyzeExp
+
 ''' <summary>
 ''' The books tab (本・BD/DVD/CD・ソフト) through its own controls, against the local replacement and
 ''' its data in stubs/data/books_*.tsv (22 books, 7 CDs, 6 DVD/BD, 21 each of games and software).
@@ -144,6 +148,24 @@ Public Class RakuBooksTests
     End Sub
 
     <Fact>
+    Public Sub AnUnlistedAvailabilityOrAMissingSizeShowsBlankNotThePreviousItemsLabel()
+        Ui.Run(Sub()
+                   Dim f = Kind(0)
+                   f.dgvRBooks.Rows.Clear()
+                   Books.arrRakuBooksItem.Add(New Books.rakuBooksItem With {.title = "a", .availability = 1, .size = "1"})
+                   Books.arrRakuBooksItem.Add(New Books.rakuBooksItem With {.title = "b", .availability = 5})
+                   Books.RakuBooksExpFDGV(f.dgvRBooks, 1, 1, 2, 2, 1, False)
+                   Assert.Equal({"在庫あり|単行本", "|"}, Col(f, 18).Zip(Col(f, 11), Function(a, b) a & "|" & b))
+                   f.dgvRBooks.Rows.Clear()
+                   CD.arrRakuCDItem.Add(New CD.rakuCDItem With {.title = "a", .availability = 2, .size = "1"})
+                   CD.arrRakuCDItem.Add(New CD.rakuCDItem With {.title = "b", .availability = 6})
+                   CD.RakuCDExpFDGV(f.dgvRBooks, 1, 1, 2, 2, 1, False)
+                   Assert.Equal({"取り寄せ|アルバム", "|"}, Col(f, 18).Zip(Col(f, 11), Function(a, b) a & "|" & b))
+                   Assert.Empty(Ui.Shown)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GenreRefreshWritesFilesThatTheTreeLoads()
         Ui.Run(Sub()
                    Dim dir = Global.楽々ショッピー.My.MyProject.Forms.Form1.RakuGenreDir & "DVD_BD\"
@@ -160,6 +182,26 @@ Public Class RakuBooksTests
                    Assert.Equal({"総合(全ジャンル)", "映画", "アニメ"}, tv.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
                    tv.SelectedNode = tv.Nodes(1)
                    Assert.Equal({"邦画", "洋画"}, tv.Nodes(1).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+                   ' 洋画 has a child of its own, though its sibling 邦画 before it has none.
+                   Assert.True(IO.File.Exists(dir & "003001002"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GenreRefreshWhoseFirstRequestFailsSaysSoAndFreesTheTab()
+        Ui.Run(Sub()
+                   Dim f = Kind(2, Nothing)
+                   Dim base = Srch.RakutenBooksBaseQuery
+                   Ui.Expect(DialogResult.Yes)
+                   Try
+                       ' The replacement answers 404 for any host but the services it stands for.
+                       Srch.RakutenBooksBaseQuery = "http://nowhere.example/rest?"
+                       Assert.False(Srch.rakutenBooksGenreGetMain("DVD/BD", f.tabConMain))
+                   Finally
+                       Srch.RakutenBooksBaseQuery = base
+                   End Try
+                   Assert.True(f.tabConMain.Enabled)
+                   Assert.Contains(Ui.Shown, Function(s) s.Contains("楽天商品ジャンルの更新に失敗しました。"))
                End Sub)
     End Sub
 

@@ -1,4 +1,5 @@
 Imports Exp = 楽々ショッピー.RakutenWebServiceAPI.RakutenTravelAnalyzeExp
+Imports Area = 楽々ショッピー.RakutenWebServiceAPI.RakutenTravelAreaSrch
 
 ''' <summary>
 ''' The travel tab against the local replacement (stubs/data/travel_*.tsv): area refresh and tree,
@@ -49,6 +50,21 @@ Public Class TravelTests
                    Assert.Equal({"札幌", "函館・湯の川・大沼"}, texts(tv.SelectedNode.Nodes))
                    tv.SelectedNode = tv.Nodes(0).Nodes(0)
                    Assert.Equal({"札幌駅・大通・すすきの", "定山渓"}, texts(tv.SelectedNode.Nodes))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AreaRefreshAnsweredWithAnErrorKeepsTheFilesAndReturnsFalse()
+        Ui.Run(Sub()
+                   Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "area-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
+                   IO.Directory.CreateDirectory(dir)
+                   IO.File.WriteAllText(dir & "_prefecture", "1" & vbTab & "北海道" & vbCrLf)
+                   Ui.Expect(DialogResult.OK)
+                   ' The replacement answers an unknown operation with ClientError.
+                   Assert.False(Area.areaCodeReadXmlDoc(dir, "http://api.rakuten.co.jp/rws/2.0/rest?developerId=test&operation=GetAreaClas"))
+                   Assert.Equal({"クライアントエラー: operation の値が正しくありません: GetAreaClas"}, Ui.Shown)
+                   Assert.Equal("1" & vbTab & "北海道" & vbCrLf, IO.File.ReadAllText(dir & "_prefecture"))
+                   IO.Directory.Delete(dir, True)
                End Sub)
     End Sub
 
@@ -121,6 +137,25 @@ Public Class TravelTests
     End Sub
 
     <Fact>
+    Public Sub ARoomWithAnEmptyChargeIsReadWithTheOtherRooms()
+        Ui.Run(Sub()
+                   Dim f = Global.楽々ショッピー.My.MyProject.Forms.Form1
+                   f.dgvRTravel.Rows.Clear()
+                   Dim file = IO.Path.GetTempFileName()
+                   IO.File.WriteAllText(file, "<Response><Status>Success</Status><StatusMsg/><hotel><hotelNo>1</hotelNo><hotelName>宿</hotelName>" &
+                       "<room><hotelNo>1</hotelNo><planName>素泊まり</planName><dailyCharge><rakutenCharge/><regularCharge>5000</regularCharge></dailyCharge></room>" &
+                       "<room><hotelNo>1</hotelNo><planName>朝食付</planName><dailyCharge><rakutenCharge>6000</rakutenCharge></dailyCharge></room></hotel></Response>")
+                   Ui.Expect(DialogResult.OK)
+                   Assert.True(Exp.RakuTravelReadXmlDoc(file, New Xml.XmlDocument))
+                   IO.File.Delete(file)
+                   Exp.RakuTravelExpFDGV(f.dgvRTravel)
+                   Assert.Empty(Ui.Shown)
+                   Assert.Equal({"宿" & vbCrLf & "素泊まり", "宿" & vbCrLf & "朝食付"}, Col(f, 3))
+                   Assert.Equal({"0", "6000"}, Col(f, 15))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FillKeepsARowWhoseHotelImageFailsToLoad()
         Ui.Run(Sub()
                    Dim f = Global.楽々ショッピー.My.MyProject.Forms.Form1
@@ -133,6 +168,24 @@ Public Class TravelTests
                    Assert.Empty(Ui.Shown)
                    Assert.Equal({"宿" & vbCrLf & "素泊まり"}, Col(f, 3))
                    Assert.Null(f.dgvRTravel(1, 0).Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FillShowsAHotelWithoutImageAfterAnInvalidOne()
+        Ui.Run(Sub()
+                   Dim f = Global.楽々ショッピー.My.MyProject.Forms.Form1
+                   f.dgvRTravel.Rows.Clear()
+                   ' A blank image address is what marks a hotel invalid.
+                   Exp.arrRakuTravelHotelItem.Add(New Exp.rakuTravelHotelItem With {.hotelNo = "1", .hotelName = "宿", .hotelImgUrl = " "})
+                   Exp.arrRakuTravelHotelItem.Add(New Exp.rakuTravelHotelItem With {.hotelNo = "2", .hotelName = "館"})
+                   Exp.arrRakuTravelRoomItem.Add(New Exp.rakuTravelRoomItem With {.hotelNo = "1", .planName = "素泊まり"})
+                   Exp.arrRakuTravelRoomItem.Add(New Exp.rakuTravelRoomItem With {.hotelNo = "2", .planName = "朝食付"})
+                   Ui.Expect(DialogResult.OK)
+                   Exp.RakuTravelExpFDGV(f.dgvRTravel)
+                   Assert.Empty(Ui.Shown)
+                   Assert.Equal({"無効なアイテム", "館" & vbCrLf & "朝食付"}, Col(f, 3))
+                   Assert.Equal({"", "2"}, Col(f, 2))
                End Sub)
     End Sub
 End Class
