@@ -43,7 +43,9 @@ Module Program
         Loop
     End Sub
 
-    ' Reads one GET request, answers it and closes the connection.
+    ' Reads one GET request, answers it and closes the connection. Mono's client reads
+    ' Proxy-Connection rather than Connection on a proxied request, so both say close; otherwise it
+    ' keeps the closed connection for its next request, which then fails.
     Sub Serve(client As TcpClient)
         Using client
             Dim stream = client.GetStream()
@@ -73,7 +75,8 @@ Module Program
                 status = 500 : type = "text/plain; charset=utf-8" : body = Encoding.UTF8.GetBytes(ex.ToString())
             End Try
             Dim head = Encoding.ASCII.GetBytes("HTTP/1.1 " & status & " " & Reason(status) & vbCrLf & "Content-Type: " & type & vbCrLf &
-                                               "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+                                               "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf &
+                                               "Proxy-Connection: close" & vbCrLf & vbCrLf)
             stream.Write(head, 0, head.Length)
             stream.Write(body, 0, body.Length)
             Console.WriteLine(status & " " & requestLine)
