@@ -512,8 +512,7 @@ Public Class Settings
         ' The XML and binary methods share this one file, so it must be saved and loaded with the
         ' same format, and reading it with the other format throws. The program folder must be
         ' writable for saves to succeed.
-        Dim settingPath As String = System.Windows.Forms.Application.StartupPath + "\settings.config"
-        Return settingPath
+        Return System.Windows.Forms.Application.StartupPath + "\settings.config"
     End Function
 
     ''' <summary>
