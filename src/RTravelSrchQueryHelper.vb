@@ -37,7 +37,7 @@ Public Class RTravelSrchQueryHelper
 
         Dim RakuAffiliParam As String
         ' Holds the large-area code, which is always fixed to japan.
-        Dim sClassCodeParam As String
+        Dim largeClassCodeParam As String
         RTravelSrchUrlMake = False
 
         Try
@@ -107,7 +107,7 @@ Public Class RTravelSrchQueryHelper
             End If
 
             '地域_大
-            sClassCodeParam = "&largeClassCode=japan"
+            largeClassCodeParam = "&largeClassCode=japan"
 
             '地域_中
             mClassCode = "&middleClassCode=" & mClassCode
@@ -190,7 +190,7 @@ Public Class RTravelSrchQueryHelper
             End If
 
             'リクエストURLとクエリストリングの生成
-            RakuReqXml = RakuReqUrl & rakuDevID & rakuApiVer & RakuAffiliParam & "&operation=VacantHotelSearch" & checkInDate & checkOutDate & adultNum & upClassNum & lowClassNum & infantMBNum & infantMNum & infantBNum & infantNum & sClassCodeParam & mClassCode & sClassCode & detailClassCode & searchRadius & minCharge & maxCharge & roomNum & squeezeCondition & "&datumType=1"
+            RakuReqXml = RakuReqUrl & rakuDevID & rakuApiVer & RakuAffiliParam & "&operation=VacantHotelSearch" & checkInDate & checkOutDate & adultNum & upClassNum & lowClassNum & infantMBNum & infantMNum & infantBNum & infantNum & largeClassCodeParam & mClassCode & sClassCode & detailClassCode & searchRadius & minCharge & maxCharge & roomNum & squeezeCondition & "&datumType=1"
             RTravelSrchUrlMake = True
 
         Catch ex As Exception
