@@ -50,18 +50,18 @@ Public Class AddAccountInfo
             End If
 
             'ID登録
-            Dim rakuID As String = tboxID.Text
-            Dim rakuPass As String = tboxPass.Text
+            Dim loginID As String = tboxID.Text
+            Dim loginPass As String = tboxPass.Text
 
             '登録内容確認ダイアログ
-            Dim dr As DialogResult = MessageBox.Show("このアカウント情報で保存しますか？" & vbCrLf & "ID : " & rakuID & vbCrLf & "Pass : " & rakuPass, "会員情報追加", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            Dim dr As DialogResult = MessageBox.Show("このアカウント情報で保存しますか？" & vbCrLf & "ID : " & loginID & vbCrLf & "Pass : " & loginPass, "会員情報追加", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If dr = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If
 
             ' Return codes are 1 = added, 2 = updated, 3 = cancelled and 99 = not completed. Any
             ' other value finishes silently with no message.
-            Dim rtnCode As Integer = DataBaseFunctionHelper.AddOrUpdateTableData(tblName, rakuID, rakuPass, "", dgv, True)
+            Dim rtnCode As Integer = DataBaseFunctionHelper.AddOrUpdateTableData(tblName, loginID, loginPass, "", dgv, True)
 
             '登録時のメッセージ表示
             If rtnCode = 1 Then
