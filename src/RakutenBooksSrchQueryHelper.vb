@@ -15,8 +15,7 @@ Public Class RakutenBooksSrchQueryHelper
             Else
                 rakuDevID = "developerId=" & rakuDevID
             End If
-            ' Keep this in step with RakuBooksAPIver.
-            Dim rakuAPiVer As String = "&version=2009-04-15" 'API REST バージョン 2009/04/15
+            Dim rakuAPiVer As String = "&version=" & RakuBooksAPIver 'API REST バージョン 2009/04/15
 
             Dim rakuAffilID As String = "&affiliateId=" & rAffiliID
             '検索条件
