@@ -214,17 +214,17 @@ Public Class RakutenTravelAnalyzeExp
             dgv.Columns(15).DefaultCellStyle.Format = "c"
 
             '部屋情報を取得ループ
-            For Each xn3 As rakuTravelRoomItem In arrRakuTravelRoomItem
+            For Each roomItem As rakuTravelRoomItem In arrRakuTravelRoomItem
                 dgv.Rows.Add()
                 ' Every room scans every hotel, so cost is rooms × hotels. A room with no matching
                 ' hotel leaves an empty row. If two hotels share a hotelNo, the later one
                 ' overwrites the cells.
-                For Each xn2 As rakuTravelHotelItem In arrRakuTravelHotelItem
-                    If xn2.hotelNo = xn3.hotelNo Then
+                For Each hotelItem As rakuTravelHotelItem In arrRakuTravelHotelItem
+                    If hotelItem.hotelNo = roomItem.hotelNo Then
                         '画像があれば取り込み処理を行う
-                        If xn2.hotelImgUrl <> "" Then
+                        If hotelItem.hotelImgUrl <> "" Then
                             '画像取得オブジェクトより、縮小済オブジェクトの取得
-                            netImageRet = GetImgDataFromURL.GetWebImage(xn2.hotelImgUrl, MaxWidth, MaxHeight, netImage)
+                            netImageRet = GetImgDataFromURL.GetWebImage(hotelItem.hotelImgUrl, MaxWidth, MaxHeight, netImage)
                             Select Case netImageRet
                                 Case 0          '該当なし
                                     ' The thumbnail is 74 wide by 84 high, which matches the 84-pixel
@@ -263,68 +263,68 @@ Public Class RakutenTravelAnalyzeExp
                             dgv.Item(8, tempCounter).Value = ""
                             dgv.Item(9, tempCounter).Value = ""
                         Else
-                            dgv.Item(2, tempCounter).Value = xn2.hotelNo
+                            dgv.Item(2, tempCounter).Value = hotelItem.hotelNo
                             ' The product name is the hotel name plus the plan name on a second
                             ' line, falling back to the room name when the plan name is empty.
-                            If xn3.planName <> "" Then
-                                dgv.Item(3, tempCounter).Value = xn2.hotelName & vbCrLf & xn3.planName   '商品名
+                            If roomItem.planName <> "" Then
+                                dgv.Item(3, tempCounter).Value = hotelItem.hotelName & vbCrLf & roomItem.planName   '商品名
                             Else
-                                dgv.Item(3, tempCounter).Value = xn2.hotelName & vbCrLf & xn3.roomName   '商品名
+                                dgv.Item(3, tempCounter).Value = hotelItem.hotelName & vbCrLf & roomItem.roomName   '商品名
                             End If
-                            dgv.Item(4, tempCounter).Value = xn2.hotelName & "(" & xn2.hotelKanaName & ")"   '施設名(カナ)
-                            dgv.Item(5, tempCounter).Value = xn3.roomName   '部屋タイプ名
-                            dgv.Item(6, tempCounter).Value = xn3.planName   'プラン名
-                            dgv.Item(7, tempCounter).Value = xn3.planContents
-                            dgv.Item(8, tempCounter).Value = xn2.hotelSpecial    '施設特色
-                            dgv.Item(9, tempCounter).Value = xn2.nearestStation  '最寄り駅
+                            dgv.Item(4, tempCounter).Value = hotelItem.hotelName & "(" & hotelItem.hotelKanaName & ")"   '施設名(カナ)
+                            dgv.Item(5, tempCounter).Value = roomItem.roomName   '部屋タイプ名
+                            dgv.Item(6, tempCounter).Value = roomItem.planName   'プラン名
+                            dgv.Item(7, tempCounter).Value = roomItem.planContents
+                            dgv.Item(8, tempCounter).Value = hotelItem.hotelSpecial    '施設特色
+                            dgv.Item(9, tempCounter).Value = hotelItem.nearestStation  '最寄り駅
                             '文字列情報に変換し、格納
-                            Select Case xn3.breakfastFlg
+                            Select Case roomItem.breakfastFlg
                                 Case 0
                                     dgv.Item(10, tempCounter).Value = "×"   '朝食有無
                                 Case 1
                                     dgv.Item(10, tempCounter).Value = "○"   '朝食有無
                             End Select
                             '文字列情報に変換し、格納
-                            Select Case xn3.breakFastSelectFlg
+                            Select Case roomItem.breakFastSelectFlg
                                 Case 0
                                     dgv.Item(11, tempCounter).Value = "不可"   '朝食　選択可能フラグ
                                 Case 1
                                     dgv.Item(11, tempCounter).Value = "可"   '朝食　選択可能フラグ
                             End Select
                             '文字列情報に変換し、格納
-                            Select Case xn3.dinnerFlg
+                            Select Case roomItem.dinnerFlg
                                 Case 0
                                     dgv.Item(12, tempCounter).Value = "×"   '夕食有無
                                 Case 1
                                     dgv.Item(12, tempCounter).Value = "○"   '夕食有無
                             End Select
                             '文字列情報に変換し、格納
-                            Select Case xn3.dinnerSelectFlg
+                            Select Case roomItem.dinnerSelectFlg
                                 Case 0
                                     dgv.Item(13, tempCounter).Value = "不可"   '夕食　選択可能フラグ
                                 Case 1
                                     dgv.Item(13, tempCounter).Value = "可"   '夕食　選択可能フラグ
                             End Select
-                            dgv.Item(14, tempCounter).Value = xn3.stayDate   '宿泊条件 1:土日 2:平日 3:その他
+                            dgv.Item(14, tempCounter).Value = roomItem.stayDate   '宿泊条件 1:土日 2:平日 3:その他
                             ' Stored as an Integer so the "c" format on column 15 applies. For
                             ' example, 12000 shows as ¥12,000 under a Japanese culture; the symbol
                             ' follows the current culture.
-                            dgv.Item(15, tempCounter).Value = xn3.rakutenCharge
-                            dgv.Item(16, tempCounter).Value = "〒" & xn2.postalCode & " " & xn2.address1 & xn2.address2   '住所
-                            dgv.Item(17, tempCounter).Value = xn2.telNo  'TEL
-                            dgv.Item(18, tempCounter).Value = xn2.faxNo  'FAX
-                            dgv.Item(19, tempCounter).Value = xn2.access  'アクセス
-                            dgv.Item(20, tempCounter).Value = xn2.checkinTime  'チェックイン時間
-                            dgv.Item(21, tempCounter).Value = xn2.checkoutTime  'チェックアウト時間
-                            dgv.Item(22, tempCounter).Value = xn2.parkingInfo  '駐車場
-                            dgv.Item(23, tempCounter).Value = xn2.hotelClassCode   '施設分類コード
-                            dgv.Item(24, tempCounter).Value = xn2.reserveTelNo     '施設問い合わせ連絡先
-                            dgv.Item(25, tempCounter).Value = xn2.link    '商品リンク
-                            dgv.Item(26, tempCounter).Value = xn3.reserveUrl    '商品リンク
-                            dgv.Item(27, tempCounter).Value = xn3.pointRate    'ポイント倍率
-                            dgv.Item(28, tempCounter).Value = xn2.hotelImgUrl   '画像URL
-                            dgv.Item(29, tempCounter).Value = xn2.latitude    '緯度
-                            dgv.Item(30, tempCounter).Value = xn2.longitude    '経度
+                            dgv.Item(15, tempCounter).Value = roomItem.rakutenCharge
+                            dgv.Item(16, tempCounter).Value = "〒" & hotelItem.postalCode & " " & hotelItem.address1 & hotelItem.address2   '住所
+                            dgv.Item(17, tempCounter).Value = hotelItem.telNo  'TEL
+                            dgv.Item(18, tempCounter).Value = hotelItem.faxNo  'FAX
+                            dgv.Item(19, tempCounter).Value = hotelItem.access  'アクセス
+                            dgv.Item(20, tempCounter).Value = hotelItem.checkinTime  'チェックイン時間
+                            dgv.Item(21, tempCounter).Value = hotelItem.checkoutTime  'チェックアウト時間
+                            dgv.Item(22, tempCounter).Value = hotelItem.parkingInfo  '駐車場
+                            dgv.Item(23, tempCounter).Value = hotelItem.hotelClassCode   '施設分類コード
+                            dgv.Item(24, tempCounter).Value = hotelItem.reserveTelNo     '施設問い合わせ連絡先
+                            dgv.Item(25, tempCounter).Value = hotelItem.link    '商品リンク
+                            dgv.Item(26, tempCounter).Value = roomItem.reserveUrl    '商品リンク
+                            dgv.Item(27, tempCounter).Value = roomItem.pointRate    'ポイント倍率
+                            dgv.Item(28, tempCounter).Value = hotelItem.hotelImgUrl   '画像URL
+                            dgv.Item(29, tempCounter).Value = hotelItem.latitude    '緯度
+                            dgv.Item(30, tempCounter).Value = hotelItem.longitude    '経度
                             ' A 1-based row number: the first row, index 0, shows 1.
                             dgv.Item(31, tempCounter).Value = tempCounter + 1
                         End If
