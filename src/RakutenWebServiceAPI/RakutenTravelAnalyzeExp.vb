@@ -203,8 +203,8 @@ Public Class RakutenTravelAnalyzeExp
             Dim netImageRet As Byte
             Dim netImage As System.Drawing.Image = Nothing
             Dim netImageSml As System.Drawing.Image = Nothing
-            Dim MaxWidth As Integer = 80
-            Dim MaxHeight As Integer = 74
+            Dim MaxHeight As Integer = 80
+            Dim MaxWidth As Integer = 74
             '商品備考
             Dim iBiko As String = ""
 
@@ -224,7 +224,7 @@ Public Class RakutenTravelAnalyzeExp
                         '画像があれば取り込み処理を行う
                         If hotelItem.hotelImgUrl <> "" Then
                             '画像取得オブジェクトより、縮小済オブジェクトの取得
-                            netImageRet = GetImgDataFromURL.GetWebImage(hotelItem.hotelImgUrl, MaxWidth, MaxHeight, netImage)
+                            netImageRet = GetImgDataFromURL.GetWebImage(hotelItem.hotelImgUrl, MaxHeight, MaxWidth, netImage)
                             Select Case netImageRet
                                 Case 0          '該当なし
                                     ' The thumbnail is 74 wide by 84 high, which matches the 84-pixel
@@ -232,7 +232,7 @@ Public Class RakutenTravelAnalyzeExp
                                     netImageSml = netImage.GetThumbnailImage(74, 84, Nothing, Nothing)
                                     ' Only the thumbnail is shown, so the downloaded image is released.
                                     netImage.Dispose()
-                                    If MaxWidth = 1 Then
+                                    If MaxHeight = 1 Then
                                         dgv.Rows(tempCounter).Height = 84
                                     Else
                                         dgv.Rows(tempCounter).Height = 84
