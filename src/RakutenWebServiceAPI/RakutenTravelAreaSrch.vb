@@ -95,8 +95,8 @@ Public Class RakutenTravelAreaSrch
                         If xn2.Name = "smallClass" Then
                             '　ノード smallClassから市区町村のコード群を取り出す、これを出力していく
                             Using CitySw As New StreamWriter(RakuTravelAreaDir & rkareaItem.prefCode, True)
-                                Dim Nodes_major As Xml.XmlNodeList = xn2.ChildNodes()
-                                For Each xn4 As Xml.XmlNode In Nodes_major
+                                Dim Nodes_small As Xml.XmlNodeList = xn2.ChildNodes()
+                                For Each xn4 As Xml.XmlNode In Nodes_small
                                     If xn4.Name = "smallClassCode" Then
                                         '中分類=小分類の場合、ファイル名が重複することになるため、
                                         '○○Smallという形式のファイル名に変更する
