@@ -68,7 +68,7 @@ Public Class RakutenGenreIDSrch
             '新規更新
             If rakuGenreDataGet(rakutenGenreSrchURL, RakuGenreDir & "MainGenre", "0", 1) = True Then
                 Using sr As StreamReader = New StreamReader(RakuGenreDir & "MainGenre") '読み込み用
-                    Dim profNo As Integer = 0
+                    Dim lineNo As Integer = 0
 
                     Dim RakutenGenreDataResultBase As String = RakuGenreReqUrl & _
                                                                "developerId=" & _
@@ -83,7 +83,7 @@ Public Class RakutenGenreIDSrch
                     ' root from being requested again as if it were a top genre.
                     Do While sr.Peek() <> -1
 
-                        If profNo = 0 Then
+                        If lineNo = 0 Then
                             sr.ReadLine() '先頭行は無視
                         Else
                             Dim Genre() As String = New String(1) {}
@@ -113,7 +113,7 @@ Public Class RakutenGenreIDSrch
                             End If
 
                         End If
-                        profNo = 1
+                        lineNo = 1
                     Loop
                 End Using
 
@@ -159,13 +159,13 @@ Public Class RakutenGenreIDSrch
             End If
 
             Using gc As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
-                Dim profNo As Integer = 0
+                Dim lineNo As Integer = 0
 
                 Do While gc.Peek() <> -1
 
                     ' The header line holds this file's own genre ID. Reading it as a child would
                     ' request that genre again and open a writer on the file being read here.
-                    If profNo = 0 Then
+                    If lineNo = 0 Then
                         gc.ReadLine() '先頭行は無視
                     Else
                         Dim Genre() As String = New String(1) {}
@@ -191,11 +191,11 @@ Public Class RakutenGenreIDSrch
                         If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
                         Using gs As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
-                            Dim profNo2 As Integer = 0
+                            Dim lineNo2 As Integer = 0
 
                             Do While gs.Peek() <> -1
 
-                                If profNo2 = 0 Then
+                                If lineNo2 = 0 Then
                                     gs.ReadLine() '先頭行は無視
                                 Else
                                     Dim Genre2() As String = New String(1) {}
@@ -215,11 +215,11 @@ Public Class RakutenGenreIDSrch
                                     If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
                                     Using gt As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
-                                        Dim profNo3 As Integer = 0
+                                        Dim lineNo3 As Integer = 0
 
                                         Do While gt.Peek() <> -1
 
-                                            If profNo3 = 0 Then
+                                            If lineNo3 = 0 Then
                                                 gt.ReadLine() '先頭行は無視
                                             Else
                                                 Dim Genre3() As String = New String(1) {}
@@ -238,11 +238,11 @@ Public Class RakutenGenreIDSrch
                                                 If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
                                                 Using gu As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
-                                                    Dim profNo4 As Integer = 0
+                                                    Dim lineNo4 As Integer = 0
 
                                                     Do While gu.Peek() <> -1
 
-                                                        If profNo4 = 0 Then
+                                                        If lineNo4 = 0 Then
                                                             gu.ReadLine() '先頭行は無視
                                                         Else
                                                             Dim Genre4() As String = New String(1) {}
@@ -261,11 +261,11 @@ Public Class RakutenGenreIDSrch
                                                             If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
                                                             Using gv As StreamReader = New StreamReader(RakuGenreDir & genreID) '読み込み用
-                                                                Dim profNo5 As Integer = 0
+                                                                Dim lineNo5 As Integer = 0
 
                                                                 Do While gv.Peek() <> -1
 
-                                                                    If profNo5 = 0 Then
+                                                                    If lineNo5 = 0 Then
                                                                         gv.ReadLine() '先頭行は無視
                                                                     Else
                                                                         Dim Genre5() As String = New String(1) {}
@@ -281,27 +281,27 @@ Public Class RakutenGenreIDSrch
 
                                                                         Form1.timer(1)
                                                                     End If
-                                                                    profNo5 = 1
+                                                                    lineNo5 = 1
                                                                 Loop
                                                             End Using
 
                                                         End If
-                                                        profNo4 = 1
+                                                        lineNo4 = 1
                                                     Loop
                                                 End Using
 
                                             End If
-                                            profNo3 = 1
+                                            lineNo3 = 1
                                         Loop
                                     End Using
 
                                 End If
-                                profNo2 = 1
+                                lineNo2 = 1
                             Loop
                         End Using
 
                     End If
-                    profNo = 1
+                    lineNo = 1
                 Loop
             End Using
 
@@ -470,7 +470,7 @@ Public Class RakutenGenreIDSrch
             '新規更新
             If rakuBooksGenreDataGet(rakutenGenreSrchURL, rakutenExpDir & "MainGenre", "0", 1) = True Then
                 Using sr As StreamReader = New StreamReader(rakutenExpDir & "MainGenre") '読み込み用
-                    Dim profNo As Integer = 0
+                    Dim lineNo As Integer = 0
 
                     Dim RakutenGenreDataResultBase As String = RakutenBooksBaseQuery & _
                                                                "developerId=" & _
@@ -483,7 +483,7 @@ Public Class RakutenGenreIDSrch
                     ' Skips the synthetic "0" header so it is not requested as a genre ID.
                     Do While sr.Peek() <> -1
 
-                        If profNo = 0 Then
+                        If lineNo = 0 Then
                             sr.ReadLine() '先頭行は無視
                         Else
                             Dim Genre() As String = New String(1) {}
@@ -511,7 +511,7 @@ Public Class RakutenGenreIDSrch
                             End If
 
                         End If
-                        profNo = 1
+                        lineNo = 1
                     Loop
                 End Using
 
@@ -552,13 +552,13 @@ Public Class RakutenGenreIDSrch
             End If
 
             Using gc As StreamReader = New StreamReader(expDir & genreID) '読み込み用
-                Dim profNo As Integer = 0
+                Dim lineNo As Integer = 0
 
                 Do While gc.Peek() <> -1
 
                     ' The header line holds this file's own ID. Reading it would request that
                     ' genre again and open a writer on this open file.
-                    If profNo = 0 Then
+                    If lineNo = 0 Then
                         gc.ReadLine() '先頭行は無視
                     Else
                         Dim Genre() As String = New String(1) {}
@@ -580,11 +580,11 @@ Public Class RakutenGenreIDSrch
                         If Not File.Exists(expDir & genreID) Then Continue Do
 
                         Using gs As StreamReader = New StreamReader(expDir & genreID) '読み込み用
-                            Dim profNo2 As Integer = 0
+                            Dim lineNo2 As Integer = 0
 
                             Do While gs.Peek() <> -1
 
-                                If profNo2 = 0 Then
+                                If lineNo2 = 0 Then
                                     gs.ReadLine() '先頭行は無視
                                 Else
                                     Dim Genre2() As String = New String(1) {}
@@ -603,11 +603,11 @@ Public Class RakutenGenreIDSrch
                                     If Not File.Exists(expDir & genreID) Then Continue Do
 
                                     Using gt As StreamReader = New StreamReader(expDir & genreID) '読み込み用
-                                        Dim profNo3 As Integer = 0
+                                        Dim lineNo3 As Integer = 0
 
                                         Do While gt.Peek() <> -1
 
-                                            If profNo3 = 0 Then
+                                            If lineNo3 = 0 Then
                                                 gt.ReadLine() '先頭行は無視
                                             Else
                                                 Dim Genre3() As String = New String(1) {}
@@ -626,11 +626,11 @@ Public Class RakutenGenreIDSrch
                                                 If Not File.Exists(expDir & genreID) Then Continue Do
 
                                                 Using gu As StreamReader = New StreamReader(expDir & genreID) '読み込み用
-                                                    Dim profNo4 As Integer = 0
+                                                    Dim lineNo4 As Integer = 0
 
                                                     Do While gu.Peek() <> -1
 
-                                                        If profNo4 = 0 Then
+                                                        If lineNo4 = 0 Then
                                                             gu.ReadLine() '先頭行は無視
                                                         Else
                                                             Dim Genre4() As String = New String(1) {}
@@ -649,11 +649,11 @@ Public Class RakutenGenreIDSrch
                                                             If Not File.Exists(expDir & genreID) Then Continue Do
 
                                                             Using gv As StreamReader = New StreamReader(expDir & genreID) '読み込み用
-                                                                Dim profNo5 As Integer = 0
+                                                                Dim lineNo5 As Integer = 0
 
                                                                 Do While gv.Peek() <> -1
 
-                                                                    If profNo5 = 0 Then
+                                                                    If lineNo5 = 0 Then
                                                                         gv.ReadLine() '先頭行は無視
                                                                     Else
                                                                         Dim Genre5() As String = New String(1) {}
@@ -669,27 +669,27 @@ Public Class RakutenGenreIDSrch
 
                                                                         Form1.timer(1)
                                                                     End If
-                                                                    profNo5 = 1
+                                                                    lineNo5 = 1
                                                                 Loop
                                                             End Using
 
                                                         End If
-                                                        profNo4 = 1
+                                                        lineNo4 = 1
                                                     Loop
                                                 End Using
 
                                             End If
-                                            profNo3 = 1
+                                            lineNo3 = 1
                                         Loop
                                     End Using
 
                                 End If
-                                profNo2 = 1
+                                lineNo2 = 1
                             Loop
                         End Using
 
                     End If
-                    profNo = 1
+                    lineNo = 1
                 Loop
             End Using
 
