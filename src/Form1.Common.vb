@@ -96,7 +96,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' ルートファイル(MainGenre、_prefecture)の各行(コード TAB 名前)をルートノードにする。
-    ''' 子ノードは選択時に rakuGameGenreTvOpen が読む。ファイルがないときは更新ボタンを表示する。
+    ''' 子ノードは選択時に GenreTreeNodeOpen が読む。ファイルがないときは更新ボタンを表示する。
     ''' </summary>
     Private Sub GenreTreeRootLoad(ByVal tv As TreeView, ByVal rootFile As String, ByVal btnRefresh As Button)
         Dim hasMain As Boolean = IO.File.Exists(rootFile)

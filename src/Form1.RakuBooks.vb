@@ -21,15 +21,15 @@ Partial Public Class Form1
 
 #Region " 楽天ブックス・CD・DVD/BDノードをTVに表示 "
     Private Sub tvRakuBooksGenreNode_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuBooksGenreNode.BeforeSelect
-        rakuGameGenreTvOpen(e.Node, RakuGenreDir + "Books\")
+        GenreTreeNodeOpen(e.Node, RakuGenreDir + "Books\")
     End Sub
 
     Private Sub tvRakuCDGenreNode_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuCDGenreNode.BeforeSelect
-        rakuGameGenreTvOpen(e.Node, RakuGenreDir + "CD\")
+        GenreTreeNodeOpen(e.Node, RakuGenreDir + "CD\")
     End Sub
 
     Private Sub tvRakuDVDBDGenreNode_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuDVDBDGenreNode.BeforeSelect
-        rakuGameGenreTvOpen(e.Node, RakuGenreDir + "DVD_BD\")
+        GenreTreeNodeOpen(e.Node, RakuGenreDir + "DVD_BD\")
     End Sub
 #End Region
 

@@ -98,12 +98,12 @@ Partial Public Class Form1
         ' backslash.
         Dim genreDirPath As String = RakuGenreDir + "Game\"
         ' Loading children in BeforeSelect fills a node before it becomes selected.
-        rakuGameGenreTvOpen(e.Node, genreDirPath)
+        GenreTreeNodeOpen(e.Node, genreDirPath)
     End Sub
 #End Region
 
 #Region " ノードをTVに表示 "
-    Private Sub rakuGameGenreTvOpen(ByVal curTViewNode As TreeNode, ByVal genreDirPath As String)
+    Private Sub GenreTreeNodeOpen(ByVal curTViewNode As TreeNode, ByVal genreDirPath As String)
         Try
             Dim nodeInfo As String
             Dim nodeArrayInfo() As String

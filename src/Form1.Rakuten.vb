@@ -39,7 +39,7 @@ Partial Public Class Form1
     ''' Loads a node's children from the file named after its genre id, as the game tree does.
     ''' </summary>
     Private Sub tvRakuGenreNode_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuGenreNode.BeforeSelect, tvRRankGenreNode.BeforeSelect
-        rakuGameGenreTvOpen(e.Node, RakuGenreDir)
+        GenreTreeNodeOpen(e.Node, RakuGenreDir)
     End Sub
 
     Private Sub btnRakuGenreRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRakuGenreRefresh.Click

@@ -24,7 +24,7 @@ Partial Public Class Form1
 #Region " 楽天トラベル地域ノードをTVに表示 "
     Private Sub tvRakuTravelArea_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuTravelArea.BeforeSelect
         ' 中分類・小分類の子は、コード名のファイルから読む(ジャンルツリーと同じ形式)
-        rakuGameGenreTvOpen(e.Node, RakuTravelAreaDir)
+        GenreTreeNodeOpen(e.Node, RakuTravelAreaDir)
     End Sub
 
     Private Sub btnCityCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCityCode.Click
