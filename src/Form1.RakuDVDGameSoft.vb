@@ -20,8 +20,8 @@ Partial Public Class Form1
     Private Function RakuDVDBDSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Dim flg As Boolean = False
         Try
-            Dim titleNum As Integer = 0
-            Dim shoNum As Integer = 99
+            Dim availaNum As Integer = 0
+            Dim sizeNum As Integer = 99
             Dim disID As String = RakutenDevID
             '検索ワード取得
             Dim WSearchTitle As String = Me.cboxRDVDTitle.Text
@@ -65,7 +65,7 @@ Partial Public Class Form1
             ' Throws when no genre node is selected. The catch then shows the error and the
             ' function returns False. Tag(0) holds the genre code given to the query.
             Dim genreCodeText As String = Me.tvRakuDVDBDGenreNode.SelectedNode.Tag(0).ToString
-            titleNum = Me.cboxRDVDStock.SelectedIndex
+            availaNum = Me.cboxRDVDStock.SelectedIndex
             Dim srchSort As String = Me.cboxRDVDSort.SelectedItem
             Dim booksSrch As String = "BooksDVDSearch"
 
@@ -77,9 +77,9 @@ Partial Public Class Form1
                                                WSearchArtist, "", _
                                                WSearchLabel, "", _
                                                "", "", WSearchJANCode, _
-                                               shoNum, genreCodeText, _
+                                               sizeNum, genreCodeText, _
                                                strHits, pNum, _
-                                               titleNum, srchSort, _
+                                               availaNum, srchSort, _
                                                booksSrch, rakuReqXml) = False Then Exit Try
             ' Reached only when the helper succeeded. Any exception leaves the result False.
             flg = True
@@ -263,8 +263,8 @@ Partial Public Class Form1
     Private Function RakuGameSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Dim flg As Boolean = False
         Try
-            Dim titleNum As Integer = 0
-            Dim shoNum As Integer = 99
+            Dim availaNum As Integer = 0
+            Dim sizeNum As Integer = 99
             Dim disID As String = RakutenDevID
             '検索ワード取得
             Dim WSearchTitle As String = Me.cboxRGameTitle.Text
@@ -305,7 +305,7 @@ Partial Public Class Form1
             If sntFlg = False Then Me.cboxRGameMakerCode.Items.Add(WSearchMakerCode)
             ' Throws with no selected genre node, which makes the function return False.
             Dim genreCodeText As String = Me.tvRakuGameGenreNode.SelectedNode.Tag(0).ToString
-            titleNum = Me.cboxRGameStock.SelectedIndex
+            availaNum = Me.cboxRGameStock.SelectedIndex
             Dim srchSort As String = Me.cboxRGameSort.SelectedItem
             Dim booksSrch As String = "BooksGameSearch"
 
@@ -313,9 +313,9 @@ Partial Public Class Form1
                                                WSearchTitle, "", _
                                                "", "", WSearchLabel, WSearchHard, _
                                                "", WSearchMakerCode, _
-                                               "", shoNum, genreCodeText, _
+                                               "", sizeNum, genreCodeText, _
                                                strHits, pNum, _
-                                               titleNum, srchSort, _
+                                               availaNum, srchSort, _
                                                booksSrch, rakuReqXml) = False Then Exit Try
             flg = True
         Catch ex As Exception
