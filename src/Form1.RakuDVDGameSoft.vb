@@ -25,43 +25,43 @@ Partial Public Class Form1
             Dim disID As String = RakutenDevID
             '検索ワード取得
             Dim WSearchTitle As String = Me.cboxRDVDTitle.Text
-            Dim sntFlg As Boolean = False
+            Dim inHistoryFlg As Boolean = False
             ' Each entered term is added to its combo box history only if no existing item matches
             ' exactly. The comparison is case-sensitive, so an empty entry is also stored once.
             For Each tlt As Object In cboxRDVDTitle.Items
                 If tlt.ToString = WSearchTitle Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then cboxRDVDTitle.Items.Add(WSearchTitle)
+            If inHistoryFlg = False Then cboxRDVDTitle.Items.Add(WSearchTitle)
             Dim WSearchArtist As String = Me.cboxRDVDArtist.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each art As Object In Me.cboxRDVDArtist.Items
                 If art.ToString = WSearchArtist Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRDVDArtist.Items.Add(WSearchArtist)
+            If inHistoryFlg = False Then Me.cboxRDVDArtist.Items.Add(WSearchArtist)
             Dim WSearchLabel As String = Me.cboxRDVDLabel.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each lbl As Object In Me.cboxRDVDLabel.Items
                 If lbl.ToString = WSearchLabel Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRDVDLabel.Items.Add(WSearchLabel)
+            If inHistoryFlg = False Then Me.cboxRDVDLabel.Items.Add(WSearchLabel)
             Dim WSearchJANCode As String = Me.cboxRDVDJANCode.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each jnc As Object In Me.cboxRDVDJANCode.Items
                 If jnc.ToString = WSearchJANCode Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRDVDJANCode.Items.Add(WSearchJANCode)
+            If inHistoryFlg = False Then Me.cboxRDVDJANCode.Items.Add(WSearchJANCode)
             ' Throws when no genre node is selected. The catch then shows the error and the
             ' function returns False. Tag(0) holds the genre code given to the query.
             Dim genreCodeText As String = Me.tvRakuDVDBDGenreNode.SelectedNode.Tag(0).ToString
@@ -268,41 +268,41 @@ Partial Public Class Form1
             Dim disID As String = RakutenDevID
             '検索ワード取得
             Dim WSearchTitle As String = Me.cboxRGameTitle.Text
-            Dim sntFlg As Boolean = False
+            Dim inHistoryFlg As Boolean = False
             For Each tlt As Object In cboxRGameTitle.Items
                 If tlt.ToString = WSearchTitle Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then cboxRGameTitle.Items.Add(WSearchTitle)
+            If inHistoryFlg = False Then cboxRGameTitle.Items.Add(WSearchTitle)
             Dim WSearchHard As String = Me.cboxRGameHard.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each hard As Object In Me.cboxRGameHard.Items
                 If hard.ToString = WSearchHard Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRGameHard.Items.Add(WSearchHard)
+            If inHistoryFlg = False Then Me.cboxRGameHard.Items.Add(WSearchHard)
             Dim WSearchLabel As String = Me.cboxRGameLabel.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each lbl As Object In Me.cboxRGameLabel.Items
                 If lbl.ToString = WSearchLabel Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRGameLabel.Items.Add(WSearchLabel)
+            If inHistoryFlg = False Then Me.cboxRGameLabel.Items.Add(WSearchLabel)
             Dim WSearchMakerCode As String = Me.cboxRGameMakerCode.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each mkc As Object In Me.cboxRGameMakerCode.Items
                 If mkc.ToString = WSearchMakerCode Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRGameMakerCode.Items.Add(WSearchMakerCode)
+            If inHistoryFlg = False Then Me.cboxRGameMakerCode.Items.Add(WSearchMakerCode)
             ' Throws with no selected genre node, which makes the function return False.
             Dim genreCodeText As String = Me.tvRakuGameGenreNode.SelectedNode.Tag(0).ToString
             availaNum = Me.cboxRGameStock.SelectedIndex
