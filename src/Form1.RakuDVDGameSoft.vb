@@ -22,7 +22,6 @@ Partial Public Class Form1
         Try
             Dim availaNum As Integer = 0
             Dim sizeNum As Integer = 99
-            Dim disID As String = RakutenDevID
             '検索ワード取得
             Dim WSearchTitle As String = Me.cboxRDVDTitle.Text
             Dim inHistoryFlg As Boolean = False
@@ -72,7 +71,7 @@ Partial Public Class Form1
             ' Arguments are positional and must match the helper's parameter order. DVD searches
             ' fill the artist and JAN slots. Game searches fill the hardware and maker slots
             ' instead. rakuReqXml is filled only through the helper.
-            If RakutenBooksSrchQueryHelper.RakuBooksSrchUrlMake(rAffiliID, disID, _
+            If RakutenBooksSrchQueryHelper.RakuBooksSrchUrlMake(rAffiliID, RakutenDevID, _
                                                WSearchTitle, "", _
                                                WSearchArtist, "", _
                                                WSearchLabel, "", _
@@ -265,7 +264,6 @@ Partial Public Class Form1
         Try
             Dim availaNum As Integer = 0
             Dim sizeNum As Integer = 99
-            Dim disID As String = RakutenDevID
             '検索ワード取得
             Dim WSearchTitle As String = Me.cboxRGameTitle.Text
             Dim inHistoryFlg As Boolean = False
@@ -309,7 +307,7 @@ Partial Public Class Form1
             Dim srchSort As String = Me.cboxRGameSort.SelectedItem
             Dim booksSrch As String = "BooksGameSearch"
 
-            If RakutenBooksSrchQueryHelper.RakuBooksSrchUrlMake(rAffiliID, disID, _
+            If RakutenBooksSrchQueryHelper.RakuBooksSrchUrlMake(rAffiliID, RakutenDevID, _
                                                WSearchTitle, "", _
                                                "", "", WSearchLabel, WSearchHard, _
                                                "", WSearchMakerCode, _
