@@ -140,7 +140,7 @@ Partial Public Class Form1
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer
         Dim rprURL As String = ""
-        Dim lpstrFirstID As Integer = 0
+        Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
@@ -153,15 +153,15 @@ Partial Public Class Form1
                 If RakuBooksKindReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                 RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuBooksPnavCnt)
             Else
-                If pNum >= 2 Then lpstrFirstID = (lpCnt * pNum) - lpCnt
+                If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
                 ' 繰り返し取得と処理をlpCnt回繰り返し
                 For i As Integer = 1 To lpCnt
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuBooksKindSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
+                    If RakuBooksKindSrchURLGet(20, pageOffset + i, rprURL) = False Then Exit Sub
                     If RakuBooksKindReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
                         strPageNo = pNum

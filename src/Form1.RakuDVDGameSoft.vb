@@ -185,7 +185,7 @@ Partial Public Class Form1
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer, strHits As Integer
         Dim rprURL As String = ""
-        Dim lpstrFirstID As Integer = 0
+        Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
@@ -206,17 +206,17 @@ Partial Public Class Form1
                 ' Shifts the 20-item page index so each displayed page covers lpCnt service pages.
                 ' Example: lpCnt=3 and pNum=2 give 3*2-3=3, so pages 4, 5 and 6 are fetched. For
                 ' pNum=1 the offset stays 0 and pages 1 to 3 are fetched.
-                If pNum >= 2 Then lpstrFirstID = (lpCnt * pNum) - lpCnt
+                If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
                 ' 繰り返し取得と処理をlpCnt回繰り返し
                 For i As Integer = 1 To lpCnt
                     ' Each pass reports its partial result through the navigation display. The
                     ' single-pass branch passes False instead.
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuGameSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
+                    If RakuGameSrchURLGet(20, pageOffset + i, rprURL) = False Then Exit Sub
                     If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then
                         '20件ずつ検索を繰り返した最後に、アクティブLastPage確認/更新
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
@@ -407,7 +407,7 @@ Partial Public Class Form1
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer, strHits As Integer
         Dim rprURL As String = ""
-        Dim lpstrFirstID As Integer = 0
+        Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
@@ -423,15 +423,15 @@ Partial Public Class Form1
                 RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuSoftPnavCnt)
             Else
                 ' Offset example: lpCnt=5 and pNum=3 give 5*3-5=10, so pages 11 to 15 are fetched.
-                If pNum >= 2 Then lpstrFirstID = (lpCnt * pNum) - lpCnt
+                If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
                 ' 繰り返し取得と処理をlpCnt回繰り返し
                 For i As Integer = 1 To lpCnt
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuSoftSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
+                    If RakuSoftSrchURLGet(20, pageOffset + i, rprURL) = False Then Exit Sub
                     If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then
                         '20件ずつ検索を繰り返した最後に、アクティブLastPage確認/更新
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
