@@ -121,7 +121,6 @@ Partial Public Class Form1
                         Dim nodesObj() As Object
                         Dim trNode As TreeNode
                         While sr.Peek <> -1
-                            ReDim nodeArrayInfo(1)
                             ' Each line needs at least two tab-separated fields, code then display
                             ' text. A shorter line throws and ends loading. Children added before
                             ' it stay, and the flag stays 1.
@@ -134,7 +133,6 @@ Partial Public Class Form1
                                 '見つからない場合はジャンルがないので展開しない。（最後のジャンル）
                                 'ノード表示情報（ジャンル情報・サーチフラグ）
                                 'サーチフラグ 0=見る 1=見ている最中 2=見終った
-                                trNode = New TreeNode
                                 trNode = curTViewNode.Nodes.Add(disGenreText)
                                 ' New children start with flag 0 so that they load their own file
                                 ' when first selected.
@@ -353,7 +351,6 @@ Partial Public Class Form1
                         Dim nodesObj() As Object
                         Dim trNode As TreeNode
                         While sr.Peek <> -1
-                            ReDim nodeArrayInfo(1)
                             nodeArrayInfo = Split(sr.ReadLine, vbTab)
                             nodeInfo = nodeArrayInfo(0)
                             Dim disGenreText As String = nodeArrayInfo(1)
@@ -362,7 +359,6 @@ Partial Public Class Form1
                                 '見つからない場合はジャンルがないので展開しない。（最後のジャンル）
                                 'ノード表示情報（ジャンル情報・サーチフラグ）
                                 'サーチフラグ 0=見る 1=見ている最中 2=見終った
-                                trNode = New TreeNode
                                 trNode = curTViewNode.Nodes.Add(disGenreText)
                                 trNode.Tag = nodesObj
                             End If
