@@ -120,7 +120,7 @@ Partial Public Class Form1
     ''' 表示して False を返す。
     ''' </summary>
     Private Function AmaSrchURLGet(ByVal itemPage As Integer, ByRef amaReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim keyword As String = KeepInHistory(cboxAmazonKw)
             Dim nodeTag() As Object = tvAmazonGenreNode.SelectedNode.Tag
@@ -143,12 +143,12 @@ Partial Public Class Form1
                                    "ItemAttributes,Images,Offers,Reviews", nodeTag(0), nodeTag(1), _
                                    cboxAmaSortID.Items(cboxAmaSort.SelectedIndex), itemPage)
             If amaReqXml Is Nothing Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[Amazon ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 

@@ -246,7 +246,7 @@ Partial Public Class Form1
     ''' "BooksSoftwareSearch" search type; the OS goes in the os slot.
     ''' </summary>
     Private Function RakuSoftSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRSoftTitle)
             Dim WSearchOS As String = KeepInHistory(cboxRSoftOS)
@@ -262,12 +262,12 @@ Partial Public Class Form1
                                                strHits, pNum, _
                                                Me.cboxRSoftStock.SelectedIndex, Me.cboxRSoftSort.SelectedItem, _
                                                "BooksSoftwareSearch", rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenSoft ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 
@@ -277,7 +277,7 @@ Partial Public Class Form1
     ''' search type; the size combo's index is the size code.
     ''' </summary>
     Private Function RakuBooksSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRBooksTitle)
             Dim WSearchAuthor As String = KeepInHistory(cboxRBooksAuthor)
@@ -292,12 +292,12 @@ Partial Public Class Form1
                                                strHits, pNum, _
                                                Me.cboxRBooksStock.SelectedIndex, Me.cboxRBooksSort.SelectedItem, _
                                                "BooksBookSearch", rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenBooks ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 
@@ -307,7 +307,7 @@ Partial Public Class Form1
     ''' type.
     ''' </summary>
     Private Function RakuCDSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRCDTitle)
             Dim WSearchArtist As String = KeepInHistory(cboxRCDArtist)
@@ -323,12 +323,12 @@ Partial Public Class Form1
                                                strHits, pNum, _
                                                Me.cboxRCDStock.SelectedIndex, Me.cboxRCDSort.SelectedItem, _
                                                "BooksCDSearch", rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenCD ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 

@@ -18,7 +18,7 @@ Partial Public Class Form1
 
 #Region " 楽天DVD/BD検索 "
     Private Function RakuDVDBDSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim availaNum As Integer = 0
             Dim sizeNum As Integer = 99
@@ -81,12 +81,12 @@ Partial Public Class Form1
                                                availaNum, srchSort, _
                                                booksSrch, rakuReqXml) = False Then Exit Try
             ' Reached only when the helper succeeded. Any exception leaves the result False.
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenDVDBD ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 
 #End Region
@@ -258,7 +258,7 @@ Partial Public Class Form1
     ''' search type.
     ''' </summary>
     Private Function RakuGameSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim availaNum As Integer = 0
             Dim sizeNum As Integer = 99
@@ -313,12 +313,12 @@ Partial Public Class Form1
                                                strHits, pNum, _
                                                availaNum, srchSort, _
                                                booksSrch, rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenDVDBD ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 
 #End Region

@@ -161,7 +161,7 @@ Partial Public Class Form1
     ''' lists. Without a selected genre node it shows the error and returns False.
     ''' </summary>
     Private Function RakuItemSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchKw As String = KeepInHistory(cboxRakuKw)
             Dim WSearchNgKw As String = KeepInHistory(cboxRakuNgKw)
@@ -176,12 +176,12 @@ Partial Public Class Form1
                                                      srchField, genreCodeText, _
                                                      cboxRakuSort.SelectedItem, pNum, _
                                                      rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[Rakuten ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 
