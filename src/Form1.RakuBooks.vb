@@ -139,18 +139,18 @@ Partial Public Class Form1
     Private Sub RakutenBooksSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer, ByVal strHits As Integer)
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer
-        Dim rprURL As String = ""
+        Dim reqUrl As String = ""
         Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
-                If RakuBooksKindSrchURLGet(strHits, pNum, rprURL) = False Then
+                If RakuBooksKindSrchURLGet(strHits, pNum, reqUrl) = False Then
                     '要素がなし（0件hit）ならメッセージClose
                     My.Forms.Msg.lblSearching.Text = ""
                     My.Forms.Msg.Close()
                     Exit Sub
                 End If
-                If RakuBooksKindReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                If RakuBooksKindReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                 RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuBooksPnavCnt)
             Else
                 If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
@@ -158,8 +158,8 @@ Partial Public Class Form1
                 For i As Integer = 1 To lpCnt
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuBooksKindSrchURLGet(20, pageOffset + i, rprURL) = False Then Exit Sub
-                    If RakuBooksKindReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakuBooksKindSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
+                    If RakuBooksKindReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
                     Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then
@@ -195,15 +195,15 @@ Partial Public Class Form1
         Return RakuDVDBDSrchURLGet(strHits, pNum, rakuReqXml)
     End Function
 
-    Private Function RakuBooksKindReadXmlDoc(ByVal rprURL As String, ByRef cnt As Integer, ByRef pageNo As Integer, ByRef firstCnt As Integer, _
+    Private Function RakuBooksKindReadXmlDoc(ByVal reqUrl As String, ByRef cnt As Integer, ByRef pageNo As Integer, ByRef firstCnt As Integer, _
                                              ByRef lastCnt As Integer, ByRef hitsCnt As Integer, ByRef pageCount As Integer) As Boolean
         Select Case RakuBooksCurrentCategory
             Case "Books"
-                Return RakutenWebServiceAPI.RakutenBooksAnalyzeExp.RakuBooksReadXmlDoc(rprURL, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
+                Return RakutenWebServiceAPI.RakutenBooksAnalyzeExp.RakuBooksReadXmlDoc(reqUrl, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
             Case "CD"
-                Return RakutenWebServiceAPI.RakutenCDAnalyzeExp.RakuCDReadXmlDoc(rprURL, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
+                Return RakutenWebServiceAPI.RakutenCDAnalyzeExp.RakuCDReadXmlDoc(reqUrl, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
         End Select
-        Return RakutenWebServiceAPI.RakutenDVDBDAnalyzeExp.RakuDVDBDReadXmlDoc(rprURL, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
+        Return RakutenWebServiceAPI.RakutenDVDBDAnalyzeExp.RakuDVDBDReadXmlDoc(reqUrl, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
     End Function
 #End Region
 

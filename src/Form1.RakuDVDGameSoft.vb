@@ -182,7 +182,7 @@ Partial Public Class Form1
     Private Sub RakutenGameSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer)
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer, strHits As Integer
-        Dim rprURL As String = ""
+        Dim reqUrl As String = ""
         Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
@@ -190,7 +190,7 @@ Partial Public Class Form1
                 ' With one pass, the selected count text is converted to Integer and used as the
                 ' hit count. A failed request closes the searching message. Later failures exit
                 ' without closing it.
-                If RakuGameSrchURLGet(Me.cboxRGameCnt.SelectedItem, pNum, rprURL) = False Then
+                If RakuGameSrchURLGet(Me.cboxRGameCnt.SelectedItem, pNum, reqUrl) = False Then
                     '要素がなし（0件hit）ならメッセージClose
                     My.Forms.Msg.lblSearching.Text = ""
                     My.Forms.Msg.Close()
@@ -198,7 +198,7 @@ Partial Public Class Form1
                 End If
                 ' If parsing fails, the method returns here and the page labels and page list keep
                 ' their previous values.
-                If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                 RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuGamePnavCnt)
             Else
                 ' Shifts the 20-item page index so each displayed page covers lpCnt service pages.
@@ -211,8 +211,8 @@ Partial Public Class Form1
                     ' single-pass branch passes False instead.
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuGameSrchURLGet(20, pageOffset + i, rprURL) = False Then Exit Sub
-                    If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakuGameSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
+                    If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
                     Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then
@@ -402,20 +402,20 @@ Partial Public Class Form1
     Private Sub RakutenSoftSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer)
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer, strHits As Integer
-        Dim rprURL As String = ""
+        Dim reqUrl As String = ""
         Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
                 ' On one pass, the selected count is converted to Integer and used as the hit
                 ' count.
-                If RakuSoftSrchURLGet(Me.cboxRSoftCnt.SelectedItem, pNum, rprURL) = False Then
+                If RakuSoftSrchURLGet(Me.cboxRSoftCnt.SelectedItem, pNum, reqUrl) = False Then
                     '要素がなし（0件hit）ならメッセージClose
                     My.Forms.Msg.lblSearching.Text = ""
                     My.Forms.Msg.Close()
                     Exit Sub
                 End If
-                If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                 RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuSoftPnavCnt)
             Else
                 ' Offset example: lpCnt=5 and pNum=3 give 5*3-5=10, so pages 11 to 15 are fetched.
@@ -424,8 +424,8 @@ Partial Public Class Form1
                 For i As Integer = 1 To lpCnt
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuSoftSrchURLGet(20, pageOffset + i, rprURL) = False Then Exit Sub
-                    If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakuSoftSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
+                    If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
                     Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then

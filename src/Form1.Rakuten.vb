@@ -123,12 +123,12 @@ Partial Public Class Form1
     Private Sub RakutenSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer, ByVal strHits As Integer)
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer, strPageHits As Integer
-        Dim rprURL As String = ""
+        Dim reqUrl As String = ""
         Try
             Dim offset As Integer = lpCnt * (pNum - 1)
             For i As Integer = 1 To lpCnt
-                If RakuItemSrchURLGet(strHits, offset + i, rprURL) = False Then Exit Sub
-                If RakutenWebServiceAPI.RakutenItemAnalyzeExp.RakuItemReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strPageHits, strPageCount) = False Then
+                If RakuItemSrchURLGet(strHits, offset + i, reqUrl) = False Then Exit Sub
+                If RakutenWebServiceAPI.RakutenItemAnalyzeExp.RakuItemReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strPageHits, strPageCount) = False Then
                     ' Items read before a failure are not shown.
                     RakutenWebServiceAPI.RakutenItemAnalyzeExp.arrRakuItem.Clear()
                     Exit Sub

@@ -38,7 +38,7 @@ Partial Public Class Form1
 
 #Region " 楽天トラベル検索 "
     Private Sub btnRTravelGet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRTravelGet.Click
-        Dim rprURL As String = ""
+        Dim reqUrl As String = ""
         My.Forms.Msg.Show()
         My.Forms.Msg.Refresh()
         dgvRTravel.Rows.Clear()
@@ -56,8 +56,8 @@ Partial Public Class Form1
                                                      cboxRTravelInfantNum.Text, cboxRTravelRoomNum.Text, cboxRTravelMaxCharge.Text, _
                                                      cboxRTravelMinChg.Text, areaCodes(0), areaCodes(1), areaCodes(2), cboxRTravelRadius.Text, _
                                                      chkRTInternet.Checked, chkRTSmoke.Checked, chkRTSpa.Checked, chkRTOnsen.Checked, _
-                                                     chkMorning.Checked, chkDinner.Checked, rprURL) = True AndAlso _
-           RakutenWebServiceAPI.RakutenTravelAnalyzeExp.RakuTravelReadXmlDoc(rprURL, New XmlDocument) = True Then
+                                                     chkMorning.Checked, chkDinner.Checked, reqUrl) = True AndAlso _
+           RakutenWebServiceAPI.RakutenTravelAnalyzeExp.RakuTravelReadXmlDoc(reqUrl, New XmlDocument) = True Then
             RakutenWebServiceAPI.RakutenTravelAnalyzeExp.RakuTravelExpFDGV(dgvRTravel)
         End If
         My.Forms.Msg.Close()
