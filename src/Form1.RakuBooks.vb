@@ -21,15 +21,15 @@ Partial Public Class Form1
 
 #Region " 楽天ブックス・CD・DVD/BDノードをTVに表示 "
     Private Sub tvRakuBooksGenreNode_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuBooksGenreNode.BeforeSelect
-        rakuGameGenreTvOpen(e.Node, RakuGenreDir + "Books\")
+        GenreTreeNodeOpen(e.Node, RakuGenreDir + "Books\")
     End Sub
 
     Private Sub tvRakuCDGenreNode_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuCDGenreNode.BeforeSelect
-        rakuGameGenreTvOpen(e.Node, RakuGenreDir + "CD\")
+        GenreTreeNodeOpen(e.Node, RakuGenreDir + "CD\")
     End Sub
 
     Private Sub tvRakuDVDBDGenreNode_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuDVDBDGenreNode.BeforeSelect
-        rakuGameGenreTvOpen(e.Node, RakuGenreDir + "DVD_BD\")
+        GenreTreeNodeOpen(e.Node, RakuGenreDir + "DVD_BD\")
     End Sub
 #End Region
 
@@ -139,29 +139,29 @@ Partial Public Class Form1
     Private Sub RakutenBooksSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer, ByVal strHits As Integer)
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer
-        Dim rprURL As String = ""
-        Dim lpstrFirstID As Integer = 0
+        Dim reqUrl As String = ""
+        Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
-                If RakuBooksKindSrchURLGet(strHits, pNum, rprURL) = False Then
+                If RakuBooksKindSrchURLGet(strHits, pNum, reqUrl) = False Then
                     '要素がなし（0件hit）ならメッセージClose
                     My.Forms.Msg.lblSearching.Text = ""
                     My.Forms.Msg.Close()
                     Exit Sub
                 End If
-                If RakuBooksKindReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                If RakuBooksKindReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                 RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuBooksPnavCnt)
             Else
-                If pNum >= 2 Then lpstrFirstID = (lpCnt * pNum) - lpCnt
+                If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
                 ' 繰り返し取得と処理をlpCnt回繰り返し
                 For i As Integer = 1 To lpCnt
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuBooksKindSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
-                    If RakuBooksKindReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakuBooksKindSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
+                    If RakuBooksKindReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
                         strPageNo = pNum
@@ -195,15 +195,15 @@ Partial Public Class Form1
         Return RakuDVDBDSrchURLGet(strHits, pNum, rakuReqXml)
     End Function
 
-    Private Function RakuBooksKindReadXmlDoc(ByVal rprURL As String, ByRef cnt As Integer, ByRef pageNo As Integer, ByRef firstCnt As Integer, _
+    Private Function RakuBooksKindReadXmlDoc(ByVal reqUrl As String, ByRef cnt As Integer, ByRef pageNo As Integer, ByRef firstCnt As Integer, _
                                              ByRef lastCnt As Integer, ByRef hitsCnt As Integer, ByRef pageCount As Integer) As Boolean
         Select Case RakuBooksCurrentCategory
             Case "Books"
-                Return RakutenWebServiceAPI.RakutenBooksAnalyzeExp.RakuBooksReadXmlDoc(rprURL, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
+                Return RakutenWebServiceAPI.RakutenBooksAnalyzeExp.RakuBooksReadXmlDoc(reqUrl, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
             Case "CD"
-                Return RakutenWebServiceAPI.RakutenCDAnalyzeExp.RakuCDReadXmlDoc(rprURL, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
+                Return RakutenWebServiceAPI.RakutenCDAnalyzeExp.RakuCDReadXmlDoc(reqUrl, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
         End Select
-        Return RakutenWebServiceAPI.RakutenDVDBDAnalyzeExp.RakuDVDBDReadXmlDoc(rprURL, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
+        Return RakutenWebServiceAPI.RakutenDVDBDAnalyzeExp.RakuDVDBDReadXmlDoc(reqUrl, cnt, pageNo, firstCnt, lastCnt, hitsCnt, pageCount)
     End Function
 #End Region
 
@@ -246,7 +246,7 @@ Partial Public Class Form1
     ''' "BooksSoftwareSearch" search type; the OS goes in the os slot.
     ''' </summary>
     Private Function RakuSoftSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRSoftTitle)
             Dim WSearchOS As String = KeepInHistory(cboxRSoftOS)
@@ -262,12 +262,12 @@ Partial Public Class Form1
                                                strHits, pNum, _
                                                Me.cboxRSoftStock.SelectedIndex, Me.cboxRSoftSort.SelectedItem, _
                                                "BooksSoftwareSearch", rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenSoft ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 
@@ -277,7 +277,7 @@ Partial Public Class Form1
     ''' search type; the size combo's index is the size code.
     ''' </summary>
     Private Function RakuBooksSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRBooksTitle)
             Dim WSearchAuthor As String = KeepInHistory(cboxRBooksAuthor)
@@ -292,12 +292,12 @@ Partial Public Class Form1
                                                strHits, pNum, _
                                                Me.cboxRBooksStock.SelectedIndex, Me.cboxRBooksSort.SelectedItem, _
                                                "BooksBookSearch", rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenBooks ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 
@@ -307,7 +307,7 @@ Partial Public Class Form1
     ''' type.
     ''' </summary>
     Private Function RakuCDSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRCDTitle)
             Dim WSearchArtist As String = KeepInHistory(cboxRCDArtist)
@@ -323,12 +323,12 @@ Partial Public Class Form1
                                                strHits, pNum, _
                                                Me.cboxRCDStock.SelectedIndex, Me.cboxRCDSort.SelectedItem, _
                                                "BooksCDSearch", rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenCD ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 

@@ -18,76 +18,75 @@ Partial Public Class Form1
 
 #Region " 楽天DVD/BD検索 "
     Private Function RakuDVDBDSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
-            Dim titleNum As Integer = 0
-            Dim shoNum As Integer = 99
-            Dim disID As String = RakutenDevID
+            Dim availaNum As Integer = 0
+            Dim sizeNum As Integer = 99
             '検索ワード取得
             Dim WSearchTitle As String = Me.cboxRDVDTitle.Text
-            Dim sntFlg As Boolean = False
+            Dim inHistoryFlg As Boolean = False
             ' Each entered term is added to its combo box history only if no existing item matches
             ' exactly. The comparison is case-sensitive, so an empty entry is also stored once.
             For Each tlt As Object In cboxRDVDTitle.Items
                 If tlt.ToString = WSearchTitle Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then cboxRDVDTitle.Items.Add(WSearchTitle)
+            If inHistoryFlg = False Then cboxRDVDTitle.Items.Add(WSearchTitle)
             Dim WSearchArtist As String = Me.cboxRDVDArtist.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each art As Object In Me.cboxRDVDArtist.Items
                 If art.ToString = WSearchArtist Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRDVDArtist.Items.Add(WSearchArtist)
+            If inHistoryFlg = False Then Me.cboxRDVDArtist.Items.Add(WSearchArtist)
             Dim WSearchLabel As String = Me.cboxRDVDLabel.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each lbl As Object In Me.cboxRDVDLabel.Items
                 If lbl.ToString = WSearchLabel Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRDVDLabel.Items.Add(WSearchLabel)
+            If inHistoryFlg = False Then Me.cboxRDVDLabel.Items.Add(WSearchLabel)
             Dim WSearchJANCode As String = Me.cboxRDVDJANCode.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each jnc As Object In Me.cboxRDVDJANCode.Items
                 If jnc.ToString = WSearchJANCode Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRDVDJANCode.Items.Add(WSearchJANCode)
+            If inHistoryFlg = False Then Me.cboxRDVDJANCode.Items.Add(WSearchJANCode)
             ' Throws when no genre node is selected. The catch then shows the error and the
             ' function returns False. Tag(0) holds the genre code given to the query.
             Dim genreCodeText As String = Me.tvRakuDVDBDGenreNode.SelectedNode.Tag(0).ToString
-            titleNum = Me.cboxRDVDStock.SelectedIndex
+            availaNum = Me.cboxRDVDStock.SelectedIndex
             Dim srchSort As String = Me.cboxRDVDSort.SelectedItem
             Dim booksSrch As String = "BooksDVDSearch"
 
             ' Arguments are positional and must match the helper's parameter order. DVD searches
             ' fill the artist and JAN slots. Game searches fill the hardware and maker slots
             ' instead. rakuReqXml is filled only through the helper.
-            If RakutenBooksSrchQueryHelper.RakuBooksSrchUrlMake(rAffiliID, disID, _
+            If RakutenBooksSrchQueryHelper.RakuBooksSrchUrlMake(rAffiliID, RakutenDevID, _
                                                WSearchTitle, "", _
                                                WSearchArtist, "", _
                                                WSearchLabel, "", _
                                                "", "", WSearchJANCode, _
-                                               shoNum, genreCodeText, _
+                                               sizeNum, genreCodeText, _
                                                strHits, pNum, _
-                                               titleNum, srchSort, _
+                                               availaNum, srchSort, _
                                                booksSrch, rakuReqXml) = False Then Exit Try
             ' Reached only when the helper succeeded. Any exception leaves the result False.
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenDVDBD ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 
 #End Region
@@ -98,12 +97,12 @@ Partial Public Class Form1
         ' backslash.
         Dim genreDirPath As String = RakuGenreDir + "Game\"
         ' Loading children in BeforeSelect fills a node before it becomes selected.
-        rakuGameGenreTvOpen(e.Node, genreDirPath)
+        GenreTreeNodeOpen(e.Node, genreDirPath)
     End Sub
 #End Region
 
 #Region " ノードをTVに表示 "
-    Private Sub rakuGameGenreTvOpen(ByVal curTViewNode As TreeNode, ByVal genreDirPath As String)
+    Private Sub GenreTreeNodeOpen(ByVal curTViewNode As TreeNode, ByVal genreDirPath As String)
         Try
             Dim nodeInfo As String
             Dim nodeArrayInfo() As String
@@ -122,7 +121,6 @@ Partial Public Class Form1
                         Dim nodesObj() As Object
                         Dim trNode As TreeNode
                         While sr.Peek <> -1
-                            ReDim nodeArrayInfo(1)
                             ' Each line needs at least two tab-separated fields, code then display
                             ' text. A shorter line throws and ends loading. Children added before
                             ' it stay, and the flag stays 1.
@@ -135,7 +133,6 @@ Partial Public Class Form1
                                 '見つからない場合はジャンルがないので展開しない。（最後のジャンル）
                                 'ノード表示情報（ジャンル情報・サーチフラグ）
                                 'サーチフラグ 0=見る 1=見ている最中 2=見終った
-                                trNode = New TreeNode
                                 trNode = curTViewNode.Nodes.Add(disGenreText)
                                 ' New children start with flag 0 so that they load their own file
                                 ' when first selected.
@@ -185,15 +182,15 @@ Partial Public Class Form1
     Private Sub RakutenGameSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer)
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer, strHits As Integer
-        Dim rprURL As String = ""
-        Dim lpstrFirstID As Integer = 0
+        Dim reqUrl As String = ""
+        Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
                 ' With one pass, the selected count text is converted to Integer and used as the
                 ' hit count. A failed request closes the searching message. Later failures exit
                 ' without closing it.
-                If RakuGameSrchURLGet(Me.cboxRGameCnt.SelectedItem, pNum, rprURL) = False Then
+                If RakuGameSrchURLGet(Me.cboxRGameCnt.SelectedItem, pNum, reqUrl) = False Then
                     '要素がなし（0件hit）ならメッセージClose
                     My.Forms.Msg.lblSearching.Text = ""
                     My.Forms.Msg.Close()
@@ -201,23 +198,23 @@ Partial Public Class Form1
                 End If
                 ' If parsing fails, the method returns here and the page labels and page list keep
                 ' their previous values.
-                If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                 RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuGamePnavCnt)
             Else
                 ' Shifts the 20-item page index so each displayed page covers lpCnt service pages.
                 ' Example: lpCnt=3 and pNum=2 give 3*2-3=3, so pages 4, 5 and 6 are fetched. For
                 ' pNum=1 the offset stays 0 and pages 1 to 3 are fetched.
-                If pNum >= 2 Then lpstrFirstID = (lpCnt * pNum) - lpCnt
+                If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
                 ' 繰り返し取得と処理をlpCnt回繰り返し
                 For i As Integer = 1 To lpCnt
                     ' Each pass reports its partial result through the navigation display. The
                     ' single-pass branch passes False instead.
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuGameSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
-                    If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakuGameSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
+                    If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then
                         '20件ずつ検索を繰り返した最後に、アクティブLastPage確認/更新
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
@@ -261,68 +258,67 @@ Partial Public Class Form1
     ''' search type.
     ''' </summary>
     Private Function RakuGameSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
-            Dim titleNum As Integer = 0
-            Dim shoNum As Integer = 99
-            Dim disID As String = RakutenDevID
+            Dim availaNum As Integer = 0
+            Dim sizeNum As Integer = 99
             '検索ワード取得
             Dim WSearchTitle As String = Me.cboxRGameTitle.Text
-            Dim sntFlg As Boolean = False
+            Dim inHistoryFlg As Boolean = False
             For Each tlt As Object In cboxRGameTitle.Items
                 If tlt.ToString = WSearchTitle Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then cboxRGameTitle.Items.Add(WSearchTitle)
+            If inHistoryFlg = False Then cboxRGameTitle.Items.Add(WSearchTitle)
             Dim WSearchHard As String = Me.cboxRGameHard.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each hard As Object In Me.cboxRGameHard.Items
                 If hard.ToString = WSearchHard Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRGameHard.Items.Add(WSearchHard)
+            If inHistoryFlg = False Then Me.cboxRGameHard.Items.Add(WSearchHard)
             Dim WSearchLabel As String = Me.cboxRGameLabel.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each lbl As Object In Me.cboxRGameLabel.Items
                 If lbl.ToString = WSearchLabel Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRGameLabel.Items.Add(WSearchLabel)
+            If inHistoryFlg = False Then Me.cboxRGameLabel.Items.Add(WSearchLabel)
             Dim WSearchMakerCode As String = Me.cboxRGameMakerCode.Text
-            sntFlg = False
+            inHistoryFlg = False
             For Each mkc As Object In Me.cboxRGameMakerCode.Items
                 If mkc.ToString = WSearchMakerCode Then
-                    sntFlg = True
+                    inHistoryFlg = True
                     Exit For
                 End If
             Next
-            If sntFlg = False Then Me.cboxRGameMakerCode.Items.Add(WSearchMakerCode)
+            If inHistoryFlg = False Then Me.cboxRGameMakerCode.Items.Add(WSearchMakerCode)
             ' Throws with no selected genre node, which makes the function return False.
             Dim genreCodeText As String = Me.tvRakuGameGenreNode.SelectedNode.Tag(0).ToString
-            titleNum = Me.cboxRGameStock.SelectedIndex
+            availaNum = Me.cboxRGameStock.SelectedIndex
             Dim srchSort As String = Me.cboxRGameSort.SelectedItem
             Dim booksSrch As String = "BooksGameSearch"
 
-            If RakutenBooksSrchQueryHelper.RakuBooksSrchUrlMake(rAffiliID, disID, _
+            If RakutenBooksSrchQueryHelper.RakuBooksSrchUrlMake(rAffiliID, RakutenDevID, _
                                                WSearchTitle, "", _
                                                "", "", WSearchLabel, WSearchHard, _
                                                "", WSearchMakerCode, _
-                                               "", shoNum, genreCodeText, _
+                                               "", sizeNum, genreCodeText, _
                                                strHits, pNum, _
-                                               titleNum, srchSort, _
+                                               availaNum, srchSort, _
                                                booksSrch, rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenDVDBD ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 
 #End Region
@@ -355,7 +351,6 @@ Partial Public Class Form1
                         Dim nodesObj() As Object
                         Dim trNode As TreeNode
                         While sr.Peek <> -1
-                            ReDim nodeArrayInfo(1)
                             nodeArrayInfo = Split(sr.ReadLine, vbTab)
                             nodeInfo = nodeArrayInfo(0)
                             Dim disGenreText As String = nodeArrayInfo(1)
@@ -364,7 +359,6 @@ Partial Public Class Form1
                                 '見つからない場合はジャンルがないので展開しない。（最後のジャンル）
                                 'ノード表示情報（ジャンル情報・サーチフラグ）
                                 'サーチフラグ 0=見る 1=見ている最中 2=見終った
-                                trNode = New TreeNode
                                 trNode = curTViewNode.Nodes.Add(disGenreText)
                                 trNode.Tag = nodesObj
                             End If
@@ -408,32 +402,32 @@ Partial Public Class Form1
     Private Sub RakutenSoftSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer)
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer, strHits As Integer
-        Dim rprURL As String = ""
-        Dim lpstrFirstID As Integer = 0
+        Dim reqUrl As String = ""
+        Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
                 ' On one pass, the selected count is converted to Integer and used as the hit
                 ' count.
-                If RakuSoftSrchURLGet(Me.cboxRSoftCnt.SelectedItem, pNum, rprURL) = False Then
+                If RakuSoftSrchURLGet(Me.cboxRSoftCnt.SelectedItem, pNum, reqUrl) = False Then
                     '要素がなし（0件hit）ならメッセージClose
                     My.Forms.Msg.lblSearching.Text = ""
                     My.Forms.Msg.Close()
                     Exit Sub
                 End If
-                If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                 RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuSoftPnavCnt)
             Else
                 ' Offset example: lpCnt=5 and pNum=3 give 5*3-5=10, so pages 11 to 15 are fetched.
-                If pNum >= 2 Then lpstrFirstID = (lpCnt * pNum) - lpCnt
+                If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
                 ' 繰り返し取得と処理をlpCnt回繰り返し
                 For i As Integer = 1 To lpCnt
                     nextFlg = True
                     '20件ずつ検索・取得
-                    If RakuSoftSrchURLGet(20, lpstrFirstID + i, rprURL) = False Then Exit Sub
-                    If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakuSoftSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
+                    If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse lpstrFirstID + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
                     If lastFlg Then
                         '20件ずつ検索を繰り返した最後に、アクティブLastPage確認/更新
                         strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))

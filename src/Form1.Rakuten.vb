@@ -39,7 +39,7 @@ Partial Public Class Form1
     ''' Loads a node's children from the file named after its genre id, as the game tree does.
     ''' </summary>
     Private Sub tvRakuGenreNode_BeforeSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewCancelEventArgs) Handles tvRakuGenreNode.BeforeSelect, tvRRankGenreNode.BeforeSelect
-        rakuGameGenreTvOpen(e.Node, RakuGenreDir)
+        GenreTreeNodeOpen(e.Node, RakuGenreDir)
     End Sub
 
     Private Sub btnRakuGenreRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRakuGenreRefresh.Click
@@ -123,12 +123,12 @@ Partial Public Class Form1
     Private Sub RakutenSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer, ByVal strHits As Integer)
         Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
         strEndNo As Integer, strPageCount As Integer, strPageHits As Integer
-        Dim rprURL As String = ""
+        Dim reqUrl As String = ""
         Try
             Dim offset As Integer = lpCnt * (pNum - 1)
             For i As Integer = 1 To lpCnt
-                If RakuItemSrchURLGet(strHits, offset + i, rprURL) = False Then Exit Sub
-                If RakutenWebServiceAPI.RakutenItemAnalyzeExp.RakuItemReadXmlDoc(rprURL, strHitCnt, strPageNo, strFirstID, strEndNo, strPageHits, strPageCount) = False Then
+                If RakuItemSrchURLGet(strHits, offset + i, reqUrl) = False Then Exit Sub
+                If RakutenWebServiceAPI.RakutenItemAnalyzeExp.RakuItemReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strPageHits, strPageCount) = False Then
                     ' Items read before a failure are not shown.
                     RakutenWebServiceAPI.RakutenItemAnalyzeExp.arrRakuItem.Clear()
                     Exit Sub
@@ -161,7 +161,7 @@ Partial Public Class Form1
     ''' lists. Without a selected genre node it shows the error and returns False.
     ''' </summary>
     Private Function RakuItemSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
-        Dim flg As Boolean = False
+        Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchKw As String = KeepInHistory(cboxRakuKw)
             Dim WSearchNgKw As String = KeepInHistory(cboxRakuNgKw)
@@ -176,12 +176,12 @@ Partial Public Class Form1
                                                      srchField, genreCodeText, _
                                                      cboxRakuSort.SelectedItem, pNum, _
                                                      rakuReqXml) = False Then Exit Try
-            flg = True
+            urlMadeFlg = True
         Catch ex As Exception
             MessageBox.Show(ex.Message, "検索条件取得エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[Rakuten ItemGet exError] : " + ex.Message)
         End Try
-        Return flg
+        Return urlMadeFlg
     End Function
 #End Region
 
