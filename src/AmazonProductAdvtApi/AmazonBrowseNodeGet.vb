@@ -28,9 +28,7 @@ Namespace AmazonProductAdvtApi
                 ' lookup.
                 params("BrowseNodeId") = browseNodeID
 
-                Dim requestUrl As String = helper.Sign(params)
-
-                Return requestUrl
+                Return helper.Sign(params)
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Amazon署名認証メインエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -42,9 +42,7 @@ Namespace AmazonProductAdvtApi
                 If Not ItemPage = 0 Then params("ItemPage") = ItemPage
                 If Not ResGroup = "" Then params("ResponseGroup") = ResGroup
 
-                Dim requestUrl As String = helper.Sign(params)
-
-                Return requestUrl
+                Return helper.Sign(params)
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Amazon署名認証メインエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
