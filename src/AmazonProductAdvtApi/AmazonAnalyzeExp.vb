@@ -622,8 +622,8 @@ Namespace AmazonProductAdvtApi
             Dim retBool As Boolean = False
             Dim rowNum As Integer
             Dim img As Image = Nothing
-            Dim tWidth As Integer = 80
-            Dim tHeight As Integer = 74
+            Dim tHeight As Integer = 80
+            Dim tWidth As Integer = 74
             Dim strCurIndex As String = "(0)"
             Dim strCurKey As String = ""
 
@@ -652,16 +652,16 @@ Namespace AmazonProductAdvtApi
                     End If
 
                     ' A thumbnail that is missing or fails to load leaves the cell empty.
-                    If GetImgDataFromURL.GetWebImage(aItem.sImage, tWidth, tHeight, img) <> 0 Then img = Nothing
-                    ' Either branch leaves the row 80 pixels tall, since tWidth is 80.
+                    If GetImgDataFromURL.GetWebImage(aItem.sImage, tHeight, tWidth, img) <> 0 Then img = Nothing
+                    ' Either branch leaves the row 80 pixels tall, since tHeight is 80.
                     If dgv.Rows(rowNum).Height < 80 Then
                         dgv.Rows(rowNum).Height = 80
                     Else
-                        dgv.Rows(rowNum).Height = tWidth
+                        dgv.Rows(rowNum).Height = tHeight
                     End If
                     ' The thumbnail column is widened to 74 pixels but never narrowed.
                     If dgv.Columns(1).Width < 74 Then
-                        dgv.Columns(1).Width = tHeight
+                        dgv.Columns(1).Width = tWidth
                     End If
 
                     dgv(1, rowNum).Value = img
