@@ -114,10 +114,10 @@ Namespace AmazonProductAdvtApi
 
                 For Each item As XmlNode In items
                     Dim itm_data As New amaItem
-                    ' reviewFlg is cleared when TotalNew is zero and offerFlg when TotalUsed is
+                    ' newFlg is cleared when TotalNew is zero and usedFlg when TotalUsed is
                     ' zero. Both start at 1, so a missing count counts as available.
-                    Dim reviewFlg As Integer = 1
-                    Dim offerFlg As Integer = 1
+                    Dim newFlg As Integer = 1
+                    Dim usedFlg As Integer = 1
 
                     For Each node As XmlNode In item
 
@@ -257,25 +257,25 @@ Namespace AmazonProductAdvtApi
                                     ' comparison. Non-numeric text raises an exception that ends
                                     ' the whole parse through the Catch below.
                                     If offerSummaryNode.InnerText = 0 Then
-                                        reviewFlg = 0
+                                        newFlg = 0
                                     End If
                                 End If
                                 If offerSummaryNode.Name = "TotalUsed" Then
                                     If offerSummaryNode.InnerText = 0 Then
-                                        offerFlg = 0
+                                        usedFlg = 0
                                     End If
                                 End If
 
                                 ' The stock mark is recomputed after every OfferSummary child. Its
                                 ' final value therefore reflects both counts regardless of whether
                                 ' TotalNew or TotalUsed comes first.
-                                If reviewFlg = 0 And offerFlg = 0 Then
+                                If newFlg = 0 And usedFlg = 0 Then
                                     itm_data.Stock = "×"
-                                ElseIf reviewFlg = 1 And offerFlg = 0 Then
+                                ElseIf newFlg = 1 And usedFlg = 0 Then
                                     itm_data.Stock = "○(新)"
-                                ElseIf reviewFlg = 0 And offerFlg = 1 Then
+                                ElseIf newFlg = 0 And usedFlg = 1 Then
                                     itm_data.Stock = "○(中)"
-                                ElseIf reviewFlg = 1 And offerFlg = 1 Then
+                                ElseIf newFlg = 1 And usedFlg = 1 Then
                                     itm_data.Stock = "○"
                                 End If
 
@@ -588,7 +588,7 @@ Namespace AmazonProductAdvtApi
                     ' has only the other. With "中古", an item with new offers but no used ones is
                     ' skipped. With "新品", the reverse is skipped. Items with neither kind, or with
                     ' no OfferSummary at all (both flags still 1), are always kept.
-                    If Not ((Form1.cboxAmaCond.Text = "中古" And reviewFlg = 1 And offerFlg = 0) Or (Form1.cboxAmaCond.Text = "新品" And reviewFlg = 0 And offerFlg = 1)) Then
+                    If Not ((Form1.cboxAmaCond.Text = "中古" And newFlg = 1 And usedFlg = 0) Or (Form1.cboxAmaCond.Text = "新品" And newFlg = 0 And usedFlg = 1)) Then
                         arrAmaItem.Add(itm_data)
                     End If
 
