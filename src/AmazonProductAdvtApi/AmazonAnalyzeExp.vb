@@ -299,10 +299,10 @@ Namespace AmazonProductAdvtApi
                                     Dim tfb As String = ""
                                     Dim cnd As String = ""
                                     Dim scnd As String = ""
-                                    Dim amaP As String = ""
+                                    Dim offerQty As String = ""
                                     Dim cmt As String = ""
                                     Dim availability As String = ""
-                                    Dim amaP2 As String = ""
+                                    Dim offerPrice As String = ""
                                     Dim Stock As String = ""
 
                                     For Each oChNode As XmlNode In offerNode.ChildNodes
@@ -414,11 +414,11 @@ Namespace AmazonProductAdvtApi
                                                     ' price. AmazonPrice receives it before HTML
                                                     ' encoding, and if several offers match, the last
                                                     ' one wins.
-                                                    amaP2 = olNode.LastChild.InnerText
+                                                    offerPrice = olNode.LastChild.InnerText
                                                     If amaFlg = True Then
-                                                        itm_data.AmazonPrice = amaP2
+                                                        itm_data.AmazonPrice = offerPrice
                                                     End If
-                                                    amaP2 = WebUtility.HtmlEncode(amaP2)
+                                                    offerPrice = WebUtility.HtmlEncode(offerPrice)
                                                 End If
 
                                                 If olNode.Name = "Availability" Then
@@ -444,13 +444,13 @@ Namespace AmazonProductAdvtApi
                                                 End If
 
                                                 If olNode.Name = "Quantity" Then
-                                                    amaP = olNode.InnerText
+                                                    offerQty = olNode.InnerText
                                                     ' A quantity of -1 is displayed as unlimited. Any
                                                     ' other value is shown as sent.
-                                                    If amaP = "-1" Then
-                                                        amaP = "(数量:<b>制限なし</b>)"
+                                                    If offerQty = "-1" Then
+                                                        offerQty = "(数量:<b>制限なし</b>)"
                                                     Else
-                                                        amaP = "(数量:<b>" & WebUtility.HtmlEncode(olNode.InnerText) & "</b>)"
+                                                        offerQty = "(数量:<b>" & WebUtility.HtmlEncode(olNode.InnerText) & "</b>)"
                                                     End If
                                                 End If
 
@@ -462,7 +462,7 @@ Namespace AmazonProductAdvtApi
 
                                     ' One block is appended per Offer. Every value inserted here
                                     ' is either fixed text or HTML-encoded service text.
-                                    tstr = tstr & "<div style=""padding:8px 5px 18px 3px; border-bottom:1px dotted #666;""><p><ul><li>出品者(ID): " & tm & "</li><li>評価レベル: 平均:<span style=""color:#ff2a00;font-size:13px;font-weight:bold;"">" & tnfb & "</span>/5 (累計評価数:<span style=""color:#ff2a00;font-size:13px;font-weight:bold;"">" & tfb & "</span>件)</li><li>商品価格: <span style=""font-size:18px;font-weight:bold;color:#ff2a00;"">" & amaP2 & "</span></li><li>商品状態: <span style=""font-size:13px;color:#0055ff;font-weight:bold;"">" & cnd & scnd & "</span></li><li>在庫状況: <span style=""font-size:13px;color:#0055ff;font-weight:bold;"">" & Stock & "</span>" & amaP & "</li><li>発送時期: <span style=""font-size:13px;font-weight:bold;"">" & availability & "</span></li><li>コメント: " & cmt & "</li></ul></p></div>"
+                                    tstr = tstr & "<div style=""padding:8px 5px 18px 3px; border-bottom:1px dotted #666;""><p><ul><li>出品者(ID): " & tm & "</li><li>評価レベル: 平均:<span style=""color:#ff2a00;font-size:13px;font-weight:bold;"">" & tnfb & "</span>/5 (累計評価数:<span style=""color:#ff2a00;font-size:13px;font-weight:bold;"">" & tfb & "</span>件)</li><li>商品価格: <span style=""font-size:18px;font-weight:bold;color:#ff2a00;"">" & offerPrice & "</span></li><li>商品状態: <span style=""font-size:13px;color:#0055ff;font-weight:bold;"">" & cnd & scnd & "</span></li><li>在庫状況: <span style=""font-size:13px;color:#0055ff;font-weight:bold;"">" & Stock & "</span>" & offerQty & "</li><li>発送時期: <span style=""font-size:13px;font-weight:bold;"">" & availability & "</span></li><li>コメント: " & cmt & "</li></ul></p></div>"
 
                                 End If
 
