@@ -624,8 +624,6 @@ Namespace AmazonProductAdvtApi
             Dim img As Image = Nothing
             Dim tHeight As Integer = 80
             Dim tWidth As Integer = 74
-            Dim strCurIndex As String = "(0)"
-            Dim strCurKey As String = ""
 
             '検索結果をDataGridViewに展開
             dgv.Columns(6).DefaultCellStyle.Format = "c"
