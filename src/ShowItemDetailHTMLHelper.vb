@@ -14,16 +14,16 @@ Public Class ShowItemDetailHTMLHelper
             End If
 
             '選択行
-            Dim img_urlCol As Integer = dgv.CurrentRow.Index
+            Dim rIndx As Integer = dgv.CurrentRow.Index
 
             If contextFlg = False Then
                 '画像またはタイトルのクリック時のみ表示
                 If dgv.CurrentCell.ColumnIndex = imgCol Or dgv.CurrentCell.ColumnIndex = titleCol Then
-                    showDetailHTML(dgv, wb, imgCol, titleCol, urlCol, img_urlCol)
+                    showDetailHTML(dgv, wb, imgCol, titleCol, urlCol, rIndx)
                 End If
             Else
                 'コンテキストメニューからの表示
-                showDetailHTML(dgv, wb, imgCol, titleCol, urlCol, img_urlCol)
+                showDetailHTML(dgv, wb, imgCol, titleCol, urlCol, rIndx)
             End If
 
         Catch ex As Exception
