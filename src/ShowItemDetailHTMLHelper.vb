@@ -43,7 +43,7 @@ Public Class ShowItemDetailHTMLHelper
             Dim R_price As String, M_price As String, U_price As String, AMA_Price_s As String
             Dim rCartflg As String
             Dim author As String, page As String, runTime As String, singer As String
-            Dim retailer As String
+            Dim pageHtml As String
             Dim hensu As String
             Dim subTitle As String, recNaiyou As String, shuppanSha As String, isbn As String
             Dim mackerName As String, contents As String, tmp As String, authorName As String
@@ -143,9 +143,9 @@ Public Class ShowItemDetailHTMLHelper
                            "</table>"
 
                     'HTML展開
-                    retailer = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
-                    retailer = Replace(retailer, "<!-- ItemDetail -->", BIKO)
-                    wb.DocumentText = retailer
+                    pageHtml = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
+                    pageHtml = Replace(pageHtml, "<!-- ItemDetail -->", BIKO)
+                    wb.DocumentText = pageHtml
 
                 Case "dgvAmazonList", "dgvMyListAmazon"
 
@@ -310,9 +310,9 @@ Public Class ShowItemDetailHTMLHelper
                     End Select
 
                     'HTML展開
-                    retailer = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
-                    retailer = Replace(retailer, "<!-- ItemDetail -->", BIKO)
-                    wb.DocumentText = retailer
+                    pageHtml = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
+                    pageHtml = Replace(pageHtml, "<!-- ItemDetail -->", BIKO)
+                    wb.DocumentText = pageHtml
 
                 Case "dgvRBooks", "dgvMyListRBooks"
 
@@ -503,9 +503,9 @@ Public Class ShowItemDetailHTMLHelper
                            "</table>"
 
                     'HTML展開
-                    retailer = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
-                    retailer = Replace(retailer, "<!-- ItemDetail -->", BIKO)
-                    wb.DocumentText = retailer
+                    pageHtml = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
+                    pageHtml = Replace(pageHtml, "<!-- ItemDetail -->", BIKO)
+                    wb.DocumentText = pageHtml
 
                 Case "dgvRRank"
 
@@ -581,9 +581,9 @@ Public Class ShowItemDetailHTMLHelper
                            "</table>"
 
                     'HTML展開
-                    retailer = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
-                    retailer = Replace(retailer, "<!-- ItemDetail -->", BIKO)
-                    wb.DocumentText = retailer
+                    pageHtml = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", caption)
+                    pageHtml = Replace(pageHtml, "<!-- ItemDetail -->", BIKO)
+                    wb.DocumentText = pageHtml
 
                 Case "dgvRTravel", "dgvMyListRTravel"
 
@@ -657,9 +657,9 @@ Public Class ShowItemDetailHTMLHelper
                     End Select
 
                     'HTML展開(タイトルは施設名)
-                    retailer = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", dgv.Item(4, rIndx).Value)
-                    retailer = Replace(retailer, "<!-- ItemDetail -->", BIKO)
-                    wb.DocumentText = retailer
+                    pageHtml = Replace(Form1.DETAIL_HTML, "<!-- ItemTitle -->", dgv.Item(4, rIndx).Value)
+                    pageHtml = Replace(pageHtml, "<!-- ItemDetail -->", BIKO)
+                    wb.DocumentText = pageHtml
 
             End Select
 
