@@ -39,15 +39,15 @@ Public Class ShowItemDetailHTMLHelper
             Dim price As String
             Dim caption As String, itemInfo As String, itemImg As String, payKA As String
             Dim size As String, rateCount As String, flg As String
-            Dim reviewAvg As String
+            Dim reviews As String
             Dim R_price As String, M_price As String, U_price As String, AMA_Price_s As String
-            Dim rCartflg As String
-            Dim author As String, page As String, runTime As String, singer As String
+            Dim discount As String
+            Dim author As String, page As String, runTime As String, binding As String
             Dim pageHtml As String
-            Dim hensu As String
+            Dim sellerInfo As String
             Dim subTitle As String, recNaiyou As String, shuppanSha As String, isbn As String
-            Dim mackerName As String, contents As String, tmp As String, authorName As String
-            Dim pub As String, isbnName As String, sellDay As String, myriclyName As String
+            Dim seriesName As String, contents As String, authorInfo As String, authorName As String
+            Dim pub As String, isbnName As String, sellDay As String, discountRate As String
             Dim stock As String, itemTypeName As String, planNaiyou As String
 
             Select Case dgv.Name
@@ -190,9 +190,9 @@ Public Class ShowItemDetailHTMLHelper
                     End If
 
                     '割引率
-                    rCartflg = ""
+                    discount = ""
                     If Not M_price = "" And Not R_price = "" Then
-                        rCartflg = "<tr><td class=""tdHeader"">割引率</td><td><span style=""color:#0055ff;font-size:16px;font-weight:bold;"">" & (100 - System.Math.Round((100 / (Integer.Parse(dgv.Item(6, rIndx).Value) / Integer.Parse(dgv.Item(7, rIndx).Value))), 0, MidpointRounding.AwayFromZero)).ToString & "％</span></td></tr>"
+                        discount = "<tr><td class=""tdHeader"">割引率</td><td><span style=""color:#0055ff;font-size:16px;font-weight:bold;"">" & (100 - System.Math.Round((100 / (Integer.Parse(dgv.Item(6, rIndx).Value) / Integer.Parse(dgv.Item(7, rIndx).Value))), 0, MidpointRounding.AwayFromZero)).ToString & "％</span></td></tr>"
                     End If
 
                     '中古価格
@@ -204,9 +204,9 @@ Public Class ShowItemDetailHTMLHelper
 
                     '販売者別詳細情報
                     If dgv.Item(10, rIndx).Value = "" Or dgv.Item(10, rIndx).Value = Nothing Then
-                        hensu = ""
+                        sellerInfo = ""
                     Else
-                        hensu = "<tr><td class=""tdHeader""><b>販売者別<br />詳細情報</b><br />(ﾏｰｹｯﾄﾌﾟﾚｲｽ)</td><td><div style=""overflow: auto; height:350px;margin-left:-35px;"">" & dgv.Item(10, rIndx).Value & "</div></td></tr>"
+                        sellerInfo = "<tr><td class=""tdHeader""><b>販売者別<br />詳細情報</b><br />(ﾏｰｹｯﾄﾌﾟﾚｲｽ)</td><td><div style=""overflow: auto; height:350px;margin-left:-35px;"">" & dgv.Item(10, rIndx).Value & "</div></td></tr>"
                     End If
 
                     '著作者
@@ -218,11 +218,11 @@ Public Class ShowItemDetailHTMLHelper
                     End If
 
                     'タイプ
-                    singer = ""
+                    binding = ""
                     If dgv.Item(12, rIndx).Value = "" Or dgv.Item(12, rIndx).Value = Nothing Then
-                        singer = ""
+                        binding = ""
                     Else
-                        singer = "<tr><td class=""tdHeader"">タイプ</td><td>" & dgv.Item(12, rIndx).Value & "</td></tr>"
+                        binding = "<tr><td class=""tdHeader"">タイプ</td><td>" & dgv.Item(12, rIndx).Value & "</td></tr>"
                     End If
 
                     'ページ数
@@ -269,16 +269,16 @@ Public Class ShowItemDetailHTMLHelper
 
                     '参考レビュー
                     If dgv.Item(24, rIndx).Value = "" Then
-                        reviewAvg = ""
+                        reviews = ""
                     Else
-                        reviewAvg = "<tr><td class=""tdHeader"">参考レビュー</td><td><div style=""overflow: auto; height:350px;"">" & dgv.Item(24, rIndx).Value & "</div></td></tr>"
+                        reviews = "<tr><td class=""tdHeader"">参考レビュー</td><td><div style=""overflow: auto; height:350px;"">" & dgv.Item(24, rIndx).Value & "</div></td></tr>"
                     End If
 
                     '詳細HTML
                     BIKO = "<table><tr><th colSpan=""2"">" & caption & "</th></tr>" & _
                            "<tr><td class=""tdHeader"">イメージ</td><td>" & itemImg & "</td></tr>" & _
                            author & _
-                           singer & _
+                           binding & _
                            page & _
                            runTime & _
                            "<tr><td class=""tdHeader"">セールスランク</td><td><span style=""color:#ff2a00;font-size:16px;font-weight:bold;"">" & dgv.Item(23, rIndx).Value & " 位</td></tr>" & _
@@ -286,13 +286,13 @@ Public Class ShowItemDetailHTMLHelper
                            M_price & _
                            AMA_Price_s & _
                            R_price & _
-                           rCartflg & _
+                           discount & _
                            U_price & _
-                           hensu & _
+                           sellerInfo & _
                            "<tr><td class=""tdHeader"">発売日</td><td>" & dgv.Item(18, rIndx).Value & "</td></tr>" & _
                            "<tr><td class=""tdHeader"">メーカー</td><td>" & dgv.Item(19, rIndx).Value & "</td></tr>" & _
                            "<tr><td class=""tdHeader"">商品説明</td><td>" & itemInfo & "</td></tr>" & _
-                           reviewAvg & _
+                           reviews & _
                            "<tr><td class=""tdHeader"">ASIN</td><td>" & dgv.Item(15, rIndx).Value & "</td></tr>" & _
                            "</table>"
 
@@ -391,9 +391,9 @@ Public Class ShowItemDetailHTMLHelper
                     End If
 
                     'シリーズ名
-                    mackerName = ""
+                    seriesName = ""
                     If Not dgv.Item(5, rIndx).Value = "" Then
-                        mackerName = "<tr><td class=""tdHeader"">シリーズ名</td><td>" & dgv.Item(5, rIndx).Value & "</td></tr>"
+                        seriesName = "<tr><td class=""tdHeader"">シリーズ名</td><td>" & dgv.Item(5, rIndx).Value & "</td></tr>"
                     End If
 
                     '収録内容
@@ -403,16 +403,16 @@ Public Class ShowItemDetailHTMLHelper
                     End If
 
                     '著者名
-                    tmp = ""
+                    authorInfo = ""
                     If Not dgv.Item(7, rIndx).Value = "" Then
-                        tmp = dgv.Item(7, rIndx).Value
+                        authorInfo = dgv.Item(7, rIndx).Value
                     End If
                     authorName = ""
                     If Not dgv.Item(8, rIndx).Value = "" Then
                         authorName = " (" & dgv.Item(8, rIndx).Value & ")"
                     End If
 
-                    tmp = "<tr><td class=""tdHeader"">" & author & "</td><td>" & tmp & authorName & "</td></tr>"
+                    authorInfo = "<tr><td class=""tdHeader"">" & author & "</td><td>" & authorInfo & authorName & "</td></tr>"
 
                     '出版社
                     pub = ""
@@ -471,7 +471,7 @@ Public Class ShowItemDetailHTMLHelper
                     price = "<tr><td class=""tdHeader"">価格</td><td><span style=""color:#ff2a00;font-size:16px;font-weight:bold;"">￥ " & Format(dgv.Item(16, rIndx).Value, "#,#") & "</span></td></tr>"
 
                     '割引率
-                    myriclyName = "<tr><td class=""tdHeader"">割引率</td><td><span style=""color:#0055ff;font-size:16px;font-weight:bold;"">" & dgv.Item(17, rIndx).Value & "</span></td></tr>"
+                    discountRate = "<tr><td class=""tdHeader"">割引率</td><td><span style=""color:#0055ff;font-size:16px;font-weight:bold;"">" & dgv.Item(17, rIndx).Value & "</span></td></tr>"
 
                     '在庫
                     stock = "<tr><td class=""tdHeader"">在庫</td><td><span style=""color:#0055ff;font-size:13px;font-weight:bold;"">" & dgv.Item(18, rIndx).Value & "</span></td></tr>"
@@ -486,17 +486,17 @@ Public Class ShowItemDetailHTMLHelper
                     BIKO = "<table><tr><th colSpan=""2"">" & caption & "</th></tr>" & _
                            flg & _
                            "<tr><td class=""tdHeader"">イメージ</td><td>" & itemImg & "</td></tr>" & _
-                           tmp & _
+                           authorInfo & _
                            sellDay & _
                            size & _
                            pub & _
                            rateCount & _
                            price & _
-                           myriclyName & _
+                           discountRate & _
                            stock & _
                            ships & _
                            itemTypeName & _
-                           mackerName & _
+                           seriesName & _
                            contents & _
                            itemInfo & _
                            isbnName & _
