@@ -114,10 +114,10 @@ Namespace AmazonProductAdvtApi
 
                 For Each item As XmlNode In items
                     Dim itm_data As New amaItem
-                    ' reviewFlg is cleared when TotalNew is zero and offerFlg when TotalUsed is
+                    ' newFlg is cleared when TotalNew is zero and usedFlg when TotalUsed is
                     ' zero. Both start at 1, so a missing count counts as available.
-                    Dim reviewFlg As Integer = 1
-                    Dim offerFlg As Integer = 1
+                    Dim newFlg As Integer = 1
+                    Dim usedFlg As Integer = 1
 
                     For Each node As XmlNode In item
 
@@ -257,25 +257,25 @@ Namespace AmazonProductAdvtApi
                                     ' comparison. Non-numeric text raises an exception that ends
                                     ' the whole parse through the Catch below.
                                     If offerSummaryNode.InnerText = 0 Then
-                                        reviewFlg = 0
+                                        newFlg = 0
                                     End If
                                 End If
                                 If offerSummaryNode.Name = "TotalUsed" Then
                                     If offerSummaryNode.InnerText = 0 Then
-                                        offerFlg = 0
+                                        usedFlg = 0
                                     End If
                                 End If
 
                                 ' The stock mark is recomputed after every OfferSummary child. Its
                                 ' final value therefore reflects both counts regardless of whether
                                 ' TotalNew or TotalUsed comes first.
-                                If reviewFlg = 0 And offerFlg = 0 Then
+                                If newFlg = 0 And usedFlg = 0 Then
                                     itm_data.Stock = "×"
-                                ElseIf reviewFlg = 1 And offerFlg = 0 Then
+                                ElseIf newFlg = 1 And usedFlg = 0 Then
                                     itm_data.Stock = "○(新)"
-                                ElseIf reviewFlg = 0 And offerFlg = 1 Then
+                                ElseIf newFlg = 0 And usedFlg = 1 Then
                                     itm_data.Stock = "○(中)"
-                                ElseIf reviewFlg = 1 And offerFlg = 1 Then
+                                ElseIf newFlg = 1 And usedFlg = 1 Then
                                     itm_data.Stock = "○"
                                 End If
 
@@ -299,10 +299,10 @@ Namespace AmazonProductAdvtApi
                                     Dim tfb As String = ""
                                     Dim cnd As String = ""
                                     Dim scnd As String = ""
-                                    Dim amaP As String = ""
+                                    Dim offerQty As String = ""
                                     Dim cmt As String = ""
                                     Dim availability As String = ""
-                                    Dim amaP2 As String = ""
+                                    Dim offerPrice As String = ""
                                     Dim Stock As String = ""
 
                                     For Each oChNode As XmlNode In offerNode.ChildNodes
@@ -414,11 +414,11 @@ Namespace AmazonProductAdvtApi
                                                     ' price. AmazonPrice receives it before HTML
                                                     ' encoding, and if several offers match, the last
                                                     ' one wins.
-                                                    amaP2 = olNode.LastChild.InnerText
+                                                    offerPrice = olNode.LastChild.InnerText
                                                     If amaFlg = True Then
-                                                        itm_data.AmazonPrice = amaP2
+                                                        itm_data.AmazonPrice = offerPrice
                                                     End If
-                                                    amaP2 = WebUtility.HtmlEncode(amaP2)
+                                                    offerPrice = WebUtility.HtmlEncode(offerPrice)
                                                 End If
 
                                                 If olNode.Name = "Availability" Then
@@ -444,13 +444,13 @@ Namespace AmazonProductAdvtApi
                                                 End If
 
                                                 If olNode.Name = "Quantity" Then
-                                                    amaP = olNode.InnerText
+                                                    offerQty = olNode.InnerText
                                                     ' A quantity of -1 is displayed as unlimited. Any
                                                     ' other value is shown as sent.
-                                                    If amaP = "-1" Then
-                                                        amaP = "(数量:<b>制限なし</b>)"
+                                                    If offerQty = "-1" Then
+                                                        offerQty = "(数量:<b>制限なし</b>)"
                                                     Else
-                                                        amaP = "(数量:<b>" & WebUtility.HtmlEncode(olNode.InnerText) & "</b>)"
+                                                        offerQty = "(数量:<b>" & WebUtility.HtmlEncode(olNode.InnerText) & "</b>)"
                                                     End If
                                                 End If
 
@@ -462,7 +462,7 @@ Namespace AmazonProductAdvtApi
 
                                     ' One block is appended per Offer. Every value inserted here
                                     ' is either fixed text or HTML-encoded service text.
-                                    tstr = tstr & "<div style=""padding:8px 5px 18px 3px; border-bottom:1px dotted #666;""><p><ul><li>出品者(ID): " & tm & "</li><li>評価レベル: 平均:<span style=""color:#ff2a00;font-size:13px;font-weight:bold;"">" & tnfb & "</span>/5 (累計評価数:<span style=""color:#ff2a00;font-size:13px;font-weight:bold;"">" & tfb & "</span>件)</li><li>商品価格: <span style=""font-size:18px;font-weight:bold;color:#ff2a00;"">" & amaP2 & "</span></li><li>商品状態: <span style=""font-size:13px;color:#0055ff;font-weight:bold;"">" & cnd & scnd & "</span></li><li>在庫状況: <span style=""font-size:13px;color:#0055ff;font-weight:bold;"">" & Stock & "</span>" & amaP & "</li><li>発送時期: <span style=""font-size:13px;font-weight:bold;"">" & availability & "</span></li><li>コメント: " & cmt & "</li></ul></p></div>"
+                                    tstr = tstr & "<div style=""padding:8px 5px 18px 3px; border-bottom:1px dotted #666;""><p><ul><li>出品者(ID): " & tm & "</li><li>評価レベル: 平均:<span style=""color:#ff2a00;font-size:13px;font-weight:bold;"">" & tnfb & "</span>/5 (累計評価数:<span style=""color:#ff2a00;font-size:13px;font-weight:bold;"">" & tfb & "</span>件)</li><li>商品価格: <span style=""font-size:18px;font-weight:bold;color:#ff2a00;"">" & offerPrice & "</span></li><li>商品状態: <span style=""font-size:13px;color:#0055ff;font-weight:bold;"">" & cnd & scnd & "</span></li><li>在庫状況: <span style=""font-size:13px;color:#0055ff;font-weight:bold;"">" & Stock & "</span>" & offerQty & "</li><li>発送時期: <span style=""font-size:13px;font-weight:bold;"">" & availability & "</span></li><li>コメント: " & cmt & "</li></ul></p></div>"
 
                                 End If
 
@@ -588,7 +588,7 @@ Namespace AmazonProductAdvtApi
                     ' has only the other. With "中古", an item with new offers but no used ones is
                     ' skipped. With "新品", the reverse is skipped. Items with neither kind, or with
                     ' no OfferSummary at all (both flags still 1), are always kept.
-                    If Not ((Form1.cboxAmaCond.Text = "中古" And reviewFlg = 1 And offerFlg = 0) Or (Form1.cboxAmaCond.Text = "新品" And reviewFlg = 0 And offerFlg = 1)) Then
+                    If Not ((Form1.cboxAmaCond.Text = "中古" And newFlg = 1 And usedFlg = 0) Or (Form1.cboxAmaCond.Text = "新品" And newFlg = 0 And usedFlg = 1)) Then
                         arrAmaItem.Add(itm_data)
                     End If
 
@@ -622,10 +622,8 @@ Namespace AmazonProductAdvtApi
             Dim retBool As Boolean = False
             Dim rowNum As Integer
             Dim img As Image = Nothing
-            Dim tWidth As Integer = 80
-            Dim tHeight As Integer = 74
-            Dim strCurIndex As String = "(0)"
-            Dim strCurKey As String = ""
+            Dim tHeight As Integer = 80
+            Dim tWidth As Integer = 74
 
             '検索結果をDataGridViewに展開
             dgv.Columns(6).DefaultCellStyle.Format = "c"
@@ -652,16 +650,16 @@ Namespace AmazonProductAdvtApi
                     End If
 
                     ' A thumbnail that is missing or fails to load leaves the cell empty.
-                    If GetImgDataFromURL.GetWebImage(aItem.sImage, tWidth, tHeight, img) <> 0 Then img = Nothing
-                    ' Either branch leaves the row 80 pixels tall, since tWidth is 80.
+                    If GetImgDataFromURL.GetWebImage(aItem.sImage, tHeight, tWidth, img) <> 0 Then img = Nothing
+                    ' Either branch leaves the row 80 pixels tall, since tHeight is 80.
                     If dgv.Rows(rowNum).Height < 80 Then
                         dgv.Rows(rowNum).Height = 80
                     Else
-                        dgv.Rows(rowNum).Height = tWidth
+                        dgv.Rows(rowNum).Height = tHeight
                     End If
                     ' The thumbnail column is widened to 74 pixels but never narrowed.
                     If dgv.Columns(1).Width < 74 Then
-                        dgv.Columns(1).Width = tHeight
+                        dgv.Columns(1).Width = tWidth
                     End If
 
                     dgv(1, rowNum).Value = img
