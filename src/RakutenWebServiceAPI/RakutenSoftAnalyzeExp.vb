@@ -227,8 +227,8 @@ Public Class RakutenSoftAnalyzeExp
             Dim sLimit As String = ""
             Dim CoverImg As Image = Nothing
 
-            Dim w As Integer = 64           'イメージ幅 初期64
-            Dim h As Integer = 74           'イメージ高
+            Dim imgH As Integer = 64        'イメージ高 初期64
+            Dim imgW As Integer = 74        'イメージ幅
             ' "c" shows the Integer price in column 16 as currency in the current culture.
             dgv.Columns.Item(16).DefaultCellStyle.Format = "c"
             For Each Inf_rakuSoftItem As rakuSoftItem In arrRakuSoftItem
@@ -272,18 +272,18 @@ Public Class RakutenSoftAnalyzeExp
                     dgv.Rows.Add()
                 End If
 
-                Select Case GetImgDataFromURL.GetWebImage(Inf_rakuSoftItem.smallImageUrl, w, h, CoverImg)
+                Select Case GetImgDataFromURL.GetWebImage(Inf_rakuSoftItem.smallImageUrl, imgH, imgW, CoverImg)
                     Case 0
-                        ' A width of 1 falls back to a 64-pixel row.
-                        If w = 1 Then
+                        ' A height of 1 falls back to a 64-pixel row.
+                        If imgH = 1 Then
                             dgv.Rows.Item(iBaseTake).Height = 64
                         Else
-                            dgv.Rows.Item(iBaseTake).Height = w
+                            dgv.Rows.Item(iBaseTake).Height = imgH
                         End If
-                        ' The image column only widens, so it ends up as wide as the largest h
+                        ' The image column only widens, so it ends up as wide as the largest imgW
                         ' seen.
-                        If dgv.Columns.Item(1).Width < h Then
-                            dgv.Columns.Item(1).Width = h
+                        If dgv.Columns.Item(1).Width < imgW Then
+                            dgv.Columns.Item(1).Width = imgW
                         End If
                         dgv.Item(1, iBaseTake).Value = CoverImg
                     Case 1
