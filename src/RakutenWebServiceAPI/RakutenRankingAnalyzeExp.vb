@@ -181,8 +181,8 @@ Public Class RakutenRankingAnalyzeExp
             Dim strPostage As String = ""
 
             Dim dgvImage As Image = Nothing
-            Dim dgvImageX As Integer = 84
-            Dim dgvImageY As Integer = 74
+            Dim dgvImageH As Integer = 84
+            Dim dgvImageW As Integer = 74
 
             Dim _startTime As String = ""
             Dim _endTime As String = ""
@@ -215,15 +215,15 @@ Public Class RakutenRankingAnalyzeExp
                 ' The rank is the list position plus one, so row index 0 shows "1位".
                 dgv.Item(0, _rowCounter).Value = (_rowCounter + 1).ToString() & "位" ' 順位
                 If rItem.imageFlag = 1 Then
-                    imageReturn = GetImgDataFromURL.GetWebImage(rItem.sImage, dgvImageX, dgvImageY, dgvImage)
+                    imageReturn = GetImgDataFromURL.GetWebImage(rItem.sImage, dgvImageH, dgvImageW, dgvImage)
                     If imageReturn = 0 Then
-                        If dgvImageX = 1 Then
+                        If dgvImageH = 1 Then
                             dgv.Rows.Item(_rowCounter).Height = 84
                         Else
-                            dgv.Rows.Item(_rowCounter).Height = dgvImageX
+                            dgv.Rows.Item(_rowCounter).Height = dgvImageH
                         End If
-                        If dgv.Columns.Item(1).Width < dgvImageY Then
-                            dgv.Columns.Item(1).Width = dgvImageY
+                        If dgv.Columns.Item(1).Width < dgvImageW Then
+                            dgv.Columns.Item(1).Width = dgvImageW
                         End If
                         dgv.Item(1, _rowCounter).Value = dgvImage
                     ElseIf imageReturn = 1 Then
