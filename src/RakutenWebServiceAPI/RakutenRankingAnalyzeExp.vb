@@ -68,19 +68,19 @@ Public Class RakutenRankingAnalyzeExp
             sectionItemList = xmlDoc.GetElementsByTagName("itemRanking:ItemRanking").Item(0)
             itemMember = sectionItemList.ChildNodes
 
-            Dim node0, node1 As XmlNode
+            Dim headerNode, fieldNode As XmlNode
             Dim strRakuRankingTitle As String = ""
 
             ' lastBuildDate is appended to the title text, so it only shows if title comes before
             ' it. A later title replaces the whole string.
-            For Each node0 In itemMember
-                If node0.Name = "title" Then
-                    strRakuRankingTitle = node0.InnerText
+            For Each headerNode In itemMember
+                If headerNode.Name = "title" Then
+                    strRakuRankingTitle = headerNode.InnerText
                 End If
-                If node0.Name = "lastBuildDate" Then
+                If headerNode.Name = "lastBuildDate" Then
                     ' Date.Parse uses the current culture, and the concatenation formats the date
                     ' the same way.
-                    strRakuRankingTitle = strRakuRankingTitle & " 更新日付:" & Date.Parse(node0.InnerText)
+                    strRakuRankingTitle = strRakuRankingTitle & " 更新日付:" & Date.Parse(headerNode.InnerText)
                 End If
             Next
 
@@ -89,68 +89,68 @@ Public Class RakutenRankingAnalyzeExp
             Dim selectionNodes As XmlNodeList = xmlDoc.GetElementsByTagName("Item")
             For Each selectionNode As XmlNode In selectionNodes
                 Dim selection As New rakuRankItem
-                For Each node1 In selectionNode
-                    If node1.Name = "itemName" Then
-                        selection.title = node1.InnerText
+                For Each fieldNode In selectionNode
+                    If fieldNode.Name = "itemName" Then
+                        selection.title = fieldNode.InnerText
                     End If
-                    If node1.Name = "itemCode" Then
-                        selection.itemCode = node1.InnerText
+                    If fieldNode.Name = "itemCode" Then
+                        selection.itemCode = fieldNode.InnerText
                     End If
-                    If node1.Name = "affiliateUrl" Then
-                        selection.link = node1.InnerText
+                    If fieldNode.Name = "affiliateUrl" Then
+                        selection.link = fieldNode.InnerText
                     End If
-                    If node1.Name = "itemPrice" Then
+                    If fieldNode.Name = "itemPrice" Then
                         ' CInt throws on empty or non-numeric text, which fails the whole read.
-                        selection.price = CInt(node1.InnerText)
+                        selection.price = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "itemCaption" Then
-                        selection.desc = node1.InnerText
+                    If fieldNode.Name = "itemCaption" Then
+                        selection.desc = fieldNode.InnerText
                     End If
-                    If node1.Name = "imageFlag" Then
-                        selection.imageFlag = CInt(node1.InnerText)
+                    If fieldNode.Name = "imageFlag" Then
+                        selection.imageFlag = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "smallImageUrl" Then
-                        selection.sImage = node1.InnerText
+                    If fieldNode.Name = "smallImageUrl" Then
+                        selection.sImage = fieldNode.InnerText
                     End If
-                    If node1.Name = "mediumImageUrl" Then
-                        selection.mImage = node1.InnerText
+                    If fieldNode.Name = "mediumImageUrl" Then
+                        selection.mImage = fieldNode.InnerText
                     End If
-                    If node1.Name = "availability" Then
-                        selection.availability = CInt(node1.InnerText)
+                    If fieldNode.Name = "availability" Then
+                        selection.availability = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "taxFlag" Then
-                        selection.taxFlag = CInt(node1.InnerText)
+                    If fieldNode.Name = "taxFlag" Then
+                        selection.taxFlag = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "postageFlag" Then
-                        selection.postageFlag = CInt(node1.InnerText)
+                    If fieldNode.Name = "postageFlag" Then
+                        selection.postageFlag = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "creditCardFlag" Then
-                        selection.creditCardFlag = CInt(node1.InnerText)
+                    If fieldNode.Name = "creditCardFlag" Then
+                        selection.creditCardFlag = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "affiliateRate" Then
-                        selection.affiliateRate = CInt(node1.InnerText)
+                    If fieldNode.Name = "affiliateRate" Then
+                        selection.affiliateRate = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "startTime" Then
-                        selection.startTime = node1.InnerText
+                    If fieldNode.Name = "startTime" Then
+                        selection.startTime = fieldNode.InnerText
                     End If
-                    If node1.Name = "endTime" Then
-                        selection.endTime = node1.InnerText
+                    If fieldNode.Name = "endTime" Then
+                        selection.endTime = fieldNode.InnerText
                     End If
-                    If node1.Name = "reviewCount" Then
-                        selection.reviewCount = CInt(node1.InnerText)
+                    If fieldNode.Name = "reviewCount" Then
+                        selection.reviewCount = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "reviewAverage" Then
+                    If fieldNode.Name = "reviewAverage" Then
                         ' CInt rounds half to even, so "4.5" becomes 4 and "3.5" becomes 4.
-                        selection.reviewAverage = CInt(node1.InnerText)
+                        selection.reviewAverage = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "shopName" Then ' 店名 
-                        selection.shopName = node1.InnerText
+                    If fieldNode.Name = "shopName" Then ' 店名 
+                        selection.shopName = fieldNode.InnerText
                     End If
-                    If node1.Name = "shopCode" Then ' 店コード
-                        selection.shopCode = node1.InnerText
+                    If fieldNode.Name = "shopCode" Then ' 店コード
+                        selection.shopCode = fieldNode.InnerText
                     End If
-                    If node1.Name = "shopUrl" Then ' 店舗URL
-                        selection.shopUrl = node1.InnerText
+                    If fieldNode.Name = "shopUrl" Then ' 店舗URL
+                        selection.shopUrl = fieldNode.InnerText
                     End If
                 Next
                 ' Elements absent from an item leave strings as Nothing and numbers as 0.
