@@ -63,17 +63,17 @@ Public Class RakutenRankingAnalyzeExp
                 Exit Function
             End If
 
-            Dim sectionItemList As Xml.XmlNode
-            Dim itemMember As Xml.XmlNodeList
-            sectionItemList = xmlDoc.GetElementsByTagName("itemRanking:ItemRanking").Item(0)
-            itemMember = sectionItemList.ChildNodes
+            Dim rankingNode As Xml.XmlNode
+            Dim rankingChildNodes As Xml.XmlNodeList
+            rankingNode = xmlDoc.GetElementsByTagName("itemRanking:ItemRanking").Item(0)
+            rankingChildNodes = rankingNode.ChildNodes
 
             Dim headerNode, fieldNode As XmlNode
             Dim strRakuRankingTitle As String = ""
 
             ' lastBuildDate is appended to the title text, so it only shows if title comes before
             ' it. A later title replaces the whole string.
-            For Each headerNode In itemMember
+            For Each headerNode In rankingChildNodes
                 If headerNode.Name = "title" Then
                     strRakuRankingTitle = headerNode.InnerText
                 End If
