@@ -48,7 +48,7 @@ Public Class RakutenSoftAnalyzeExp
         Dim xmldom As Xml.XmlDocument       ' XMLドキュメント
         Dim SrchNode As Xml.XmlNode         ' XML検索結果一覧
         Dim ChildNode As Xml.XmlNodeList    ' XML検索結果の子
-        Dim SecoundNode As Xml.XmlNodeList  ' XML検索結果の商品一覧
+        Dim ItemNodes As Xml.XmlNodeList    ' XML検索結果の商品一覧
         Dim RtnStatus As String             ' XML返り値のステータスコード
         Dim RtnMsg As String                ' XML返り値のステータスメッセージ
 
@@ -120,9 +120,9 @@ Public Class RakutenSoftAnalyzeExp
             Next
 
             ' XMLのItemに合致するNode(itemInfo)
-            SecoundNode = xmldom.GetElementsByTagName("Item")
+            ItemNodes = xmldom.GetElementsByTagName("Item")
             Dim Rakucnt As Integer = 0
-            For Each xmlNodeItem As XmlNode In SecoundNode
+            For Each xmlNodeItem As XmlNode In ItemNodes
                 ' Nothing resets every field, strings to Nothing and integers to 0, so an absent
                 ' flag reads as 0.
                 Dim Inf_rakuSoftItem As rakuSoftItem = Nothing '情報用
