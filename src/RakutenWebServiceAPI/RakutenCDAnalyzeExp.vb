@@ -140,83 +140,83 @@ Public Class RakutenCDAnalyzeExp
 
                 ' A new value per Item, so a field missing from that Item stays Nothing or 0
                 ' rather than taking the previous Item's value.
-                Dim CDitem1 As New rakuCDItem
+                Dim CDitem As New rakuCDItem
 
                 For Each entry As XmlNode In node
 
                     ' entryのなかの各要素名を取得 
                     ' 要素別処理
                     If entry.Name = "title" Then
-                        CDitem1.title = entry.InnerText
+                        CDitem.title = entry.InnerText
                     End If
                     If entry.Name = "titleKana" Then
-                        CDitem1.titleKana = entry.InnerText
+                        CDitem.titleKana = entry.InnerText
                     End If
                     If entry.Name = "artistName" Then
-                        CDitem1.artistName = entry.InnerText
+                        CDitem.artistName = entry.InnerText
                     End If
                     If entry.Name = "artistNameKana" Then
-                        CDitem1.artistNameKana = entry.InnerText
+                        CDitem.artistNameKana = entry.InnerText
                     End If
                     If entry.Name = "label" Then
-                        CDitem1.label = entry.InnerText
+                        CDitem.label = entry.InnerText
                     End If
                     If entry.Name = "size" Then  '規格 1:アルバム 2:シングル 3:ミニアルバム
-                        CDitem1.size = entry.InnerText
+                        CDitem.size = entry.InnerText
                     End If
                     If entry.Name = "jan" Then
-                        CDitem1.jan = entry.InnerText
+                        CDitem.jan = entry.InnerText
                     End If
                     If entry.Name = "makerCode" Then
-                        CDitem1.makerCode = entry.InnerText
+                        CDitem.makerCode = entry.InnerText
                     End If
                     If entry.Name = "itemCaption" Then
-                        CDitem1.itemCaption = entry.InnerText
+                        CDitem.itemCaption = entry.InnerText
                     End If
                     If entry.Name = "playList" Then
-                        CDitem1.playList = entry.InnerText
+                        CDitem.playList = entry.InnerText
                     End If
                     If entry.Name = "salesDate" Then
-                        CDitem1.salesDate = entry.InnerText
+                        CDitem.salesDate = entry.InnerText
                     End If
                     If entry.Name = "itemPrice" Then
-                        CDitem1.itemPrice = entry.InnerText
+                        CDitem.itemPrice = entry.InnerText
                     End If
                     If entry.Name = "discountRate" Then
-                        CDitem1.discountRate = entry.InnerText
+                        CDitem.discountRate = entry.InnerText
                     End If
                     If entry.Name = "affiliateUrl" Then
-                        CDitem1.affiliateUrl = entry.InnerText
+                        CDitem.affiliateUrl = entry.InnerText
                     End If
                     If entry.Name = "smallImageUrl" Then
-                        CDitem1.smallImageUrl = entry.InnerText
+                        CDitem.smallImageUrl = entry.InnerText
                     End If
                     If entry.Name = "largeImageUrl" Then
-                        CDitem1.largeImageUrl = entry.InnerText
+                        CDitem.largeImageUrl = entry.InnerText
                     End If
                     If entry.Name = "availability" Then 'アイテムの取扱状況
-                        CDitem1.availability = entry.InnerText
+                        CDitem.availability = entry.InnerText
                     End If
                     If entry.Name = "postageFlag" Then '送料
-                        CDitem1.postageFlag = entry.InnerText
+                        CDitem.postageFlag = entry.InnerText
                     End If
                     If entry.Name = "limitedFlag" Then  '限定ステータス
-                        CDitem1.limitedFlag = entry.InnerText
+                        CDitem.limitedFlag = entry.InnerText
                     End If
                     If entry.Name = "reviewCount" Then
-                        CDitem1.reviewCount = entry.InnerText
+                        CDitem.reviewCount = entry.InnerText
                     End If
                     If entry.Name = "reviewAverage" Then
                         ' Text with a fraction is rounded to even on conversion to Integer, e.g.
                         ' "4.50" gives 4 and "3.50" gives 4.
-                        CDitem1.reviewAverage = entry.InnerText
+                        CDitem.reviewAverage = entry.InnerText
                     End If
 
                 Next
 
                 ' Appends to the shared list, which only RakuCDExpFDGV clears. Items added before
                 ' an exception stay in the list.
-                arrRakuCDItem.Add(CDitem1) 'itemを追加
+                arrRakuCDItem.Add(CDitem) 'itemを追加
 
                 itemNum += 1
             Next
