@@ -277,8 +277,7 @@ Namespace RakutenWebServiceAPI
                     End If
                     ' Only return codes 0, 1 and 99 are handled. Any other code leaves the row
                     ' height and image cell as the grid set them.
-                    Dim SIrc As Byte = GetImgDataFromURL.GetWebImage(rakubk.smallImageUrl, bkimgH, bkimgW, bkimg)
-                    Select Case SIrc
+                    Select Case GetImgDataFromURL.GetWebImage(rakubk.smallImageUrl, bkimgH, bkimgW, bkimg)
                         Case 0
                             ' A height of 1 is never used as the row height; 64 is used instead.
                             If bkimgH = 1 Then
@@ -563,8 +562,7 @@ Namespace RakutenWebServiceAPI
                     Else
                         dgv.Rows.Add()
                     End If
-                    Dim SIrc As Byte = GetImgDataFromURL.GetWebImage(rakubk.smallImageUrl, bkimgH, bkimgW, bkimg)
-                    Select Case SIrc
+                    Select Case GetImgDataFromURL.GetWebImage(rakubk.smallImageUrl, bkimgH, bkimgW, bkimg)
                         Case 0
                             If bkimgH = 1 Then
                                 dgv.Rows(line).Height = 64
