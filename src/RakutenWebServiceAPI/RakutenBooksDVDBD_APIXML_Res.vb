@@ -433,67 +433,67 @@ Namespace RakutenWebServiceAPI
                     blockNode = xmlDoc.GetElementsByTagName("Item")
                     Dim ccnt As Integer = 0
                     For Each book As XmlNode In blockNode
-                        Dim rakuBDI As New rakuGameItem
+                        Dim gameItem As New rakuGameItem
                         For Each element As XmlNode In book
                             If element.Name = "title" Then
-                                rakuBDI.title = element.InnerText
+                                gameItem.title = element.InnerText
                             End If
                             If element.Name = "titleKana" Then
-                                rakuBDI.titleKana = element.InnerText
+                                gameItem.titleKana = element.InnerText
                             End If
                             If element.Name = "label" Then
-                                rakuBDI.label = element.InnerText
+                                gameItem.label = element.InnerText
                             End If
                             If element.Name = "hardware" Then
-                                rakuBDI.hardware = element.InnerText
+                                gameItem.hardware = element.InnerText
                             End If
                             If element.Name = "jan" Then
-                                rakuBDI.jan = element.InnerText
+                                gameItem.jan = element.InnerText
                             End If
                             If element.Name = "makerCode" Then
-                                rakuBDI.makerCode = element.InnerText
+                                gameItem.makerCode = element.InnerText
                             End If
                             If element.Name = "itemCaption" Then
-                                rakuBDI.itemCaption = element.InnerText
+                                gameItem.itemCaption = element.InnerText
                             End If
                             If element.Name = "salesDate" Then
-                                rakuBDI.salesDate = element.InnerText
+                                gameItem.salesDate = element.InnerText
                             End If
                             If element.Name = "itemPrice" Then
-                                rakuBDI.itemPrice = CType(element.InnerText, Integer)
+                                gameItem.itemPrice = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "discountRate" Then
-                                rakuBDI.discountRate = element.InnerText
+                                gameItem.discountRate = element.InnerText
                             End If
                             If element.Name = "affiliateUrl" Then
-                                rakuBDI.affiliateUrl = element.InnerText
+                                gameItem.affiliateUrl = element.InnerText
                             End If
                             If element.Name = "smallImageUrl" Then
-                                rakuBDI.smallImageUrl = element.InnerText
+                                gameItem.smallImageUrl = element.InnerText
                             End If
                             If element.Name = "largeImageUrl" Then
-                                rakuBDI.largeImageUrl = element.InnerText
+                                gameItem.largeImageUrl = element.InnerText
                             End If
                             If element.Name = "availability" Then
-                                rakuBDI.availability = CType(element.InnerText, Integer)
+                                gameItem.availability = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "postageFlag" Then
-                                rakuBDI.postageFlag = CType(element.InnerText, Integer)
+                                gameItem.postageFlag = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "limitedFlag" Then
-                                rakuBDI.limitedFlag = CType(element.InnerText, Integer)
+                                gameItem.limitedFlag = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "reviewCount" Then
-                                rakuBDI.reviewCount = CType(element.InnerText, Integer)
+                                gameItem.reviewCount = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "reviewAverage" Then
                                 ' Same rounding as the DVD reader, so "3.5" becomes 4 and "2.5"
                                 ' becomes 2.
-                                rakuBDI.reviewAverage = CType(element.InnerText, Integer)
+                                gameItem.reviewAverage = CType(element.InnerText, Integer)
                             End If
                         Next
                         ' Added to the shared list; nothing in this function clears it.
-                        arrRakuGameItem.Add(rakuBDI)
+                        arrRakuGameItem.Add(gameItem)
                         ccnt += 1
                     Next
                     ret = True
