@@ -90,24 +90,24 @@ Namespace RakutenWebServiceAPI
                     ' exactly this prefix. A reply with another prefix gives Nothing here and ends
                     ' in the Catch.
                     blockNode = xmlDoc.GetElementsByTagName("booksDVDSearch:BooksDVDSearch").Item(0).ChildNodes
-                    For Each book As XmlNode In blockNode
-                        If book.Name = "count" Then
-                            cnt = CType(book.InnerText, Integer)
+                    For Each node As XmlNode In blockNode
+                        If node.Name = "count" Then
+                            cnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "page" Then
-                            pageNo = CType(book.InnerText, Integer)
+                        If node.Name = "page" Then
+                            pageNo = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "first" Then
-                            firstCnt = CType(book.InnerText, Integer)
+                        If node.Name = "first" Then
+                            firstCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "last" Then
-                            lastCnt = CType(book.InnerText, Integer)
+                        If node.Name = "last" Then
+                            lastCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "hits" Then
-                            hitsCnt = CType(book.InnerText, Integer)
+                        If node.Name = "hits" Then
+                            hitsCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "pageCount" Then
-                            pageCount = CType(book.InnerText, Integer)
+                        If node.Name = "pageCount" Then
+                            pageCount = CType(node.InnerText, Integer)
                             ' The loop stops at pageCount. A count, page, first, last or hits
                             ' element that comes after it is not read, and the caller's ByRef
                             ' value stays as it was. The same holds when any of these elements is
@@ -120,12 +120,12 @@ Namespace RakutenWebServiceAPI
                     ' becomes a list entry, wherever it sits.
                     blockNode = xmlDoc.GetElementsByTagName("Item")
                     Dim ccnt As Integer = 0
-                    For Each book As XmlNode In blockNode
+                    For Each node As XmlNode In blockNode
                         Dim rakuBDI As New rakuDVDBDItem
                         ' Child elements with other names are ignored. A missing element leaves
                         ' its field as Nothing or 0, while an empty element bound for an Integer
                         ' field throws.
-                        For Each element As XmlNode In book
+                        For Each element As XmlNode In node
                             If element.Name = "title" Then
                                 rakuBDI.title = element.InnerText
                             End If
@@ -406,24 +406,24 @@ Namespace RakutenWebServiceAPI
                     ' The root element name differs from the DVD reply, but the same prefix rule
                     ' applies.
                     blockNode = xmlDoc.GetElementsByTagName("booksGameSearch:BooksGameSearch").Item(0).ChildNodes
-                    For Each book As XmlNode In blockNode
-                        If book.Name = "count" Then
-                            cnt = CType(book.InnerText, Integer)
+                    For Each node As XmlNode In blockNode
+                        If node.Name = "count" Then
+                            cnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "page" Then
-                            pageNo = CType(book.InnerText, Integer)
+                        If node.Name = "page" Then
+                            pageNo = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "first" Then
-                            firstCnt = CType(book.InnerText, Integer)
+                        If node.Name = "first" Then
+                            firstCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "last" Then
-                            lastCnt = CType(book.InnerText, Integer)
+                        If node.Name = "last" Then
+                            lastCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "hits" Then
-                            hitsCnt = CType(book.InnerText, Integer)
+                        If node.Name = "hits" Then
+                            hitsCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "pageCount" Then
-                            pageCount = CType(book.InnerText, Integer)
+                        If node.Name = "pageCount" Then
+                            pageCount = CType(node.InnerText, Integer)
                             ' Same early stop as the DVD reader; elements after pageCount are not
                             ' read.
                             Exit For
@@ -432,9 +432,9 @@ Namespace RakutenWebServiceAPI
 
                     blockNode = xmlDoc.GetElementsByTagName("Item")
                     Dim ccnt As Integer = 0
-                    For Each book As XmlNode In blockNode
+                    For Each node As XmlNode In blockNode
                         Dim gameItem As New rakuGameItem
-                        For Each element As XmlNode In book
+                        For Each element As XmlNode In node
                             If element.Name = "title" Then
                                 gameItem.title = element.InnerText
                             End If
