@@ -227,19 +227,19 @@ Namespace RakutenWebServiceAPI
                 Dim limitedFlagStr As String = ""
                 Dim availabilityStr As String = ""
                 Dim postageFlagStr As String = ""
-                Dim bkimg As System.Drawing.Image = Nothing
+                Dim itemImg As System.Drawing.Image = Nothing
                 ' These are the starting width and height handed to GetWebImage. 64 is also the
                 ' fallback row height below.
-                Dim bkimgW As Integer = 74
-                Dim bkimgH As Integer = 64
+                Dim imgW As Integer = 74
+                Dim imgH As Integer = 64
 
                 ' The currency format takes effect only because column 16 receives itemPrice as an
                 ' Integer; a String would be shown as it is. "c" uses the current culture's
                 ' currency symbol and decimal places.
                 dgv.Columns(16).DefaultCellStyle.Format = "c"
-                For Each rakubk As rakuDVDBDItem In arrRakuDVDBDItem
+                For Each rakuItem As rakuDVDBDItem In arrRakuDVDBDItem
                     limitedFlagStr = "" : availabilityStr = "" : postageFlagStr = ""
-                    Select Case rakubk.availability
+                    Select Case rakuItem.availability
                         Case 1
                             availabilityStr = "在庫あり"
                         Case 2
@@ -249,7 +249,7 @@ Namespace RakutenWebServiceAPI
                         Case 4
                             availabilityStr = "品切れ等購入不可"
                     End Select
-                    Select Case rakubk.postageFlag
+                    Select Case rakuItem.postageFlag
                         Case 0
                             postageFlagStr = "別"
                         Case 1
@@ -257,7 +257,7 @@ Namespace RakutenWebServiceAPI
                         Case 2
                             postageFlagStr = "送料無料(コンビニ送料含む)"
                     End Select
-                    Select Case rakubk.limitedFlag
+                    Select Case rakuItem.limitedFlag
                         Case 0
                             limitedFlagStr = "通常商品"
                         Case 1
@@ -277,20 +277,20 @@ Namespace RakutenWebServiceAPI
                     End If
                     ' Only return codes 0, 1 and 99 are handled. Any other code leaves the row
                     ' height and image cell as the grid set them.
-                    Select Case GetImgDataFromURL.GetWebImage(rakubk.smallImageUrl, bkimgH, bkimgW, bkimg)
+                    Select Case GetImgDataFromURL.GetWebImage(rakuItem.smallImageUrl, imgH, imgW, itemImg)
                         Case 0
                             ' A height of 1 is never used as the row height; 64 is used instead.
-                            If bkimgH = 1 Then
+                            If imgH = 1 Then
                                 dgv.Rows(line).Height = 64
                             Else
-                                dgv.Rows(line).Height = bkimgH
+                                dgv.Rows(line).Height = imgH
                             End If
                             ' The image column only widens, never shrinks, so it ends as wide as
                             ' the widest image shown so far.
-                            If dgv.Columns(1).Width < bkimgW Then
-                                dgv.Columns(1).Width = bkimgW
+                            If dgv.Columns(1).Width < imgW Then
+                                dgv.Columns(1).Width = imgW
                             End If
-                            dgv.Item(1, line).Value = bkimg
+                            dgv.Item(1, line).Value = itemImg
                         Case 1
                             dgv.Rows(line).Height = 74
                             dgv.Item(1, line).Value = Nothing
@@ -301,34 +301,34 @@ Namespace RakutenWebServiceAPI
                             dgv.Item(1, line).Value = Nothing
                     End Select
 
-                    dgv.Item(2, line).Value = rakubk.title
-                    dgv.Item(3, line).Value = rakubk.titleKana
-                    dgv.Item(4, line).Value = rakubk.makerCode
+                    dgv.Item(2, line).Value = rakuItem.title
+                    dgv.Item(3, line).Value = rakuItem.titleKana
+                    dgv.Item(4, line).Value = rakuItem.makerCode
                     dgv.Item(5, line).Value = ""
                     dgv.Item(6, line).Value = ""
-                    dgv.Item(7, line).Value = rakubk.artistName
-                    dgv.Item(8, line).Value = rakubk.artistNameKana
-                    dgv.Item(9, line).Value = rakubk.label
-                    dgv.Item(10, line).Value = rakubk.jan
+                    dgv.Item(7, line).Value = rakuItem.artistName
+                    dgv.Item(8, line).Value = rakuItem.artistNameKana
+                    dgv.Item(9, line).Value = rakuItem.label
+                    dgv.Item(10, line).Value = rakuItem.jan
                     dgv.Item(11, line).Value = ""
-                    dgv.Item(12, line).Value = rakubk.itemCaption
+                    dgv.Item(12, line).Value = rakuItem.itemCaption
                     ' Review count and average are stored as text, unlike the price in column 16.
-                    dgv.Item(13, line).Value = rakubk.reviewCount.ToString
-                    dgv.Item(14, line).Value = rakubk.reviewAverage.ToString
-                    dgv.Item(15, line).Value = rakubk.salesDate
-                    dgv.Item(16, line).Value = rakubk.itemPrice
+                    dgv.Item(13, line).Value = rakuItem.reviewCount.ToString
+                    dgv.Item(14, line).Value = rakuItem.reviewAverage.ToString
+                    dgv.Item(15, line).Value = rakuItem.salesDate
+                    dgv.Item(16, line).Value = rakuItem.itemPrice
                     ' The rate is kept as the received text. An absent rate shows "%" alone, and
                     ' "10" shows "10%".
-                    dgv.Item(17, line).Value = rakubk.discountRate & "%"
+                    dgv.Item(17, line).Value = rakuItem.discountRate & "%"
                     dgv.Item(18, line).Value = availabilityStr
                     dgv.Item(19, line).Value = postageFlagStr
                     dgv.Item(20, line).Value = limitedFlagStr
-                    dgv.Item(21, line).Value = rakubk.affiliateUrl
+                    dgv.Item(21, line).Value = rakuItem.affiliateUrl
                     ' This is the row's one-based position in the grid. With 30 visible rows
                     ' before an append, the first new row shows 31.
                     dgv.Item(22, line).Value = line + 1
-                    dgv.Item(23, line).Value = rakubk.smallImageUrl
-                    dgv.Item(24, line).Value = rakubk.largeImageUrl
+                    dgv.Item(23, line).Value = rakuItem.smallImageUrl
+                    dgv.Item(24, line).Value = rakuItem.largeImageUrl
                     line += 1
                 Next
                 ' This is reached only when every item was written without an exception.
@@ -520,13 +520,13 @@ Namespace RakutenWebServiceAPI
                 Dim limitedFlagStr As String = ""
                 Dim availabilityStr As String = ""
                 Dim postageFlagStr As String = ""
-                Dim bkimg As System.Drawing.Image = Nothing
-                Dim bkimgW As Integer = 74
-                Dim bkimgH As Integer = 64
+                Dim itemImg As System.Drawing.Image = Nothing
+                Dim imgW As Integer = 74
+                Dim imgH As Integer = 64
                 dgv.Columns(16).DefaultCellStyle.Format = "c"
-                For Each rakubk As rakuGameItem In arrRakuGameItem
+                For Each rakuItem As rakuGameItem In arrRakuGameItem
                     limitedFlagStr = "" : availabilityStr = "" : postageFlagStr = ""
-                    Select Case rakubk.availability
+                    Select Case rakuItem.availability
                         Case 1
                             availabilityStr = "在庫あり"
                         Case 2
@@ -536,7 +536,7 @@ Namespace RakutenWebServiceAPI
                         Case 4
                             availabilityStr = "品切れ等購入不可"
                     End Select
-                    Select Case rakubk.postageFlag
+                    Select Case rakuItem.postageFlag
                         Case 0
                             postageFlagStr = "別"
                         Case 1
@@ -544,7 +544,7 @@ Namespace RakutenWebServiceAPI
                         Case 2
                             postageFlagStr = "送料無料(コンビニ送料含む)"
                     End Select
-                    Select Case rakubk.limitedFlag
+                    Select Case rakuItem.limitedFlag
                         Case 0
                             limitedFlagStr = "通常商品"
                         Case 1
@@ -562,17 +562,17 @@ Namespace RakutenWebServiceAPI
                     Else
                         dgv.Rows.Add()
                     End If
-                    Select Case GetImgDataFromURL.GetWebImage(rakubk.smallImageUrl, bkimgH, bkimgW, bkimg)
+                    Select Case GetImgDataFromURL.GetWebImage(rakuItem.smallImageUrl, imgH, imgW, itemImg)
                         Case 0
-                            If bkimgH = 1 Then
+                            If imgH = 1 Then
                                 dgv.Rows(line).Height = 64
                             Else
-                                dgv.Rows(line).Height = bkimgH
+                                dgv.Rows(line).Height = imgH
                             End If
-                            If dgv.Columns(1).Width < bkimgW Then
-                                dgv.Columns(1).Width = bkimgW
+                            If dgv.Columns(1).Width < imgW Then
+                                dgv.Columns(1).Width = imgW
                             End If
-                            dgv.Item(1, line).Value = bkimg
+                            dgv.Item(1, line).Value = itemImg
                         Case 1
                             dgv.Rows(line).Height = 74
                             dgv.Item(1, line).Value = Nothing
@@ -582,30 +582,30 @@ Namespace RakutenWebServiceAPI
                             dgv.Item(1, line).Value = Nothing
                     End Select
 
-                    dgv.Item(2, line).Value = rakubk.title
-                    dgv.Item(3, line).Value = rakubk.titleKana
-                    dgv.Item(4, line).Value = rakubk.makerCode
+                    dgv.Item(2, line).Value = rakuItem.title
+                    dgv.Item(3, line).Value = rakuItem.titleKana
+                    dgv.Item(4, line).Value = rakuItem.makerCode
                     dgv.Item(5, line).Value = ""
                     dgv.Item(6, line).Value = ""
                     ' This column holds the artist in the DVD export.
-                    dgv.Item(7, line).Value = rakubk.hardware
+                    dgv.Item(7, line).Value = rakuItem.hardware
                     dgv.Item(8, line).Value = ""
-                    dgv.Item(9, line).Value = rakubk.label
-                    dgv.Item(10, line).Value = rakubk.jan
+                    dgv.Item(9, line).Value = rakuItem.label
+                    dgv.Item(10, line).Value = rakuItem.jan
                     dgv.Item(11, line).Value = ""
-                    dgv.Item(12, line).Value = rakubk.itemCaption
-                    dgv.Item(13, line).Value = rakubk.reviewCount.ToString
-                    dgv.Item(14, line).Value = rakubk.reviewAverage.ToString
-                    dgv.Item(15, line).Value = rakubk.salesDate
-                    dgv.Item(16, line).Value = rakubk.itemPrice
-                    dgv.Item(17, line).Value = rakubk.discountRate & "%"
+                    dgv.Item(12, line).Value = rakuItem.itemCaption
+                    dgv.Item(13, line).Value = rakuItem.reviewCount.ToString
+                    dgv.Item(14, line).Value = rakuItem.reviewAverage.ToString
+                    dgv.Item(15, line).Value = rakuItem.salesDate
+                    dgv.Item(16, line).Value = rakuItem.itemPrice
+                    dgv.Item(17, line).Value = rakuItem.discountRate & "%"
                     dgv.Item(18, line).Value = availabilityStr
                     dgv.Item(19, line).Value = postageFlagStr
                     dgv.Item(20, line).Value = limitedFlagStr
-                    dgv.Item(21, line).Value = rakubk.affiliateUrl
+                    dgv.Item(21, line).Value = rakuItem.affiliateUrl
                     dgv.Item(22, line).Value = line + 1
-                    dgv.Item(23, line).Value = rakubk.smallImageUrl
-                    dgv.Item(24, line).Value = rakubk.largeImageUrl
+                    dgv.Item(23, line).Value = rakuItem.smallImageUrl
+                    dgv.Item(24, line).Value = rakuItem.largeImageUrl
                     line += 1
                 Next
                 Form1.CheckShowRakuBooks()
