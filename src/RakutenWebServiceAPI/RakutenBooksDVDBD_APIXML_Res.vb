@@ -90,24 +90,24 @@ Namespace RakutenWebServiceAPI
                     ' exactly this prefix. A reply with another prefix gives Nothing here and ends
                     ' in the Catch.
                     blockNode = xmlDoc.GetElementsByTagName("booksDVDSearch:BooksDVDSearch").Item(0).ChildNodes
-                    For Each book As XmlNode In blockNode
-                        If book.Name = "count" Then
-                            cnt = CType(book.InnerText, Integer)
+                    For Each node As XmlNode In blockNode
+                        If node.Name = "count" Then
+                            cnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "page" Then
-                            pageNo = CType(book.InnerText, Integer)
+                        If node.Name = "page" Then
+                            pageNo = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "first" Then
-                            firstCnt = CType(book.InnerText, Integer)
+                        If node.Name = "first" Then
+                            firstCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "last" Then
-                            lastCnt = CType(book.InnerText, Integer)
+                        If node.Name = "last" Then
+                            lastCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "hits" Then
-                            hitsCnt = CType(book.InnerText, Integer)
+                        If node.Name = "hits" Then
+                            hitsCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "pageCount" Then
-                            pageCount = CType(book.InnerText, Integer)
+                        If node.Name = "pageCount" Then
+                            pageCount = CType(node.InnerText, Integer)
                             ' The loop stops at pageCount. A count, page, first, last or hits
                             ' element that comes after it is not read, and the caller's ByRef
                             ' value stays as it was. The same holds when any of these elements is
@@ -120,12 +120,12 @@ Namespace RakutenWebServiceAPI
                     ' becomes a list entry, wherever it sits.
                     blockNode = xmlDoc.GetElementsByTagName("Item")
                     Dim ccnt As Integer = 0
-                    For Each book As XmlNode In blockNode
+                    For Each node As XmlNode In blockNode
                         Dim rakuBDI As New rakuDVDBDItem
                         ' Child elements with other names are ignored. A missing element leaves
                         ' its field as Nothing or 0, while an empty element bound for an Integer
                         ' field throws.
-                        For Each element As XmlNode In book
+                        For Each element As XmlNode In node
                             If element.Name = "title" Then
                                 rakuBDI.title = element.InnerText
                             End If
@@ -227,19 +227,19 @@ Namespace RakutenWebServiceAPI
                 Dim limitedFlagStr As String = ""
                 Dim availabilityStr As String = ""
                 Dim postageFlagStr As String = ""
-                Dim bkimg As System.Drawing.Image = Nothing
+                Dim itemImg As System.Drawing.Image = Nothing
                 ' These are the starting width and height handed to GetWebImage. 64 is also the
                 ' fallback row height below.
-                Dim bkimgW As Integer = 74
-                Dim bkimgH As Integer = 64
+                Dim imgW As Integer = 74
+                Dim imgH As Integer = 64
 
                 ' The currency format takes effect only because column 16 receives itemPrice as an
                 ' Integer; a String would be shown as it is. "c" uses the current culture's
                 ' currency symbol and decimal places.
                 dgv.Columns(16).DefaultCellStyle.Format = "c"
-                For Each rakubk As rakuDVDBDItem In arrRakuDVDBDItem
+                For Each rakuItem As rakuDVDBDItem In arrRakuDVDBDItem
                     limitedFlagStr = "" : availabilityStr = "" : postageFlagStr = ""
-                    Select Case rakubk.availability
+                    Select Case rakuItem.availability
                         Case 1
                             availabilityStr = "在庫あり"
                         Case 2
@@ -249,7 +249,7 @@ Namespace RakutenWebServiceAPI
                         Case 4
                             availabilityStr = "品切れ等購入不可"
                     End Select
-                    Select Case rakubk.postageFlag
+                    Select Case rakuItem.postageFlag
                         Case 0
                             postageFlagStr = "別"
                         Case 1
@@ -257,7 +257,7 @@ Namespace RakutenWebServiceAPI
                         Case 2
                             postageFlagStr = "送料無料(コンビニ送料含む)"
                     End Select
-                    Select Case rakubk.limitedFlag
+                    Select Case rakuItem.limitedFlag
                         Case 0
                             limitedFlagStr = "通常商品"
                         Case 1
@@ -277,21 +277,20 @@ Namespace RakutenWebServiceAPI
                     End If
                     ' Only return codes 0, 1 and 99 are handled. Any other code leaves the row
                     ' height and image cell as the grid set them.
-                    Dim SIrc As Byte = GetImgDataFromURL.GetWebImage(rakubk.smallImageUrl, bkimgH, bkimgW, bkimg)
-                    Select Case SIrc
+                    Select Case GetImgDataFromURL.GetWebImage(rakuItem.smallImageUrl, imgH, imgW, itemImg)
                         Case 0
                             ' A height of 1 is never used as the row height; 64 is used instead.
-                            If bkimgH = 1 Then
+                            If imgH = 1 Then
                                 dgv.Rows(line).Height = 64
                             Else
-                                dgv.Rows(line).Height = bkimgH
+                                dgv.Rows(line).Height = imgH
                             End If
                             ' The image column only widens, never shrinks, so it ends as wide as
                             ' the widest image shown so far.
-                            If dgv.Columns(1).Width < bkimgW Then
-                                dgv.Columns(1).Width = bkimgW
+                            If dgv.Columns(1).Width < imgW Then
+                                dgv.Columns(1).Width = imgW
                             End If
-                            dgv.Item(1, line).Value = bkimg
+                            dgv.Item(1, line).Value = itemImg
                         Case 1
                             dgv.Rows(line).Height = 74
                             dgv.Item(1, line).Value = Nothing
@@ -302,34 +301,34 @@ Namespace RakutenWebServiceAPI
                             dgv.Item(1, line).Value = Nothing
                     End Select
 
-                    dgv.Item(2, line).Value = rakubk.title
-                    dgv.Item(3, line).Value = rakubk.titleKana
-                    dgv.Item(4, line).Value = rakubk.makerCode
+                    dgv.Item(2, line).Value = rakuItem.title
+                    dgv.Item(3, line).Value = rakuItem.titleKana
+                    dgv.Item(4, line).Value = rakuItem.makerCode
                     dgv.Item(5, line).Value = ""
                     dgv.Item(6, line).Value = ""
-                    dgv.Item(7, line).Value = rakubk.artistName
-                    dgv.Item(8, line).Value = rakubk.artistNameKana
-                    dgv.Item(9, line).Value = rakubk.label
-                    dgv.Item(10, line).Value = rakubk.jan
+                    dgv.Item(7, line).Value = rakuItem.artistName
+                    dgv.Item(8, line).Value = rakuItem.artistNameKana
+                    dgv.Item(9, line).Value = rakuItem.label
+                    dgv.Item(10, line).Value = rakuItem.jan
                     dgv.Item(11, line).Value = ""
-                    dgv.Item(12, line).Value = rakubk.itemCaption
+                    dgv.Item(12, line).Value = rakuItem.itemCaption
                     ' Review count and average are stored as text, unlike the price in column 16.
-                    dgv.Item(13, line).Value = rakubk.reviewCount.ToString
-                    dgv.Item(14, line).Value = rakubk.reviewAverage.ToString
-                    dgv.Item(15, line).Value = rakubk.salesDate
-                    dgv.Item(16, line).Value = rakubk.itemPrice
+                    dgv.Item(13, line).Value = rakuItem.reviewCount.ToString
+                    dgv.Item(14, line).Value = rakuItem.reviewAverage.ToString
+                    dgv.Item(15, line).Value = rakuItem.salesDate
+                    dgv.Item(16, line).Value = rakuItem.itemPrice
                     ' The rate is kept as the received text. An absent rate shows "%" alone, and
                     ' "10" shows "10%".
-                    dgv.Item(17, line).Value = rakubk.discountRate & "%"
+                    dgv.Item(17, line).Value = rakuItem.discountRate & "%"
                     dgv.Item(18, line).Value = availabilityStr
                     dgv.Item(19, line).Value = postageFlagStr
                     dgv.Item(20, line).Value = limitedFlagStr
-                    dgv.Item(21, line).Value = rakubk.affiliateUrl
+                    dgv.Item(21, line).Value = rakuItem.affiliateUrl
                     ' This is the row's one-based position in the grid. With 30 visible rows
                     ' before an append, the first new row shows 31.
                     dgv.Item(22, line).Value = line + 1
-                    dgv.Item(23, line).Value = rakubk.smallImageUrl
-                    dgv.Item(24, line).Value = rakubk.largeImageUrl
+                    dgv.Item(23, line).Value = rakuItem.smallImageUrl
+                    dgv.Item(24, line).Value = rakuItem.largeImageUrl
                     line += 1
                 Next
                 ' This is reached only when every item was written without an exception.
@@ -407,24 +406,24 @@ Namespace RakutenWebServiceAPI
                     ' The root element name differs from the DVD reply, but the same prefix rule
                     ' applies.
                     blockNode = xmlDoc.GetElementsByTagName("booksGameSearch:BooksGameSearch").Item(0).ChildNodes
-                    For Each book As XmlNode In blockNode
-                        If book.Name = "count" Then
-                            cnt = CType(book.InnerText, Integer)
+                    For Each node As XmlNode In blockNode
+                        If node.Name = "count" Then
+                            cnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "page" Then
-                            pageNo = CType(book.InnerText, Integer)
+                        If node.Name = "page" Then
+                            pageNo = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "first" Then
-                            firstCnt = CType(book.InnerText, Integer)
+                        If node.Name = "first" Then
+                            firstCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "last" Then
-                            lastCnt = CType(book.InnerText, Integer)
+                        If node.Name = "last" Then
+                            lastCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "hits" Then
-                            hitsCnt = CType(book.InnerText, Integer)
+                        If node.Name = "hits" Then
+                            hitsCnt = CType(node.InnerText, Integer)
                         End If
-                        If book.Name = "pageCount" Then
-                            pageCount = CType(book.InnerText, Integer)
+                        If node.Name = "pageCount" Then
+                            pageCount = CType(node.InnerText, Integer)
                             ' Same early stop as the DVD reader; elements after pageCount are not
                             ' read.
                             Exit For
@@ -433,68 +432,68 @@ Namespace RakutenWebServiceAPI
 
                     blockNode = xmlDoc.GetElementsByTagName("Item")
                     Dim ccnt As Integer = 0
-                    For Each book As XmlNode In blockNode
-                        Dim rakuBDI As New rakuGameItem
-                        For Each element As XmlNode In book
+                    For Each node As XmlNode In blockNode
+                        Dim gameItem As New rakuGameItem
+                        For Each element As XmlNode In node
                             If element.Name = "title" Then
-                                rakuBDI.title = element.InnerText
+                                gameItem.title = element.InnerText
                             End If
                             If element.Name = "titleKana" Then
-                                rakuBDI.titleKana = element.InnerText
+                                gameItem.titleKana = element.InnerText
                             End If
                             If element.Name = "label" Then
-                                rakuBDI.label = element.InnerText
+                                gameItem.label = element.InnerText
                             End If
                             If element.Name = "hardware" Then
-                                rakuBDI.hardware = element.InnerText
+                                gameItem.hardware = element.InnerText
                             End If
                             If element.Name = "jan" Then
-                                rakuBDI.jan = element.InnerText
+                                gameItem.jan = element.InnerText
                             End If
                             If element.Name = "makerCode" Then
-                                rakuBDI.makerCode = element.InnerText
+                                gameItem.makerCode = element.InnerText
                             End If
                             If element.Name = "itemCaption" Then
-                                rakuBDI.itemCaption = element.InnerText
+                                gameItem.itemCaption = element.InnerText
                             End If
                             If element.Name = "salesDate" Then
-                                rakuBDI.salesDate = element.InnerText
+                                gameItem.salesDate = element.InnerText
                             End If
                             If element.Name = "itemPrice" Then
-                                rakuBDI.itemPrice = CType(element.InnerText, Integer)
+                                gameItem.itemPrice = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "discountRate" Then
-                                rakuBDI.discountRate = element.InnerText
+                                gameItem.discountRate = element.InnerText
                             End If
                             If element.Name = "affiliateUrl" Then
-                                rakuBDI.affiliateUrl = element.InnerText
+                                gameItem.affiliateUrl = element.InnerText
                             End If
                             If element.Name = "smallImageUrl" Then
-                                rakuBDI.smallImageUrl = element.InnerText
+                                gameItem.smallImageUrl = element.InnerText
                             End If
                             If element.Name = "largeImageUrl" Then
-                                rakuBDI.largeImageUrl = element.InnerText
+                                gameItem.largeImageUrl = element.InnerText
                             End If
                             If element.Name = "availability" Then
-                                rakuBDI.availability = CType(element.InnerText, Integer)
+                                gameItem.availability = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "postageFlag" Then
-                                rakuBDI.postageFlag = CType(element.InnerText, Integer)
+                                gameItem.postageFlag = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "limitedFlag" Then
-                                rakuBDI.limitedFlag = CType(element.InnerText, Integer)
+                                gameItem.limitedFlag = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "reviewCount" Then
-                                rakuBDI.reviewCount = CType(element.InnerText, Integer)
+                                gameItem.reviewCount = CType(element.InnerText, Integer)
                             End If
                             If element.Name = "reviewAverage" Then
                                 ' Same rounding as the DVD reader, so "3.5" becomes 4 and "2.5"
                                 ' becomes 2.
-                                rakuBDI.reviewAverage = CType(element.InnerText, Integer)
+                                gameItem.reviewAverage = CType(element.InnerText, Integer)
                             End If
                         Next
                         ' Added to the shared list; nothing in this function clears it.
-                        arrRakuGameItem.Add(rakuBDI)
+                        arrRakuGameItem.Add(gameItem)
                         ccnt += 1
                     Next
                     ret = True
@@ -521,13 +520,13 @@ Namespace RakutenWebServiceAPI
                 Dim limitedFlagStr As String = ""
                 Dim availabilityStr As String = ""
                 Dim postageFlagStr As String = ""
-                Dim bkimg As System.Drawing.Image = Nothing
-                Dim bkimgW As Integer = 74
-                Dim bkimgH As Integer = 64
+                Dim itemImg As System.Drawing.Image = Nothing
+                Dim imgW As Integer = 74
+                Dim imgH As Integer = 64
                 dgv.Columns(16).DefaultCellStyle.Format = "c"
-                For Each rakubk As rakuGameItem In arrRakuGameItem
+                For Each rakuItem As rakuGameItem In arrRakuGameItem
                     limitedFlagStr = "" : availabilityStr = "" : postageFlagStr = ""
-                    Select Case rakubk.availability
+                    Select Case rakuItem.availability
                         Case 1
                             availabilityStr = "在庫あり"
                         Case 2
@@ -537,7 +536,7 @@ Namespace RakutenWebServiceAPI
                         Case 4
                             availabilityStr = "品切れ等購入不可"
                     End Select
-                    Select Case rakubk.postageFlag
+                    Select Case rakuItem.postageFlag
                         Case 0
                             postageFlagStr = "別"
                         Case 1
@@ -545,7 +544,7 @@ Namespace RakutenWebServiceAPI
                         Case 2
                             postageFlagStr = "送料無料(コンビニ送料含む)"
                     End Select
-                    Select Case rakubk.limitedFlag
+                    Select Case rakuItem.limitedFlag
                         Case 0
                             limitedFlagStr = "通常商品"
                         Case 1
@@ -563,18 +562,17 @@ Namespace RakutenWebServiceAPI
                     Else
                         dgv.Rows.Add()
                     End If
-                    Dim SIrc As Byte = GetImgDataFromURL.GetWebImage(rakubk.smallImageUrl, bkimgH, bkimgW, bkimg)
-                    Select Case SIrc
+                    Select Case GetImgDataFromURL.GetWebImage(rakuItem.smallImageUrl, imgH, imgW, itemImg)
                         Case 0
-                            If bkimgH = 1 Then
+                            If imgH = 1 Then
                                 dgv.Rows(line).Height = 64
                             Else
-                                dgv.Rows(line).Height = bkimgH
+                                dgv.Rows(line).Height = imgH
                             End If
-                            If dgv.Columns(1).Width < bkimgW Then
-                                dgv.Columns(1).Width = bkimgW
+                            If dgv.Columns(1).Width < imgW Then
+                                dgv.Columns(1).Width = imgW
                             End If
-                            dgv.Item(1, line).Value = bkimg
+                            dgv.Item(1, line).Value = itemImg
                         Case 1
                             dgv.Rows(line).Height = 74
                             dgv.Item(1, line).Value = Nothing
@@ -584,30 +582,30 @@ Namespace RakutenWebServiceAPI
                             dgv.Item(1, line).Value = Nothing
                     End Select
 
-                    dgv.Item(2, line).Value = rakubk.title
-                    dgv.Item(3, line).Value = rakubk.titleKana
-                    dgv.Item(4, line).Value = rakubk.makerCode
+                    dgv.Item(2, line).Value = rakuItem.title
+                    dgv.Item(3, line).Value = rakuItem.titleKana
+                    dgv.Item(4, line).Value = rakuItem.makerCode
                     dgv.Item(5, line).Value = ""
                     dgv.Item(6, line).Value = ""
                     ' This column holds the artist in the DVD export.
-                    dgv.Item(7, line).Value = rakubk.hardware
+                    dgv.Item(7, line).Value = rakuItem.hardware
                     dgv.Item(8, line).Value = ""
-                    dgv.Item(9, line).Value = rakubk.label
-                    dgv.Item(10, line).Value = rakubk.jan
+                    dgv.Item(9, line).Value = rakuItem.label
+                    dgv.Item(10, line).Value = rakuItem.jan
                     dgv.Item(11, line).Value = ""
-                    dgv.Item(12, line).Value = rakubk.itemCaption
-                    dgv.Item(13, line).Value = rakubk.reviewCount.ToString
-                    dgv.Item(14, line).Value = rakubk.reviewAverage.ToString
-                    dgv.Item(15, line).Value = rakubk.salesDate
-                    dgv.Item(16, line).Value = rakubk.itemPrice
-                    dgv.Item(17, line).Value = rakubk.discountRate & "%"
+                    dgv.Item(12, line).Value = rakuItem.itemCaption
+                    dgv.Item(13, line).Value = rakuItem.reviewCount.ToString
+                    dgv.Item(14, line).Value = rakuItem.reviewAverage.ToString
+                    dgv.Item(15, line).Value = rakuItem.salesDate
+                    dgv.Item(16, line).Value = rakuItem.itemPrice
+                    dgv.Item(17, line).Value = rakuItem.discountRate & "%"
                     dgv.Item(18, line).Value = availabilityStr
                     dgv.Item(19, line).Value = postageFlagStr
                     dgv.Item(20, line).Value = limitedFlagStr
-                    dgv.Item(21, line).Value = rakubk.affiliateUrl
+                    dgv.Item(21, line).Value = rakuItem.affiliateUrl
                     dgv.Item(22, line).Value = line + 1
-                    dgv.Item(23, line).Value = rakubk.smallImageUrl
-                    dgv.Item(24, line).Value = rakubk.largeImageUrl
+                    dgv.Item(23, line).Value = rakuItem.smallImageUrl
+                    dgv.Item(24, line).Value = rakuItem.largeImageUrl
                     line += 1
                 Next
                 Form1.CheckShowRakuBooks()

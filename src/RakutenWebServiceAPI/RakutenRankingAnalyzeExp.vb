@@ -63,24 +63,24 @@ Public Class RakutenRankingAnalyzeExp
                 Exit Function
             End If
 
-            Dim sectionItemList As Xml.XmlNode
-            Dim itemMember As Xml.XmlNodeList
-            sectionItemList = xmlDoc.GetElementsByTagName("itemRanking:ItemRanking").Item(0)
-            itemMember = sectionItemList.ChildNodes
+            Dim rankingNode As Xml.XmlNode
+            Dim rankingChildNodes As Xml.XmlNodeList
+            rankingNode = xmlDoc.GetElementsByTagName("itemRanking:ItemRanking").Item(0)
+            rankingChildNodes = rankingNode.ChildNodes
 
-            Dim node0, node1 As XmlNode
+            Dim headerNode, fieldNode As XmlNode
             Dim strRakuRankingTitle As String = ""
 
             ' lastBuildDate is appended to the title text, so it only shows if title comes before
             ' it. A later title replaces the whole string.
-            For Each node0 In itemMember
-                If node0.Name = "title" Then
-                    strRakuRankingTitle = node0.InnerText
+            For Each headerNode In rankingChildNodes
+                If headerNode.Name = "title" Then
+                    strRakuRankingTitle = headerNode.InnerText
                 End If
-                If node0.Name = "lastBuildDate" Then
+                If headerNode.Name = "lastBuildDate" Then
                     ' Date.Parse uses the current culture, and the concatenation formats the date
                     ' the same way.
-                    strRakuRankingTitle = strRakuRankingTitle & " 更新日付:" & Date.Parse(node0.InnerText)
+                    strRakuRankingTitle = strRakuRankingTitle & " 更新日付:" & Date.Parse(headerNode.InnerText)
                 End If
             Next
 
@@ -89,68 +89,68 @@ Public Class RakutenRankingAnalyzeExp
             Dim selectionNodes As XmlNodeList = xmlDoc.GetElementsByTagName("Item")
             For Each selectionNode As XmlNode In selectionNodes
                 Dim selection As New rakuRankItem
-                For Each node1 In selectionNode
-                    If node1.Name = "itemName" Then
-                        selection.title = node1.InnerText
+                For Each fieldNode In selectionNode
+                    If fieldNode.Name = "itemName" Then
+                        selection.title = fieldNode.InnerText
                     End If
-                    If node1.Name = "itemCode" Then
-                        selection.itemCode = node1.InnerText
+                    If fieldNode.Name = "itemCode" Then
+                        selection.itemCode = fieldNode.InnerText
                     End If
-                    If node1.Name = "affiliateUrl" Then
-                        selection.link = node1.InnerText
+                    If fieldNode.Name = "affiliateUrl" Then
+                        selection.link = fieldNode.InnerText
                     End If
-                    If node1.Name = "itemPrice" Then
+                    If fieldNode.Name = "itemPrice" Then
                         ' CInt throws on empty or non-numeric text, which fails the whole read.
-                        selection.price = CInt(node1.InnerText)
+                        selection.price = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "itemCaption" Then
-                        selection.desc = node1.InnerText
+                    If fieldNode.Name = "itemCaption" Then
+                        selection.desc = fieldNode.InnerText
                     End If
-                    If node1.Name = "imageFlag" Then
-                        selection.imageFlag = CInt(node1.InnerText)
+                    If fieldNode.Name = "imageFlag" Then
+                        selection.imageFlag = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "smallImageUrl" Then
-                        selection.sImage = node1.InnerText
+                    If fieldNode.Name = "smallImageUrl" Then
+                        selection.sImage = fieldNode.InnerText
                     End If
-                    If node1.Name = "mediumImageUrl" Then
-                        selection.mImage = node1.InnerText
+                    If fieldNode.Name = "mediumImageUrl" Then
+                        selection.mImage = fieldNode.InnerText
                     End If
-                    If node1.Name = "availability" Then
-                        selection.availability = CInt(node1.InnerText)
+                    If fieldNode.Name = "availability" Then
+                        selection.availability = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "taxFlag" Then
-                        selection.taxFlag = CInt(node1.InnerText)
+                    If fieldNode.Name = "taxFlag" Then
+                        selection.taxFlag = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "postageFlag" Then
-                        selection.postageFlag = CInt(node1.InnerText)
+                    If fieldNode.Name = "postageFlag" Then
+                        selection.postageFlag = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "creditCardFlag" Then
-                        selection.creditCardFlag = CInt(node1.InnerText)
+                    If fieldNode.Name = "creditCardFlag" Then
+                        selection.creditCardFlag = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "affiliateRate" Then
-                        selection.affiliateRate = CInt(node1.InnerText)
+                    If fieldNode.Name = "affiliateRate" Then
+                        selection.affiliateRate = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "startTime" Then
-                        selection.startTime = node1.InnerText
+                    If fieldNode.Name = "startTime" Then
+                        selection.startTime = fieldNode.InnerText
                     End If
-                    If node1.Name = "endTime" Then
-                        selection.endTime = node1.InnerText
+                    If fieldNode.Name = "endTime" Then
+                        selection.endTime = fieldNode.InnerText
                     End If
-                    If node1.Name = "reviewCount" Then
-                        selection.reviewCount = CInt(node1.InnerText)
+                    If fieldNode.Name = "reviewCount" Then
+                        selection.reviewCount = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "reviewAverage" Then
+                    If fieldNode.Name = "reviewAverage" Then
                         ' CInt rounds half to even, so "4.5" becomes 4 and "3.5" becomes 4.
-                        selection.reviewAverage = CInt(node1.InnerText)
+                        selection.reviewAverage = CInt(fieldNode.InnerText)
                     End If
-                    If node1.Name = "shopName" Then ' 店名 
-                        selection.shopName = node1.InnerText
+                    If fieldNode.Name = "shopName" Then ' 店名 
+                        selection.shopName = fieldNode.InnerText
                     End If
-                    If node1.Name = "shopCode" Then ' 店コード
-                        selection.shopCode = node1.InnerText
+                    If fieldNode.Name = "shopCode" Then ' 店コード
+                        selection.shopCode = fieldNode.InnerText
                     End If
-                    If node1.Name = "shopUrl" Then ' 店舗URL
-                        selection.shopUrl = node1.InnerText
+                    If fieldNode.Name = "shopUrl" Then ' 店舗URL
+                        selection.shopUrl = fieldNode.InnerText
                     End If
                 Next
                 ' Elements absent from an item leave strings as Nothing and numbers as 0.
@@ -181,8 +181,8 @@ Public Class RakutenRankingAnalyzeExp
             Dim strPostage As String = ""
 
             Dim dgvImage As Image = Nothing
-            Dim dgvImageX As Integer = 84
-            Dim dgvImageY As Integer = 74
+            Dim dgvImageH As Integer = 84
+            Dim dgvImageW As Integer = 74
 
             Dim _startTime As String = ""
             Dim _endTime As String = ""
@@ -215,15 +215,15 @@ Public Class RakutenRankingAnalyzeExp
                 ' The rank is the list position plus one, so row index 0 shows "1位".
                 dgv.Item(0, _rowCounter).Value = (_rowCounter + 1).ToString() & "位" ' 順位
                 If rItem.imageFlag = 1 Then
-                    imageReturn = GetImgDataFromURL.GetWebImage(rItem.sImage, dgvImageX, dgvImageY, dgvImage)
+                    imageReturn = GetImgDataFromURL.GetWebImage(rItem.sImage, dgvImageH, dgvImageW, dgvImage)
                     If imageReturn = 0 Then
-                        If dgvImageX = 1 Then
+                        If dgvImageH = 1 Then
                             dgv.Rows.Item(_rowCounter).Height = 84
                         Else
-                            dgv.Rows.Item(_rowCounter).Height = dgvImageX
+                            dgv.Rows.Item(_rowCounter).Height = dgvImageH
                         End If
-                        If dgv.Columns.Item(1).Width < dgvImageY Then
-                            dgv.Columns.Item(1).Width = dgvImageY
+                        If dgv.Columns.Item(1).Width < dgvImageW Then
+                            dgv.Columns.Item(1).Width = dgvImageW
                         End If
                         dgv.Item(1, _rowCounter).Value = dgvImage
                     ElseIf imageReturn = 1 Then
