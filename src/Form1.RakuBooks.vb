@@ -134,24 +134,24 @@ Partial Public Class Form1
 #Region " 楽天ブックス・CD・DVD/BD検索メインループ "
     ''' <summary>
     ''' Same paging rules as RakutenGameSrchLoopMain, with the request and reader of the kind in
-    ''' RakuBooksCurrentCategory and rakuBooksPnavCnt. strHits is the hit count of a single pass.
+    ''' RakuBooksCurrentCategory and rakuBooksPnavCnt. hits is the hit count of a single pass.
     ''' </summary>
-    Private Sub RakutenBooksSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer, ByVal strHits As Integer)
-        Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
-        strEndNo As Integer, strPageCount As Integer
+    Private Sub RakutenBooksSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer, ByVal hits As Integer)
+        Dim hitCnt As Integer, firstID As Integer, pageNo As Integer, _
+        endNo As Integer, pageCount As Integer
         Dim reqUrl As String = ""
         Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
         Try
             If lpCnt = 1 Then
-                If RakuBooksKindSrchURLGet(strHits, pNum, reqUrl) = False Then
+                If RakuBooksKindSrchURLGet(hits, pNum, reqUrl) = False Then
                     '要素がなし（0件hit）ならメッセージClose
                     My.Forms.Msg.lblSearching.Text = ""
                     My.Forms.Msg.Close()
                     Exit Sub
                 End If
-                If RakuBooksKindReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
-                RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuBooksPnavCnt)
+                If RakuBooksKindReadXmlDoc(reqUrl, hitCnt, pageNo, firstID, endNo, hits, pageCount) = False Then Exit Sub
+                RakutenBooksNavigationShow(nextFlg, pageCount, pageNo, firstID, endNo, hitCnt, Me.rakuBooksPnavCnt)
             Else
                 If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
                 ' 繰り返し取得と処理をlpCnt回繰り返し
@@ -159,40 +159,40 @@ Partial Public Class Form1
                     nextFlg = True
                     '20件ずつ検索・取得
                     If RakuBooksKindSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
-                    If RakuBooksKindReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakuBooksKindReadXmlDoc(reqUrl, hitCnt, pageNo, firstID, endNo, hits, pageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= pageCount)
                     If lastFlg Then
-                        strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
-                        strPageNo = pNum
-                        If strPageCount < 1 Then strPageCount = 1 : strPageNo = 1
+                        pageCount = CInt(Math.Ceiling(hitCnt / (20 * lpCnt)))
+                        pageNo = pNum
+                        If pageCount < 1 Then pageCount = 1 : pageNo = 1
                     End If
-                    RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuBooksPnavCnt)
+                    RakutenBooksNavigationShow(nextFlg, pageCount, pageNo, firstID, endNo, hitCnt, Me.rakuBooksPnavCnt)
                     If lastFlg Then Exit For
                 Next
             End If
-            lblRBooksCurrentPage.Text = strPageNo & "ページ目"
+            lblRBooksCurrentPage.Text = pageNo & "ページ目"
             cboxRBooksPageNum.Items.Clear()
-            For i As Integer = 1 To strPageCount
+            For i As Integer = 1 To pageCount
                 Me.cboxRBooksPageNum.Items.Add(i)
             Next
-            cboxRBooksPageNum.SelectedIndex = strPageNo - 1
-            lblRBooksPageCount.Text = "/ " & strPageCount & "ページ目に"
-            tslRakuBooks.Text = "ヒット数:" & strHitCnt & "件 "
+            cboxRBooksPageNum.SelectedIndex = pageNo - 1
+            lblRBooksPageCount.Text = "/ " & pageCount & "ページ目に"
+            tslRakuBooks.Text = "ヒット数:" & hitCnt & "件 "
         Catch ex As Exception
             MessageBox.Show(ex.Message, "楽天書籍検索メインエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenBooks LoopSrchMain exError] : " + ex.Message)
         End Try
     End Sub
 
-    Private Function RakuBooksKindSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
+    Private Function RakuBooksKindSrchURLGet(ByVal hits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Select Case RakuBooksCurrentCategory
             Case "Books"
-                Return RakuBooksSrchURLGet(strHits, pNum, rakuReqXml)
+                Return RakuBooksSrchURLGet(hits, pNum, rakuReqXml)
             Case "CD"
-                Return RakuCDSrchURLGet(strHits, pNum, rakuReqXml)
+                Return RakuCDSrchURLGet(hits, pNum, rakuReqXml)
         End Select
-        Return RakuDVDBDSrchURLGet(strHits, pNum, rakuReqXml)
+        Return RakuDVDBDSrchURLGet(hits, pNum, rakuReqXml)
     End Function
 
     Private Function RakuBooksKindReadXmlDoc(ByVal reqUrl As String, ByRef cnt As Integer, ByRef pageNo As Integer, ByRef firstCnt As Integer, _
@@ -245,7 +245,7 @@ Partial Public Class Form1
     ''' Same rules as the game query builder. It uses the software controls and the
     ''' "BooksSoftwareSearch" search type; the OS goes in the os slot.
     ''' </summary>
-    Private Function RakuSoftSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
+    Private Function RakuSoftSrchURLGet(ByVal hits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRSoftTitle)
@@ -259,7 +259,7 @@ Partial Public Class Form1
                                                "", "", WSearchLabel, "", _
                                                WSearchOS, WSearchMakerCode, _
                                                "", 99, genreCodeText, _
-                                               strHits, pNum, _
+                                               hits, pNum, _
                                                Me.cboxRSoftStock.SelectedIndex, Me.cboxRSoftSort.SelectedItem, _
                                                "BooksSoftwareSearch", rakuReqXml) = False Then Exit Try
             urlMadeFlg = True
@@ -276,7 +276,7 @@ Partial Public Class Form1
     ''' Same rules as the DVD/BD query builder. It uses the book controls and the "BooksBookSearch"
     ''' search type; the size combo's index is the size code.
     ''' </summary>
-    Private Function RakuBooksSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
+    Private Function RakuBooksSrchURLGet(ByVal hits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRBooksTitle)
@@ -289,7 +289,7 @@ Partial Public Class Form1
                                                "", WSearchPublisher, "", "", _
                                                "", "", _
                                                "", Me.cboxRBooksSize.SelectedIndex, genreCodeText, _
-                                               strHits, pNum, _
+                                               hits, pNum, _
                                                Me.cboxRBooksStock.SelectedIndex, Me.cboxRBooksSort.SelectedItem, _
                                                "BooksBookSearch", rakuReqXml) = False Then Exit Try
             urlMadeFlg = True
@@ -306,7 +306,7 @@ Partial Public Class Form1
     ''' Same rules as the DVD/BD query builder, with the CD controls and the "BooksCDSearch" search
     ''' type.
     ''' </summary>
-    Private Function RakuCDSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
+    Private Function RakuCDSrchURLGet(ByVal hits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchTitle As String = KeepInHistory(cboxRCDTitle)
@@ -320,7 +320,7 @@ Partial Public Class Form1
                                                WSearchArtist, "", WSearchLabel, "", _
                                                "", "", _
                                                WSearchJANCode, 99, genreCodeText, _
-                                               strHits, pNum, _
+                                               hits, pNum, _
                                                Me.cboxRCDStock.SelectedIndex, Me.cboxRCDSort.SelectedItem, _
                                                "BooksCDSearch", rakuReqXml) = False Then Exit Try
             urlMadeFlg = True

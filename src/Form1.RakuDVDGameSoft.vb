@@ -17,7 +17,7 @@ Partial Public Class Form1
 #End Region
 
 #Region " 楽天DVD/BD検索 "
-    Private Function RakuDVDBDSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
+    Private Function RakuDVDBDSrchURLGet(ByVal hits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Dim urlMadeFlg As Boolean = False
         Try
             Dim availaNum As Integer = 0
@@ -77,7 +77,7 @@ Partial Public Class Form1
                                                WSearchLabel, "", _
                                                "", "", WSearchJANCode, _
                                                sizeNum, genreCodeText, _
-                                               strHits, pNum, _
+                                               hits, pNum, _
                                                availaNum, srchSort, _
                                                booksSrch, rakuReqXml) = False Then Exit Try
             ' Reached only when the helper succeeded. Any exception leaves the result False.
@@ -180,8 +180,8 @@ Partial Public Class Form1
     ''' page list and hit count.
     ''' </summary>
     Private Sub RakutenGameSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer)
-        Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
-        strEndNo As Integer, strPageCount As Integer, strHits As Integer
+        Dim hitCnt As Integer, firstID As Integer, pageNo As Integer, _
+        endNo As Integer, pageCount As Integer, hits As Integer
         Dim reqUrl As String = ""
         Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
@@ -198,8 +198,8 @@ Partial Public Class Form1
                 End If
                 ' If parsing fails, the method returns here and the page labels and page list keep
                 ' their previous values.
-                If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
-                RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuGamePnavCnt)
+                If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(reqUrl, hitCnt, pageNo, firstID, endNo, hits, pageCount) = False Then Exit Sub
+                RakutenBooksNavigationShow(nextFlg, pageCount, pageNo, firstID, endNo, hitCnt, Me.rakuGamePnavCnt)
             Else
                 ' Shifts the 20-item page index so each displayed page covers lpCnt service pages.
                 ' Example: lpCnt=3 and pNum=2 give 3*2-3=3, so pages 4, 5 and 6 are fetched. For
@@ -212,38 +212,38 @@ Partial Public Class Form1
                     nextFlg = True
                     '20件ずつ検索・取得
                     If RakuGameSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
-                    If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakutenWebServiceAPI.RakutenGameAnalyzeExp.RakuGameReadXmlDoc(reqUrl, hitCnt, pageNo, firstID, endNo, hits, pageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= pageCount)
                     If lastFlg Then
                         '20件ずつ検索を繰り返した最後に、アクティブLastPage確認/更新
-                        strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
-                        If strPageCount < 1 Then
-                            strPageCount = 1
-                            strPageNo = 1
-                        ElseIf Int(strPageCount) < strPageCount Then
-                            strPageCount = Int(strPageCount) + 1
-                            strPageNo = pNum
+                        pageCount = CInt(Math.Ceiling(hitCnt / (20 * lpCnt)))
+                        If pageCount < 1 Then
+                            pageCount = 1
+                            pageNo = 1
+                        ElseIf Int(pageCount) < pageCount Then
+                            pageCount = Int(pageCount) + 1
+                            pageNo = pNum
                         Else
-                            strPageCount = Int(strPageCount)
-                            strPageNo = pNum
+                            pageCount = Int(pageCount)
+                            pageNo = pNum
                         End If
                     End If
-                    RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuGamePnavCnt)
+                    RakutenBooksNavigationShow(nextFlg, pageCount, pageNo, firstID, endNo, hitCnt, Me.rakuGamePnavCnt)
                     ' After the service's last 20-item page the remaining requests are skipped.
                     If lastFlg Then Exit For
                 Next
             End If
-            lblRBooksCurrentPage.Text = strPageNo & "ページ目"
+            lblRBooksCurrentPage.Text = pageNo & "ページ目"
             cboxRBooksPageNum.Items.Clear()
-            For i As Integer = 1 To strPageCount
+            For i As Integer = 1 To pageCount
                 Me.cboxRBooksPageNum.Items.Add(i)
             Next
-            ' The page list is 1-based and SelectedIndex is 0-based. A strPageNo outside
-            ' 1..strPageCount throws, and the catch below reports it.
-            cboxRBooksPageNum.SelectedIndex = strPageNo - 1
-            lblRBooksPageCount.Text = "/ " & strPageCount & "ページ目に"
-            tslRakuBooks.Text = "ヒット数:" & strHitCnt & "件 "
+            ' The page list is 1-based and SelectedIndex is 0-based. A pageNo outside
+            ' 1..pageCount throws, and the catch below reports it.
+            cboxRBooksPageNum.SelectedIndex = pageNo - 1
+            lblRBooksPageCount.Text = "/ " & pageCount & "ページ目に"
+            tslRakuBooks.Text = "ヒット数:" & hitCnt & "件 "
         Catch ex As Exception
             MessageBox.Show(ex.Message, "楽天書籍検索メインエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[Rakuten LoopSrchMain exError] : " + ex.Message)
@@ -257,7 +257,7 @@ Partial Public Class Form1
     ''' Same rules as the DVD/BD query builder. It uses the game controls and the "BooksGameSearch"
     ''' search type.
     ''' </summary>
-    Private Function RakuGameSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
+    Private Function RakuGameSrchURLGet(ByVal hits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Dim urlMadeFlg As Boolean = False
         Try
             Dim availaNum As Integer = 0
@@ -310,7 +310,7 @@ Partial Public Class Form1
                                                "", "", WSearchLabel, WSearchHard, _
                                                "", WSearchMakerCode, _
                                                "", sizeNum, genreCodeText, _
-                                               strHits, pNum, _
+                                               hits, pNum, _
                                                availaNum, srchSort, _
                                                booksSrch, rakuReqXml) = False Then Exit Try
             urlMadeFlg = True
@@ -400,8 +400,8 @@ Partial Public Class Form1
     ''' Same paging rules as the game loop, using the software parser and rakuSoftPnavCnt.
     ''' </summary>
     Private Sub RakutenSoftSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer)
-        Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
-        strEndNo As Integer, strPageCount As Integer, strHits As Integer
+        Dim hitCnt As Integer, firstID As Integer, pageNo As Integer, _
+        endNo As Integer, pageCount As Integer, hits As Integer
         Dim reqUrl As String = ""
         Dim pageOffset As Integer = 0
         Dim nextFlg As Boolean = False
@@ -415,8 +415,8 @@ Partial Public Class Form1
                     My.Forms.Msg.Close()
                     Exit Sub
                 End If
-                If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
-                RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuSoftPnavCnt)
+                If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(reqUrl, hitCnt, pageNo, firstID, endNo, hits, pageCount) = False Then Exit Sub
+                RakutenBooksNavigationShow(nextFlg, pageCount, pageNo, firstID, endNo, hitCnt, Me.rakuSoftPnavCnt)
             Else
                 ' Offset example: lpCnt=5 and pNum=3 give 5*3-5=10, so pages 11 to 15 are fetched.
                 If pNum >= 2 Then pageOffset = (lpCnt * pNum) - lpCnt
@@ -425,37 +425,37 @@ Partial Public Class Form1
                     nextFlg = True
                     '20件ずつ検索・取得
                     If RakuSoftSrchURLGet(20, pageOffset + i, reqUrl) = False Then Exit Sub
-                    If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strHits, strPageCount) = False Then Exit Sub
+                    If RakutenWebServiceAPI.RakutenSoftAnalyzeExp.RakuSoftReadXmlDoc(reqUrl, hitCnt, pageNo, firstID, endNo, hits, pageCount) = False Then Exit Sub
                     ' 最後に見直し、最終ページを更新
-                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= strPageCount)
+                    Dim lastFlg As Boolean = (i = lpCnt OrElse pageOffset + i >= pageCount)
                     If lastFlg Then
                         '20件ずつ検索を繰り返した最後に、アクティブLastPage確認/更新
-                        strPageCount = CInt(Math.Ceiling(strHitCnt / (20 * lpCnt)))
-                        If strPageCount < 1 Then
-                            strPageCount = 1
-                            strPageNo = 1
-                        ElseIf Int(strPageCount) < strPageCount Then
-                            strPageCount = Int(strPageCount) + 1
-                            strPageNo = pNum
+                        pageCount = CInt(Math.Ceiling(hitCnt / (20 * lpCnt)))
+                        If pageCount < 1 Then
+                            pageCount = 1
+                            pageNo = 1
+                        ElseIf Int(pageCount) < pageCount Then
+                            pageCount = Int(pageCount) + 1
+                            pageNo = pNum
                         Else
-                            strPageCount = Int(strPageCount)
-                            strPageNo = pNum
+                            pageCount = Int(pageCount)
+                            pageNo = pNum
                         End If
                     End If
-                    RakutenBooksNavigationShow(nextFlg, strPageCount, strPageNo, strFirstID, strEndNo, strHitCnt, Me.rakuSoftPnavCnt)
+                    RakutenBooksNavigationShow(nextFlg, pageCount, pageNo, firstID, endNo, hitCnt, Me.rakuSoftPnavCnt)
                     ' Stops the batch after the service's last page.
                     If lastFlg Then Exit For
                 Next
             End If
-            lblRBooksCurrentPage.Text = strPageNo & "ページ目"
+            lblRBooksCurrentPage.Text = pageNo & "ページ目"
             cboxRBooksPageNum.Items.Clear()
-            For i As Integer = 1 To strPageCount
+            For i As Integer = 1 To pageCount
                 Me.cboxRBooksPageNum.Items.Add(i)
             Next
-            ' Throws if strPageNo is outside the rebuilt list, and the catch reports it.
-            cboxRBooksPageNum.SelectedIndex = strPageNo - 1
-            lblRBooksPageCount.Text = "/ " & strPageCount & "ページ目に"
-            tslRakuBooks.Text = "ヒット数:" & strHitCnt & "件 "
+            ' Throws if pageNo is outside the rebuilt list, and the catch reports it.
+            cboxRBooksPageNum.SelectedIndex = pageNo - 1
+            lblRBooksPageCount.Text = "/ " & pageCount & "ページ目に"
+            tslRakuBooks.Text = "ヒット数:" & hitCnt & "件 "
         Catch ex As Exception
             MessageBox.Show(ex.Message, "楽天ソフトウェア検索メインエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[RakutenSoft LoopSrchMain exError] : " + ex.Message)

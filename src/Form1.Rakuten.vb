@@ -116,40 +116,40 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Fetches lpCnt consecutive service pages of strHits items for displayed page pNum, appending
+    ''' Fetches lpCnt consecutive service pages of hits items for displayed page pNum, appending
     ''' each to dgvAffiliList, then rebuilds the page list and hit count. Displayed page pNum covers
     ''' service pages lpCnt*(pNum-1)+1 to lpCnt*pNum; the passes stop at the service's last page.
     ''' </summary>
-    Private Sub RakutenSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer, ByVal strHits As Integer)
-        Dim strHitCnt As Integer, strFirstID As Integer, strPageNo As Integer, _
-        strEndNo As Integer, strPageCount As Integer, strPageHits As Integer
+    Private Sub RakutenSrchLoopMain(ByVal pNum As Integer, ByVal lpCnt As Integer, ByVal hits As Integer)
+        Dim hitCnt As Integer, firstID As Integer, pageNo As Integer, _
+        endNo As Integer, pageCount As Integer, pageHits As Integer
         Dim reqUrl As String = ""
         Try
             Dim offset As Integer = lpCnt * (pNum - 1)
             For i As Integer = 1 To lpCnt
-                If RakuItemSrchURLGet(strHits, offset + i, reqUrl) = False Then Exit Sub
-                If RakutenWebServiceAPI.RakutenItemAnalyzeExp.RakuItemReadXmlDoc(reqUrl, strHitCnt, strPageNo, strFirstID, strEndNo, strPageHits, strPageCount) = False Then
+                If RakuItemSrchURLGet(hits, offset + i, reqUrl) = False Then Exit Sub
+                If RakutenWebServiceAPI.RakutenItemAnalyzeExp.RakuItemReadXmlDoc(reqUrl, hitCnt, pageNo, firstID, endNo, pageHits, pageCount) = False Then
                     ' Items read before a failure are not shown.
                     RakutenWebServiceAPI.RakutenItemAnalyzeExp.arrRakuItem.Clear()
                     Exit Sub
                 End If
                 RakutenWebServiceAPI.RakutenItemAnalyzeExp.RakuItemExpFDGV(dgvAffiliList)
-                If offset + i >= strPageCount Then Exit For
+                If offset + i >= pageCount Then Exit For
             Next
             If lpCnt > 1 Then
                 ' The service counts pages of 20; the tab counts pages of 20 * lpCnt.
-                strPageCount = Math.Max(1, CInt(Math.Ceiling(strHitCnt / (20 * lpCnt))))
-                strPageNo = pNum
+                pageCount = Math.Max(1, CInt(Math.Ceiling(hitCnt / (20 * lpCnt))))
+                pageNo = pNum
             End If
-            rakuPnavCnt = strPageNo
-            lblRakuCurrentPage.Text = strPageNo & "ページ目"
+            rakuPnavCnt = pageNo
+            lblRakuCurrentPage.Text = pageNo & "ページ目"
             cboxRakuPageNum.Items.Clear()
-            For i As Integer = 1 To strPageCount
+            For i As Integer = 1 To pageCount
                 cboxRakuPageNum.Items.Add(i)
             Next
-            cboxRakuPageNum.SelectedIndex = strPageNo - 1
-            lblRakuPageCount.Text = "/ " & strPageCount & "ページ目に"
-            tslRakuten.Text = "ヒット数:" & strHitCnt & "件 "
+            cboxRakuPageNum.SelectedIndex = pageNo - 1
+            lblRakuPageCount.Text = "/ " & pageCount & "ページ目に"
+            tslRakuten.Text = "ヒット数:" & hitCnt & "件 "
         Catch ex As Exception
             MessageBox.Show(ex.Message, "楽天市場検索メインエラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Trace("[Rakuten LoopSrchMain exError] : " + ex.Message)
@@ -160,7 +160,7 @@ Partial Public Class Form1
     ''' Builds the ItemSearch request from the tab's controls. Keywords are kept in their combos'
     ''' lists. Without a selected genre node it shows the error and returns False.
     ''' </summary>
-    Private Function RakuItemSrchURLGet(ByVal strHits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
+    Private Function RakuItemSrchURLGet(ByVal hits As Integer, ByVal pNum As Integer, ByRef rakuReqXml As String) As Boolean
         Dim urlMadeFlg As Boolean = False
         Try
             Dim WSearchKw As String = KeepInHistory(cboxRakuKw)
@@ -171,7 +171,7 @@ Partial Public Class Form1
             If RakutenSrchQueryHelper.RakuSrchUrlMake(RakuReqBaseURL, rAffiliID, RakuItemSrchAPIVer, _
                                                      RakutenDevID, WSearchKw, _
                                                      WSearchNgKw, orFlag, _
-                                                     strHits, _
+                                                     hits, _
                                                      tboxLowPrice.Text.Trim, tboxHighPrice.Text.Trim, _
                                                      srchField, genreCodeText, _
                                                      cboxRakuSort.SelectedItem, pNum, _
