@@ -57,7 +57,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' 指定秒数待機する
     ''' </summary>
-    Public Sub timer(ByVal sec As Integer)
+    Public Sub WaitSeconds(ByVal sec As Integer)
         System.Threading.Thread.Sleep(sec * 1000)
     End Sub
 

@@ -102,7 +102,7 @@ Public Class RakutenGenreIDSrch
                                 Exit Function
                             End If
 
-                            Form1.timer(1)
+                            Form1.WaitSeconds(1)
 
                             '3.全楽天商品ジャンルデータ収納ループ
                             If Not rakuGenreLoop(RakuGenreDir, RakutenGenreDataResultBase, genreId) Then
@@ -183,7 +183,7 @@ Public Class RakutenGenreIDSrch
                             Exit Function
                         End If
 
-                        Form1.timer(1)
+                        Form1.WaitSeconds(1)
 
                         ' rakuGenreDataGet writes no file for a genre without children, so this
                         ' check only decides whether to descend: a leaf is skipped and the walk
@@ -210,7 +210,7 @@ Public Class RakutenGenreIDSrch
                                         Exit Function
                                     End If
 
-                                    Form1.timer(1)
+                                    Form1.WaitSeconds(1)
 
                                     If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
@@ -233,7 +233,7 @@ Public Class RakutenGenreIDSrch
                                                     Exit Function
                                                 End If
 
-                                                Form1.timer(1)
+                                                Form1.WaitSeconds(1)
 
                                                 If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
@@ -256,7 +256,7 @@ Public Class RakutenGenreIDSrch
                                                                 Exit Function
                                                             End If
 
-                                                            Form1.timer(1)
+                                                            Form1.WaitSeconds(1)
 
                                                             If Not File.Exists(RakuGenreDir & genreID) Then Continue Do
 
@@ -279,7 +279,7 @@ Public Class RakutenGenreIDSrch
                                                                             Exit Function
                                                                         End If
 
-                                                                        Form1.timer(1)
+                                                                        Form1.WaitSeconds(1)
                                                                     End If
                                                                     lineNo5 = 1
                                                                 Loop
@@ -500,7 +500,7 @@ Public Class RakutenGenreIDSrch
                                 Exit Function
                             End If
 
-                            Form1.timer(1)
+                            Form1.WaitSeconds(1)
 
                             '3.全楽天商品ジャンルデータ収納ループ
                             If Not rakuBooksGenreLoop(rakutenExpDir, RakutenGenreDataResultBase, genreID) Then
@@ -572,7 +572,7 @@ Public Class RakutenGenreIDSrch
                             Exit Function
                         End If
 
-                        Form1.timer(1)
+                        Form1.WaitSeconds(1)
 
                         ' No file means the child had no children, so there is nothing to descend
                         ' into: skip it and go on with its next sibling, here and at each level
@@ -598,7 +598,7 @@ Public Class RakutenGenreIDSrch
                                         Exit Function
                                     End If
 
-                                    Form1.timer(1)
+                                    Form1.WaitSeconds(1)
 
                                     If Not File.Exists(expDir & genreID) Then Continue Do
 
@@ -621,7 +621,7 @@ Public Class RakutenGenreIDSrch
                                                     Exit Function
                                                 End If
 
-                                                Form1.timer(1)
+                                                Form1.WaitSeconds(1)
 
                                                 If Not File.Exists(expDir & genreID) Then Continue Do
 
@@ -644,7 +644,7 @@ Public Class RakutenGenreIDSrch
                                                                 Exit Function
                                                             End If
 
-                                                            Form1.timer(1)
+                                                            Form1.WaitSeconds(1)
 
                                                             If Not File.Exists(expDir & genreID) Then Continue Do
 
@@ -667,7 +667,7 @@ Public Class RakutenGenreIDSrch
                                                                             Exit Function
                                                                         End If
 
-                                                                        Form1.timer(1)
+                                                                        Form1.WaitSeconds(1)
                                                                     End If
                                                                     lineNo5 = 1
                                                                 Loop
